@@ -1,0 +1,464 @@
+Imports System.Math
+Imports Modbus.IO
+Imports System.IO.Ports
+
+
+Partial Class ModBusDevDesc
+    Implements IDevDesc
+    ' ----------------------- Start Address Definitions ------------------------
+
+#Region "Response functions"
+    ''' <summary>
+    ''' Fills the eight text-message boxes from a reply of configuration registers. startAddress is
+    ''' the register address of rcvBuf(0). rcvBuf is only read here, never reassigned.
+    ''' </summary>
+    Public Sub AnalyzeMessages(ByVal startAddress As T_ADDRESS_CONFIGREG, ByVal numRegisters As Integer, ByRef rcvBuf As UShort())
+        ' Registers below START_MESSAGES match no branch and are skipped, so a read may start
+        ' before the message block. rcvBuf is indexed by cnt - startAddress and must hold at least
+        ' numRegisters entries. With numRegisters of 0 or less the loop body never runs.
+        For cnt As Integer = startAddress To startAddress + numRegisters - 1
+            ' Each text message takes seven registers, starting at START_MESSAGES (512). Message 1
+            ' is 512 to 518, message 2 is 519 to 525, and so on in steps of seven up to message 8,
+            ' which starts at 561. The bounds below are literals, not sums of START_MESSAGES.
+            ' Moving START_MESSAGES or changing the message length means editing every one of them
+            ' so the blocks stay contiguous.
+            If cnt >= START_MESSAGES And cnt < 519 Then
+                ' The third argument is the position inside the message, 0 to 6. Example: a reply
+                ' starting at 526 with 10 registers reads rcvBuf(0) to rcvBuf(9). Registers 526 to
+                ' 532 go into tbMessage3 at positions 0 to 6, and 533 to 535 go into tbMessage4 at
+                ' positions 0 to 2.
+                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage1, rcvBuf(cnt - startAddress), cnt - START_MESSAGES)
+            ElseIf cnt >= 519 And cnt < 526 Then
+                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage2, rcvBuf(cnt - startAddress), cnt - 519)
+            ElseIf cnt >= 526 And cnt < 533 Then
+                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage3, rcvBuf(cnt - startAddress), cnt - 526)
+            ElseIf cnt >= 533 And cnt < 540 Then
+                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage4, rcvBuf(cnt - startAddress), cnt - 533)
+            ElseIf cnt >= 540 And cnt < 547 Then
+                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage5, rcvBuf(cnt - startAddress), cnt - 540)
+            ElseIf cnt >= 547 And cnt < 554 Then
+                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage6, rcvBuf(cnt - startAddress), cnt - 547)
+            ElseIf cnt >= 554 And cnt < 561 Then
+                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage7, rcvBuf(cnt - startAddress), cnt - 554)
+            ElseIf cnt >= 561 Then
+                ' This branch has no upper bound. Every register from 561 up goes to tbMessage8 at
+                ' position cnt - 561.
+                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage8, rcvBuf(cnt - startAddress), cnt - 561)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Called when a Coil Response has been received
+    ''' </summary>
+    Public Sub AnalyzeConfigCoils(ByVal startAddress As T_ADDRESS_CONFIGCOILS, ByVal numRegisters As Integer, ByRef rcvBuf As UShort())
+        ' Coils arrive one per array element. Element cnt - startAddress holds the state of coil
+        ' cnt, so the caller must unpack the coil bits into separate elements before this call.
+        ' Example: a read of 5 coils starting at CNF_SHOW_TEMP uses rcvBuf(0) to rcvBuf(4), and
+        ' rcvBuf(0) is CNF_SHOW_TEMP.
+        For cnt As Integer = startAddress To startAddress + numRegisters - 1
+            ' Addresses with no Case are skipped, so one read may span gaps in the coil map.
+            ' Select Case runs only the first Case whose value matches. If two enum members ever
+            ' share a value, the control under the later Case is never filled.
+            Select Case cnt
+                '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                ''''' TAB Common
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_TEMP
+                    Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbShowTemp, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_HUMID
+                    Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbShowHumid, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_TEMP_RESOLUTION
+                    Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbTempResolution, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_HUMID_RESOL
+                    Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbHumidResolution, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_ENABLE_DEVICE
+                    Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbEnableDevice, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_ENABLE_UNIT_OF_TEMPERATURE
+                    Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbUnitTemperature, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB FAN-COIL
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_STAGE_FANCOIL
+                    Me.uctlFanCoil1.WriteValueToCtrl(Me.uctlFanCoil1.cbShowFan, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB OCCUPANCY
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_OCCUPANCY
+                    Me.uctlOccupancy1.WriteValueToCtrl(Me.uctlOccupancy1.cbShowOccup, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB LCD
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_LINE_A
+                    Me.uctlLCD1.WriteValueToCtrl(Me.uctlLCD1.cbShowLineA, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_LINE_B
+                    Me.uctlLCD1.WriteValueToCtrl(Me.uctlLCD1.cbShowLineB, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_LINE_C
+                    Me.uctlLCD1.WriteValueToCtrl(Me.uctlLCD1.cbShowLineC, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_LINE_D
+                    Me.uctlLCD1.WriteValueToCtrl(Me.uctlLCD1.cbShowLineD, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_LINE_E
+                    Me.uctlLCD1.WriteValueToCtrl(Me.uctlLCD1.cbShowLineE, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_STAGE_AUTO
+                    ' This coil fills the fan-coil tab although it sits among the LCD line coils.
+                    ' Cases match by value, not by position in the list, so where a Case sits only
+                    ' matters if enum values collide.
+                    Me.uctlFanCoil1.WriteValueToCtrl(Me.uctlFanCoil1.cbShowStageAuto, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB EXTERN VALUES 1
+                Case T_ADDRESS_CONFIGCOILS.CNF_RES_BVALUE1
+                    Me.uctlExtValue1.WriteValueToCtrl(Me.uctlExtValue1.cbResolution, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_ENABLE_DIS_BVAL1
+                    Me.uctlExtValue1.WriteValueToCtrl(Me.uctlExtValue1.cbShowDisplay, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB EXTERN VALUES 2
+                Case T_ADDRESS_CONFIGCOILS.CNF_RES_BVALUE2
+                    Me.uctlExtValue2.WriteValueToCtrl(Me.uctlExtValue2.cbResolution, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_ENABLE_DIS_BVAL2
+                    Me.uctlExtValue2.WriteValueToCtrl(Me.uctlExtValue2.cbShowDisplay, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB EXTERN VALUES 3
+                Case T_ADDRESS_CONFIGCOILS.CNF_RES_BVALUE3
+                    Me.uctlExtValue3.WriteValueToCtrl(Me.uctlExtValue3.cbResolution, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_ENABLE_DIS_BVAL3
+                    Me.uctlExtValue3.WriteValueToCtrl(Me.uctlExtValue3.cbShowDisplay, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB EXTERN VALUES 4
+                Case T_ADDRESS_CONFIGCOILS.CNF_RES_BVALUE4
+                    Me.uctlExtValue4.WriteValueToCtrl(Me.uctlExtValue4.cbResolution, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_ENABLE_DIS_BVAL_4
+                    Me.uctlExtValue4.WriteValueToCtrl(Me.uctlExtValue4.cbShowDisplay, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB EXTERN VALUES 5
+                Case T_ADDRESS_CONFIGCOILS.CNF_RES_BVALUE5
+                    Me.uctlExtValue5.WriteValueToCtrl(Me.uctlExtValue5.cbResolution, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_ENABLE_DIS_BVAL5
+                    Me.uctlExtValue5.WriteValueToCtrl(Me.uctlExtValue5.cbShowDisplay, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB EXTERN VALUES 6
+                Case T_ADDRESS_CONFIGCOILS.CNF_RES_BVALUE6
+                    Me.uctlExtValue6.WriteValueToCtrl(Me.uctlExtValue6.cbResolution, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_ENABLE_DIS_BVAL6
+                    Me.uctlExtValue6.WriteValueToCtrl(Me.uctlExtValue6.cbShowDisplay, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINTS
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 1
+                Case T_ADDRESS_CONFIGCOILS.CNF_RES_SETPOINT1
+                    ' Each setpoint tab gets four coils: resolution, modify, effective display and
+                    ' offset display. The six blocks differ only in the enum suffix and the target
+                    ' control. Keep them in step when one changes.
+                    Me.uctlSetpoint1.WriteValueToCtrl(Me.uctlSetpoint1.cbResolutionStp, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_MODIF_UP_SETP1
+                    Me.uctlSetpoint1.WriteValueToCtrl(Me.uctlSetpoint1.cbModify, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_EFFEC_SETP1
+                    Me.uctlSetpoint1.WriteValueToCtrl(Me.uctlSetpoint1.cbShowEffective, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_OFSET_SETP1
+                    Me.uctlSetpoint1.WriteValueToCtrl(Me.uctlSetpoint1.cbShowOffset, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 2
+                Case T_ADDRESS_CONFIGCOILS.CNF_RES_SETPOINT2
+                    Me.uctlSetpoint2.WriteValueToCtrl(Me.uctlSetpoint2.cbResolutionStp, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_MODIF_UP_SETP2
+                    Me.uctlSetpoint2.WriteValueToCtrl(Me.uctlSetpoint2.cbModify, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_EFFEC_SETP2
+                    Me.uctlSetpoint2.WriteValueToCtrl(Me.uctlSetpoint2.cbShowEffective, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_OFSET_SETP2
+                    Me.uctlSetpoint2.WriteValueToCtrl(Me.uctlSetpoint2.cbShowOffset, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 3
+                Case T_ADDRESS_CONFIGCOILS.CNF_RES_SETPOINT3
+                    Me.uctlSetpoint3.WriteValueToCtrl(Me.uctlSetpoint3.cbResolutionStp, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_MODIF_UP_SETP3
+                    Me.uctlSetpoint3.WriteValueToCtrl(Me.uctlSetpoint3.cbModify, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_EFFEC_SETP3
+                    Me.uctlSetpoint3.WriteValueToCtrl(Me.uctlSetpoint3.cbShowEffective, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_OFSET_SETP3
+                    Me.uctlSetpoint3.WriteValueToCtrl(Me.uctlSetpoint3.cbShowOffset, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 4
+                Case T_ADDRESS_CONFIGCOILS.CNF_RES_SETPOINT4
+                    Me.uctlSetpoint4.WriteValueToCtrl(Me.uctlSetpoint4.cbResolutionStp, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_MODIF_UP_SETP4
+                    Me.uctlSetpoint4.WriteValueToCtrl(Me.uctlSetpoint4.cbModify, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_EFFEC_SETP4
+                    Me.uctlSetpoint4.WriteValueToCtrl(Me.uctlSetpoint4.cbShowEffective, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_OFSET_SETP4
+                    Me.uctlSetpoint4.WriteValueToCtrl(Me.uctlSetpoint4.cbShowOffset, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 5
+                Case T_ADDRESS_CONFIGCOILS.CNF_RES_SETPOINT5
+                    Me.uctlSetpoint5.WriteValueToCtrl(Me.uctlSetpoint5.cbResolutionStp, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_MODIF_UP_SETP5
+                    Me.uctlSetpoint5.WriteValueToCtrl(Me.uctlSetpoint5.cbModify, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_EFFEC_SETP5
+                    Me.uctlSetpoint5.WriteValueToCtrl(Me.uctlSetpoint5.cbShowEffective, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_OFSET_SETP5
+                    Me.uctlSetpoint5.WriteValueToCtrl(Me.uctlSetpoint5.cbShowOffset, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 6
+                Case T_ADDRESS_CONFIGCOILS.CNF_RES_SETPOINT6
+                    Me.uctlSetpoint6.WriteValueToCtrl(Me.uctlSetpoint6.cbResolutionStp, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_MODIF_UP_SETP6
+                    Me.uctlSetpoint6.WriteValueToCtrl(Me.uctlSetpoint6.cbModify, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_EFFEC_SETP6
+                    Me.uctlSetpoint6.WriteValueToCtrl(Me.uctlSetpoint6.cbShowEffective, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_OFSET_SETP6
+                    Me.uctlSetpoint6.WriteValueToCtrl(Me.uctlSetpoint6.cbShowOffset, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB COMMON
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_IND_MEAS
+                    ' These two coils go to the common tab even though they are listed after the
+                    ' setpoints. The order of Cases has no effect on which control receives a
+                    ' value.
+                    Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbShowIndex, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_IND_MEAS0
+                    Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbShowIndex0, rcvBuf(cnt - startAddress))
+            End Select
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Called when a Holding Response has been received
+    ''' </summary>
+    Public Sub AnalyzeHolding(ByVal startAddress As T_ADDRESS_HOLDINGREG, ByVal numRegisters As Integer, ByRef rcvBuf As UShort())
+        ' The addressing matches the coil handler: rcvBuf(0) holds register startAddress, and
+        ' unlisted addresses are skipped. Registers for several tabs share this one map, so a
+        ' single block read can fill the common, fan-coil, occupancy, message and special-button
+        ' tabs at once.
+        For cnt As Integer = startAddress To startAddress + numRegisters - 1
+            Select Case cnt
+                '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                ''''' TAB Common
+                Case T_ADDRESS_HOLDINGREG.CNF_SECOND
+                    ' The clock is written one register per field, each value passed through as
+                    ' received. This method does no range check and does not check that day, month
+                    ' and year agree.
+                    Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.nudSecond, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_MINUTE
+                    Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.nudMinute, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_HOUR
+                    Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.nudHour, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_DAY
+                    Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.nudDay, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_MONTH
+                    Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.nudMonth, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_YEAR
+                    Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.nudYear, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_STAGE_FANCOIL_IN
+                    ' The fan-coil stage input and the occupancy inputs sit in the common part of
+                    ' the holding map, not in a block of their own. They are filled by whichever
+                    ' read covers those addresses.
+                    Me.uctlFanCoil1.WriteValueToCtrl(Me.uctlFanCoil1.cbStageIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_OCCUPL_AUTO
+                    Me.uctlOccupancy1.WriteValueToCtrl(Me.uctlOccupancy1.cbOccupIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_TRIG_LOWER_DEL
+                    Me.uctlOccupancy1.WriteValueToCtrl(Me.uctlOccupancy1.nudTriggerLoweringDelay, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_SHOW_SMS_LCD
+                    ' The messages control's WriteValueToCtrl takes a position argument. 0 is
+                    ' passed here because this flag is a single holding register, not part of a
+                    ' seven-register text block from AnalyzeMessages.
+                    Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.cbShowMessage, rcvBuf(cnt - startAddress), 0)
+                Case T_ADDRESS_HOLDINGREG.CNF_EXT_TEMP
+                    Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.nudExtTemp, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_EXT_HUMID
+                    Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.nudExtHumid, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_BVALUE_INSTALLER_MENU
+                    ' CNF_BVALUE_INSTALLER_MENU feeds txtMenuLight and CNF_SPEC_VALUE_INST_MENU
+                    ' feeds txtMenuUniversal. The enum names and control names do not correspond
+                    ' word for word, so keep this pairing when renaming either side.
+                    Me.uctlSpecButton1.WriteValueToCtrl(Me.uctlSpecButton1.txtMenuLight, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_SPEC_VALUE_INST_MENU
+                    Me.uctlSpecButton1.WriteValueToCtrl(Me.uctlSpecButton1.txtMenuUniversal, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB EXTERN VALUES 1
+                Case T_ADDRESS_HOLDINGREG.CNF_BVALUE1_IN
+                    ' Each external value tab gets its input register here. Its resolution and
+                    ' display flags come from the coil handler.
+                    Me.uctlExtValue1.WriteValueToCtrl(Me.uctlExtValue1.nudBExtValIn, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB EXTERN VALUES 2
+                Case T_ADDRESS_HOLDINGREG.CNF_BVALUE2_IN
+                    Me.uctlExtValue2.WriteValueToCtrl(Me.uctlExtValue2.nudBExtValIn, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB EXTERN VALUES 3
+                Case T_ADDRESS_HOLDINGREG.CNF_BVALUE3_IN
+                    Me.uctlExtValue3.WriteValueToCtrl(Me.uctlExtValue3.nudBExtValIn, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB EXTERN VALUES 4
+                Case T_ADDRESS_HOLDINGREG.CNF_BVALUE4_IN
+                    Me.uctlExtValue4.WriteValueToCtrl(Me.uctlExtValue4.nudBExtValIn, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB EXTERN VALUES 5
+                Case T_ADDRESS_HOLDINGREG.CNF_BVALUE5_IN
+                    Me.uctlExtValue5.WriteValueToCtrl(Me.uctlExtValue5.nudBExtValIn, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB EXTERN VALUES 6
+                Case T_ADDRESS_HOLDINGREG.CNF_BVALUE6_IN
+                    Me.uctlExtValue6.WriteValueToCtrl(Me.uctlExtValue6.nudBExtValIn, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINTS
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 1
+                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETPOINT1_in
+                    ' Each setpoint tab takes an offset register and a base register here. The
+                    ' resolution and display flags for the same tab come from AnalyzeConfigCoils,
+                    ' so a tab is complete only after both reads have been analyzed.
+                    Me.uctlSetpoint1.WriteValueToCtrl(Me.uctlSetpoint1.nudOffsetInput, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETPOINT1_in
+                    Me.uctlSetpoint1.WriteValueToCtrl(Me.uctlSetpoint1.nudBaseInput, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 2
+                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETPOINT2_in
+                    Me.uctlSetpoint2.WriteValueToCtrl(Me.uctlSetpoint2.nudOffsetInput, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETPOINT2_in
+                    Me.uctlSetpoint2.WriteValueToCtrl(Me.uctlSetpoint2.nudBaseInput, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 3
+                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETPOINT3_in
+                    Me.uctlSetpoint3.WriteValueToCtrl(Me.uctlSetpoint3.nudOffsetInput, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETPOINT3_in
+                    Me.uctlSetpoint3.WriteValueToCtrl(Me.uctlSetpoint3.nudBaseInput, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 4
+                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETPOINT4_in
+                    Me.uctlSetpoint4.WriteValueToCtrl(Me.uctlSetpoint4.nudOffsetInput, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETPOINT4_in
+                    Me.uctlSetpoint4.WriteValueToCtrl(Me.uctlSetpoint4.nudBaseInput, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 5
+                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETPOINT5_in
+                    Me.uctlSetpoint5.WriteValueToCtrl(Me.uctlSetpoint5.nudOffsetInput, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETPOINT5_in
+                    Me.uctlSetpoint5.WriteValueToCtrl(Me.uctlSetpoint5.nudBaseInput, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 6
+                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETPOINT6_in
+                    Me.uctlSetpoint6.WriteValueToCtrl(Me.uctlSetpoint6.nudOffsetInput, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETPOINT6_in
+                    Me.uctlSetpoint6.WriteValueToCtrl(Me.uctlSetpoint6.nudBaseInput, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 7
+                Case T_ADDRESS_HOLDINGREG.CNF_VALUE_CTR_VALUE1
+                    ' The blocks headed TAB SETPOINT 7 to 12 fill uctlController1 to
+                    ' uctlController6, eight registers each. Setpoint tabs 1 to 6 are the
+                    ' uctlSetpoint controls above. When adding a register to one controller block,
+                    ' add it to all six with the matching suffix.
+                    Me.uctlController1.WriteValueToCtrl(Me.uctlController1.nudValue, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_OCCUP_CONTR_1
+                    Me.uctlController1.WriteValueToCtrl(Me.uctlController1.cbOccupInCtr, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_HOLD_OFF_CTR_1
+                    Me.uctlController1.WriteValueToCtrl(Me.uctlController1.cbHoldOffIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_MODE_SETP1_CTR
+                    Me.uctlController1.WriteValueToCtrl(Me.uctlController1.cbModeIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETP_1_CONT
+                    Me.uctlController1.WriteValueToCtrl(Me.uctlController1.nudBaseIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_DEWPOINT1_CTR_1
+                    Me.uctlController1.WriteValueToCtrl(Me.uctlController1.cbDewpointIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_TRIG_LOW_DEL_CTR_1
+                    Me.uctlController1.WriteValueToCtrl(Me.uctlController1.nudTriggerLoweringDelayCtr, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETP_1_CONT
+                    Me.uctlController1.WriteValueToCtrl(Me.uctlController1.nudOffsetIn, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 8
+                Case T_ADDRESS_HOLDINGREG.CNF_VALUE_CTR_VALUE2
+                    Me.uctlController2.WriteValueToCtrl(Me.uctlController2.nudValue, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_OCCUP_CONTR_2
+                    Me.uctlController2.WriteValueToCtrl(Me.uctlController2.cbOccupInCtr, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_HOLD_OFF_CTR_2
+                    Me.uctlController2.WriteValueToCtrl(Me.uctlController2.cbHoldOffIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_MODE_SETP2_CTR
+                    Me.uctlController2.WriteValueToCtrl(Me.uctlController2.cbModeIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETP_2_CONT
+                    Me.uctlController2.WriteValueToCtrl(Me.uctlController2.nudBaseIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_DEWPOINT1_CTR_2
+                    Me.uctlController2.WriteValueToCtrl(Me.uctlController2.cbDewpointIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_TRIG_LOW_DEL_CTR_2
+                    Me.uctlController2.WriteValueToCtrl(Me.uctlController2.nudTriggerLoweringDelayCtr, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETP_2_CONT
+                    Me.uctlController2.WriteValueToCtrl(Me.uctlController2.nudOffsetIn, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 9
+                Case T_ADDRESS_HOLDINGREG.CNF_VALUE_CTR_VALUE3
+                    Me.uctlController3.WriteValueToCtrl(Me.uctlController3.nudValue, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_OCCUP_CONTR_3
+                    Me.uctlController3.WriteValueToCtrl(Me.uctlController3.cbOccupInCtr, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_HOLD_OFF_CTR_3
+                    Me.uctlController3.WriteValueToCtrl(Me.uctlController3.cbHoldOffIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_MODE_SETP3_CTR
+                    Me.uctlController3.WriteValueToCtrl(Me.uctlController3.cbModeIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETP_3_CONT
+                    Me.uctlController3.WriteValueToCtrl(Me.uctlController3.nudBaseIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_DEWPOINT1_CTR_3
+                    Me.uctlController3.WriteValueToCtrl(Me.uctlController3.cbDewpointIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_TRIG_LOW_DEL_CTR_3
+                    Me.uctlController3.WriteValueToCtrl(Me.uctlController3.nudTriggerLoweringDelayCtr, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETP_3_CONT
+                    Me.uctlController3.WriteValueToCtrl(Me.uctlController3.nudOffsetIn, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 10
+                Case T_ADDRESS_HOLDINGREG.CNF_VALUE_CTR_VALUE4
+                    Me.uctlController4.WriteValueToCtrl(Me.uctlController4.nudValue, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_OCCUP_CONTR_4
+                    Me.uctlController4.WriteValueToCtrl(Me.uctlController4.cbOccupInCtr, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_HOLD_OFF_CTR_4
+                    Me.uctlController4.WriteValueToCtrl(Me.uctlController4.cbHoldOffIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_MODE_SETP4_CTR
+                    Me.uctlController4.WriteValueToCtrl(Me.uctlController4.cbModeIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETP_4_CONT
+                    Me.uctlController4.WriteValueToCtrl(Me.uctlController4.nudBaseIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_DEWPOINT1_CTR_4
+                    Me.uctlController4.WriteValueToCtrl(Me.uctlController4.cbDewpointIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_TRIG_LOW_DEL_CTR_4
+                    Me.uctlController4.WriteValueToCtrl(Me.uctlController4.nudTriggerLoweringDelayCtr, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETP_4_CONT
+                    Me.uctlController4.WriteValueToCtrl(Me.uctlController4.nudOffsetIn, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 11
+                Case T_ADDRESS_HOLDINGREG.CNF_VALUE_CTR_VALUE5
+                    Me.uctlController5.WriteValueToCtrl(Me.uctlController5.nudValue, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_OCCUP_CONTR_5
+                    Me.uctlController5.WriteValueToCtrl(Me.uctlController5.cbOccupInCtr, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_HOLD_OFF_CTR_5
+                    Me.uctlController5.WriteValueToCtrl(Me.uctlController5.cbHoldOffIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_MODE_SETP5_CTR
+                    Me.uctlController5.WriteValueToCtrl(Me.uctlController5.cbModeIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETP_5_CONT
+                    Me.uctlController5.WriteValueToCtrl(Me.uctlController5.nudBaseIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_DEWPOINT1_CTR_5
+                    Me.uctlController5.WriteValueToCtrl(Me.uctlController5.cbDewpointIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_TRIG_LOW_DEL_CTR_5
+                    Me.uctlController5.WriteValueToCtrl(Me.uctlController5.nudTriggerLoweringDelayCtr, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETP_5_CONT
+                    Me.uctlController5.WriteValueToCtrl(Me.uctlController5.nudOffsetIn, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' TAB SETPOINT 12
+                Case T_ADDRESS_HOLDINGREG.CNF_VALUE_CTR_VALUE6
+                    Me.uctlController6.WriteValueToCtrl(Me.uctlController6.nudValue, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_OCCUP_CONTR_6
+                    Me.uctlController6.WriteValueToCtrl(Me.uctlController6.cbOccupInCtr, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_HOLD_OFF_CTR_6
+                    Me.uctlController6.WriteValueToCtrl(Me.uctlController6.cbHoldOffIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_MODE_SETP6_CTR
+                    Me.uctlController6.WriteValueToCtrl(Me.uctlController6.cbModeIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETP_6_CONT
+                    Me.uctlController6.WriteValueToCtrl(Me.uctlController6.nudBaseIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_DEWPOINT1_CTR_6
+                    Me.uctlController6.WriteValueToCtrl(Me.uctlController6.cbDewpointIn, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_TRIG_LOW_DEL_CTR_6
+                    Me.uctlController6.WriteValueToCtrl(Me.uctlController6.nudTriggerLoweringDelayCtr, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETP_6_CONT
+                    Me.uctlController6.WriteValueToCtrl(Me.uctlController6.nudOffsetIn, rcvBuf(cnt - startAddress))
+                    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                    ''''' LCD
+                Case T_ADDRESS_HOLDINGREG.CNF_SYMB_ECO
+                    ' The eco symbol and top bitmap for the LCD tab come from holding registers.
+                    ' The line visibility flags for the same tab come from coils.
+                    Me.uctlLCD1.WriteValueToCtrl(Me.uctlLCD1.cbSymbEco, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_TOP_BMP
+                    Me.uctlLCD1.WriteValueToCtrl(Me.uctlLCD1.cbTopBMP, rcvBuf(cnt - startAddress))
+                Case T_ADDRESS_HOLDINGREG.CNF_SHOW_STAGE_OUT
+                Case T_ADDRESS_HOLDINGREG.CNF_OPERATION_MODE_IR
+                    Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbOperationModeIR, rcvBuf(cnt - startAddress))
+            End Select
+        Next
+    End Sub
+#End Region
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class uctlButtons
+    Inherits System.Windows.Forms.UserControl
+
+End Class

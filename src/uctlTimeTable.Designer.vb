@@ -1,0 +1,625 @@
+Partial Class uctlTimeTable
+    Inherits System.Windows.Forms.UserControl
+
+    'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
+    'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
+    'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.lblHeaderTimeTable = New System.Windows.Forms.Label()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.nudActionIndex15 = New System.Windows.Forms.NumericUpDown()
+        Me.cbAction15 = New System.Windows.Forms.ComboBox()
+        Me.nudActionIndex14 = New System.Windows.Forms.NumericUpDown()
+        Me.cbAction14 = New System.Windows.Forms.ComboBox()
+        Me.nudActionIndex13 = New System.Windows.Forms.NumericUpDown()
+        Me.cbAction13 = New System.Windows.Forms.ComboBox()
+        Me.nudActionIndex12 = New System.Windows.Forms.NumericUpDown()
+        Me.cbAction12 = New System.Windows.Forms.ComboBox()
+        Me.nudActionIndex11 = New System.Windows.Forms.NumericUpDown()
+        Me.cbAction11 = New System.Windows.Forms.ComboBox()
+        Me.nudActionIndex10 = New System.Windows.Forms.NumericUpDown()
+        Me.cbAction10 = New System.Windows.Forms.ComboBox()
+        Me.nudActionIndex9 = New System.Windows.Forms.NumericUpDown()
+        Me.cbAction9 = New System.Windows.Forms.ComboBox()
+        Me.nudActionIndex8 = New System.Windows.Forms.NumericUpDown()
+        Me.cbAction8 = New System.Windows.Forms.ComboBox()
+        Me.nudActionIndex7 = New System.Windows.Forms.NumericUpDown()
+        Me.cbAction7 = New System.Windows.Forms.ComboBox()
+        Me.nudActionIndex6 = New System.Windows.Forms.NumericUpDown()
+        Me.cbAction6 = New System.Windows.Forms.ComboBox()
+        Me.nudActionIndex5 = New System.Windows.Forms.NumericUpDown()
+        Me.cbAction5 = New System.Windows.Forms.ComboBox()
+        Me.nudActionIndex4 = New System.Windows.Forms.NumericUpDown()
+        Me.cbAction4 = New System.Windows.Forms.ComboBox()
+        Me.nudActionIndex3 = New System.Windows.Forms.NumericUpDown()
+        Me.cbAction3 = New System.Windows.Forms.ComboBox()
+        Me.nudActionIndex2 = New System.Windows.Forms.NumericUpDown()
+        Me.cbAction2 = New System.Windows.Forms.ComboBox()
+        Me.nudActionIndex1 = New System.Windows.Forms.NumericUpDown()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.cbMinutes15 = New System.Windows.Forms.ComboBox()
+        Me.cbHours15 = New System.Windows.Forms.ComboBox()
+        Me.chkbSunday15 = New System.Windows.Forms.CheckBox()
+        Me.chkbSatureday15 = New System.Windows.Forms.CheckBox()
+        Me.chkbFriday15 = New System.Windows.Forms.CheckBox()
+        Me.chkbThursday15 = New System.Windows.Forms.CheckBox()
+        Me.chkbWednesday15 = New System.Windows.Forms.CheckBox()
+        Me.chkbTuesday15 = New System.Windows.Forms.CheckBox()
+        Me.chkbMonday15 = New System.Windows.Forms.CheckBox()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.cbMinutes14 = New System.Windows.Forms.ComboBox()
+        Me.cbHours14 = New System.Windows.Forms.ComboBox()
+        Me.chkbSunday14 = New System.Windows.Forms.CheckBox()
+        Me.chkbSatureday14 = New System.Windows.Forms.CheckBox()
+        Me.chkbFriday14 = New System.Windows.Forms.CheckBox()
+        Me.chkbThursday14 = New System.Windows.Forms.CheckBox()
+        Me.chkbWednesday14 = New System.Windows.Forms.CheckBox()
+        Me.chkbTuesday14 = New System.Windows.Forms.CheckBox()
+        Me.chkbMonday14 = New System.Windows.Forms.CheckBox()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.cbMinutes13 = New System.Windows.Forms.ComboBox()
+        Me.cbHours13 = New System.Windows.Forms.ComboBox()
+        Me.chkbSunday13 = New System.Windows.Forms.CheckBox()
+        Me.chkbSatureday13 = New System.Windows.Forms.CheckBox()
+        Me.chkbFriday13 = New System.Windows.Forms.CheckBox()
+        Me.chkbThursday13 = New System.Windows.Forms.CheckBox()
+        Me.chkbWednesday13 = New System.Windows.Forms.CheckBox()
+        Me.chkbTuesday13 = New System.Windows.Forms.CheckBox()
+        Me.chkbMonday13 = New System.Windows.Forms.CheckBox()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.cbMinutes12 = New System.Windows.Forms.ComboBox()
+        Me.cbHours12 = New System.Windows.Forms.ComboBox()
+        Me.chkbSunday12 = New System.Windows.Forms.CheckBox()
+        Me.chkbSatureday12 = New System.Windows.Forms.CheckBox()
+        Me.chkbFriday12 = New System.Windows.Forms.CheckBox()
+        Me.chkbThursday12 = New System.Windows.Forms.CheckBox()
+        Me.chkbWednesday12 = New System.Windows.Forms.CheckBox()
+        Me.chkbTuesday12 = New System.Windows.Forms.CheckBox()
+        Me.chkbMonday12 = New System.Windows.Forms.CheckBox()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.cbMinutes11 = New System.Windows.Forms.ComboBox()
+        Me.cbHours11 = New System.Windows.Forms.ComboBox()
+        Me.chkbSunday11 = New System.Windows.Forms.CheckBox()
+        Me.chkbSatureday11 = New System.Windows.Forms.CheckBox()
+        Me.chkbFriday11 = New System.Windows.Forms.CheckBox()
+        Me.chkbThursday11 = New System.Windows.Forms.CheckBox()
+        Me.chkbWednesday11 = New System.Windows.Forms.CheckBox()
+        Me.chkbTuesday11 = New System.Windows.Forms.CheckBox()
+        Me.chkbMonday11 = New System.Windows.Forms.CheckBox()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.cbMinutes10 = New System.Windows.Forms.ComboBox()
+        Me.cbHours10 = New System.Windows.Forms.ComboBox()
+        Me.chkbSunday10 = New System.Windows.Forms.CheckBox()
+        Me.chkbSatureday10 = New System.Windows.Forms.CheckBox()
+        Me.chkbFriday10 = New System.Windows.Forms.CheckBox()
+        Me.chkbThursday10 = New System.Windows.Forms.CheckBox()
+        Me.chkbWednesday10 = New System.Windows.Forms.CheckBox()
+        Me.chkbTuesday10 = New System.Windows.Forms.CheckBox()
+        Me.chkbMonday10 = New System.Windows.Forms.CheckBox()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.cbMinutes9 = New System.Windows.Forms.ComboBox()
+        Me.cbHours9 = New System.Windows.Forms.ComboBox()
+        Me.chkbSunday9 = New System.Windows.Forms.CheckBox()
+        Me.chkbSatureday9 = New System.Windows.Forms.CheckBox()
+        Me.chkbFriday9 = New System.Windows.Forms.CheckBox()
+        Me.chkbThursday9 = New System.Windows.Forms.CheckBox()
+        Me.chkbWednesday9 = New System.Windows.Forms.CheckBox()
+        Me.chkbTuesday9 = New System.Windows.Forms.CheckBox()
+        Me.chkbMonday9 = New System.Windows.Forms.CheckBox()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.cbMinutes8 = New System.Windows.Forms.ComboBox()
+        Me.cbHours8 = New System.Windows.Forms.ComboBox()
+        Me.chkbSunday8 = New System.Windows.Forms.CheckBox()
+        Me.chkbSatureday8 = New System.Windows.Forms.CheckBox()
+        Me.chkbFriday8 = New System.Windows.Forms.CheckBox()
+        Me.chkbThursday8 = New System.Windows.Forms.CheckBox()
+        Me.chkbWednesday8 = New System.Windows.Forms.CheckBox()
+        Me.chkbTuesday8 = New System.Windows.Forms.CheckBox()
+        Me.chkbMonday8 = New System.Windows.Forms.CheckBox()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.cbMinutes7 = New System.Windows.Forms.ComboBox()
+        Me.cbHours7 = New System.Windows.Forms.ComboBox()
+        Me.chkbSunday7 = New System.Windows.Forms.CheckBox()
+        Me.chkbSatureday7 = New System.Windows.Forms.CheckBox()
+        Me.chkbFriday7 = New System.Windows.Forms.CheckBox()
+        Me.chkbThursday7 = New System.Windows.Forms.CheckBox()
+        Me.chkbWednesday7 = New System.Windows.Forms.CheckBox()
+        Me.chkbTuesday7 = New System.Windows.Forms.CheckBox()
+        Me.chkbMonday7 = New System.Windows.Forms.CheckBox()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.cbMinutes6 = New System.Windows.Forms.ComboBox()
+        Me.cbHours6 = New System.Windows.Forms.ComboBox()
+        Me.chkbSunday6 = New System.Windows.Forms.CheckBox()
+        Me.chkbSatureday6 = New System.Windows.Forms.CheckBox()
+        Me.chkbFriday6 = New System.Windows.Forms.CheckBox()
+        Me.chkbThursday6 = New System.Windows.Forms.CheckBox()
+        Me.chkbWednesday6 = New System.Windows.Forms.CheckBox()
+        Me.chkbTuesday6 = New System.Windows.Forms.CheckBox()
+        Me.chkbMonday6 = New System.Windows.Forms.CheckBox()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.cbMinutes5 = New System.Windows.Forms.ComboBox()
+        Me.cbHours5 = New System.Windows.Forms.ComboBox()
+        Me.chkbSunday5 = New System.Windows.Forms.CheckBox()
+        Me.chkbSatureday5 = New System.Windows.Forms.CheckBox()
+        Me.chkbFriday5 = New System.Windows.Forms.CheckBox()
+        Me.chkbThursday5 = New System.Windows.Forms.CheckBox()
+        Me.chkbWednesday5 = New System.Windows.Forms.CheckBox()
+        Me.chkbTuesday5 = New System.Windows.Forms.CheckBox()
+        Me.chkbMonday5 = New System.Windows.Forms.CheckBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.cbMinutes4 = New System.Windows.Forms.ComboBox()
+        Me.cbHours4 = New System.Windows.Forms.ComboBox()
+        Me.chkbSunday4 = New System.Windows.Forms.CheckBox()
+        Me.chkbSatureday4 = New System.Windows.Forms.CheckBox()
+        Me.chkbFriday4 = New System.Windows.Forms.CheckBox()
+        Me.chkbThursday4 = New System.Windows.Forms.CheckBox()
+        Me.chkbWednesday4 = New System.Windows.Forms.CheckBox()
+        Me.chkbTuesday4 = New System.Windows.Forms.CheckBox()
+        Me.chkbMonday4 = New System.Windows.Forms.CheckBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.cbMinutes3 = New System.Windows.Forms.ComboBox()
+        Me.cbHours3 = New System.Windows.Forms.ComboBox()
+        Me.chkbSunday3 = New System.Windows.Forms.CheckBox()
+        Me.chkbSatureday3 = New System.Windows.Forms.CheckBox()
+        Me.chkbFriday3 = New System.Windows.Forms.CheckBox()
+        Me.chkbThursday3 = New System.Windows.Forms.CheckBox()
+        Me.chkbWednesday3 = New System.Windows.Forms.CheckBox()
+        Me.chkbTuesday3 = New System.Windows.Forms.CheckBox()
+        Me.chkbMonday3 = New System.Windows.Forms.CheckBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.cbMinutes2 = New System.Windows.Forms.ComboBox()
+        Me.cbHours2 = New System.Windows.Forms.ComboBox()
+        Me.chkbSunday2 = New System.Windows.Forms.CheckBox()
+        Me.chkbSatureday2 = New System.Windows.Forms.CheckBox()
+        Me.chkbFriday2 = New System.Windows.Forms.CheckBox()
+        Me.chkbThursday2 = New System.Windows.Forms.CheckBox()
+        Me.chkbWednesday2 = New System.Windows.Forms.CheckBox()
+        Me.chkbTuesday2 = New System.Windows.Forms.CheckBox()
+        Me.chkbMonday2 = New System.Windows.Forms.CheckBox()
+        Me.lblNumber1 = New System.Windows.Forms.Label()
+        Me.lblSunday = New System.Windows.Forms.Label()
+        Me.lblSatureday = New System.Windows.Forms.Label()
+        Me.lblFriday = New System.Windows.Forms.Label()
+        Me.lblThursday = New System.Windows.Forms.Label()
+        Me.lblWednesday = New System.Windows.Forms.Label()
+        Me.lblTuesday = New System.Windows.Forms.Label()
+        Me.lblMonday = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.cbAction1 = New System.Windows.Forms.ComboBox()
+        Me.cbMinutes1 = New System.Windows.Forms.ComboBox()
+        Me.cbHours1 = New System.Windows.Forms.ComboBox()
+        Me.chkbSunday1 = New System.Windows.Forms.CheckBox()
+        Me.chkbSatureday1 = New System.Windows.Forms.CheckBox()
+        Me.chkbFriday1 = New System.Windows.Forms.CheckBox()
+        Me.chkbThursday1 = New System.Windows.Forms.CheckBox()
+        Me.chkbWednesday1 = New System.Windows.Forms.CheckBox()
+        Me.chkbTuesday1 = New System.Windows.Forms.CheckBox()
+        Me.chkbMonday1 = New System.Windows.Forms.CheckBox()
+        Me.lblAction = New System.Windows.Forms.Label()
+        Me.lblMinutes = New System.Windows.Forms.Label()
+        Me.lblHours = New System.Windows.Forms.Label()
+        Me.lblDay = New System.Windows.Forms.Label()
+        Me.TableLayoutPanel1.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        CType(Me.nudActionIndex15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudActionIndex14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudActionIndex13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudActionIndex12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudActionIndex11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudActionIndex10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudActionIndex9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudActionIndex8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudActionIndex7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudActionIndex6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudActionIndex5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudActionIndex4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudActionIndex3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudActionIndex2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudActionIndex1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'TableLayoutPanel1
+        '
+        Me.TableLayoutPanel1.ColumnCount = 1
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel1.Controls.Add(Me.Panel1, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.Panel3, 0, 1)
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 0)
+        Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
+        Me.TableLayoutPanel1.RowCount = 2
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 40.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 200.0!))
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(654, 591)
+        Me.TableLayoutPanel1.TabIndex = 0
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(69, Byte), Integer), CType(CType(89, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Panel1.Controls.Add(Me.lblHeaderTimeTable)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel1.Location = New System.Drawing.Point(3, 3)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(648, 34)
+        Me.Panel1.TabIndex = 0
+        '
+        'lblHeaderTimeTable
+        '
+        Me.lblHeaderTimeTable.AutoSize = True
+        Me.lblHeaderTimeTable.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblHeaderTimeTable.ForeColor = System.Drawing.Color.White
+        Me.lblHeaderTimeTable.Location = New System.Drawing.Point(3, 10)
+        Me.lblHeaderTimeTable.Name = "lblHeaderTimeTable"
+        Me.lblHeaderTimeTable.Padding = New System.Windows.Forms.Padding(5, 0, 3, 0)
+        Me.lblHeaderTimeTable.Size = New System.Drawing.Size(117, 16)
+        Me.lblHeaderTimeTable.TabIndex = 0
+        Me.lblHeaderTimeTable.Text = "+Zeitprogramm"
+        '
+        'Panel3
+        '
+        Me.Panel3.BackColor = System.Drawing.Color.White
+        Me.Panel3.Controls.Add(Me.nudActionIndex15)
+        Me.Panel3.Controls.Add(Me.cbAction15)
+        Me.Panel3.Controls.Add(Me.nudActionIndex14)
+        Me.Panel3.Controls.Add(Me.cbAction14)
+        Me.Panel3.Controls.Add(Me.nudActionIndex13)
+        Me.Panel3.Controls.Add(Me.cbAction13)
+        Me.Panel3.Controls.Add(Me.nudActionIndex12)
+        Me.Panel3.Controls.Add(Me.cbAction12)
+        Me.Panel3.Controls.Add(Me.nudActionIndex11)
+        Me.Panel3.Controls.Add(Me.cbAction11)
+        Me.Panel3.Controls.Add(Me.nudActionIndex10)
+        Me.Panel3.Controls.Add(Me.cbAction10)
+        Me.Panel3.Controls.Add(Me.nudActionIndex9)
+        Me.Panel3.Controls.Add(Me.cbAction9)
+        Me.Panel3.Controls.Add(Me.nudActionIndex8)
+        Me.Panel3.Controls.Add(Me.cbAction8)
+        Me.Panel3.Controls.Add(Me.nudActionIndex7)
+        Me.Panel3.Controls.Add(Me.cbAction7)
+        Me.Panel3.Controls.Add(Me.nudActionIndex6)
+        Me.Panel3.Controls.Add(Me.cbAction6)
+        Me.Panel3.Controls.Add(Me.nudActionIndex5)
+        Me.Panel3.Controls.Add(Me.cbAction5)
+        Me.Panel3.Controls.Add(Me.nudActionIndex4)
+        Me.Panel3.Controls.Add(Me.cbAction4)
+        Me.Panel3.Controls.Add(Me.nudActionIndex3)
+        Me.Panel3.Controls.Add(Me.cbAction3)
+        Me.Panel3.Controls.Add(Me.nudActionIndex2)
+        Me.Panel3.Controls.Add(Me.cbAction2)
+        Me.Panel3.Controls.Add(Me.nudActionIndex1)
+        Me.Panel3.Controls.Add(Me.Label28)
+        Me.Panel3.Controls.Add(Me.Label29)
+        Me.Panel3.Controls.Add(Me.cbMinutes15)
+        Me.Panel3.Controls.Add(Me.cbHours15)
+        Me.Panel3.Controls.Add(Me.chkbSunday15)
+        Me.Panel3.Controls.Add(Me.chkbSatureday15)
+        Me.Panel3.Controls.Add(Me.chkbFriday15)
+        Me.Panel3.Controls.Add(Me.chkbThursday15)
+        Me.Panel3.Controls.Add(Me.chkbWednesday15)
+        Me.Panel3.Controls.Add(Me.chkbTuesday15)
+        Me.Panel3.Controls.Add(Me.chkbMonday15)
+        Me.Panel3.Controls.Add(Me.Label26)
+        Me.Panel3.Controls.Add(Me.Label27)
+        Me.Panel3.Controls.Add(Me.cbMinutes14)
+        Me.Panel3.Controls.Add(Me.cbHours14)
+        Me.Panel3.Controls.Add(Me.chkbSunday14)
+        Me.Panel3.Controls.Add(Me.chkbSatureday14)
+        Me.Panel3.Controls.Add(Me.chkbFriday14)
+        Me.Panel3.Controls.Add(Me.chkbThursday14)
+        Me.Panel3.Controls.Add(Me.chkbWednesday14)
+        Me.Panel3.Controls.Add(Me.chkbTuesday14)
+        Me.Panel3.Controls.Add(Me.chkbMonday14)
+        Me.Panel3.Controls.Add(Me.Label24)
+        Me.Panel3.Controls.Add(Me.Label25)
+        Me.Panel3.Controls.Add(Me.cbMinutes13)
+        Me.Panel3.Controls.Add(Me.cbHours13)
+        Me.Panel3.Controls.Add(Me.chkbSunday13)
+        Me.Panel3.Controls.Add(Me.chkbSatureday13)
+        Me.Panel3.Controls.Add(Me.chkbFriday13)
+        Me.Panel3.Controls.Add(Me.chkbThursday13)
+        Me.Panel3.Controls.Add(Me.chkbWednesday13)
+        Me.Panel3.Controls.Add(Me.chkbTuesday13)
+        Me.Panel3.Controls.Add(Me.chkbMonday13)
+        Me.Panel3.Controls.Add(Me.Label22)
+        Me.Panel3.Controls.Add(Me.Label23)
+        Me.Panel3.Controls.Add(Me.cbMinutes12)
+        Me.Panel3.Controls.Add(Me.cbHours12)
+        Me.Panel3.Controls.Add(Me.chkbSunday12)
+        Me.Panel3.Controls.Add(Me.chkbSatureday12)
+        Me.Panel3.Controls.Add(Me.chkbFriday12)
+        Me.Panel3.Controls.Add(Me.chkbThursday12)
+        Me.Panel3.Controls.Add(Me.chkbWednesday12)
+        Me.Panel3.Controls.Add(Me.chkbTuesday12)
+        Me.Panel3.Controls.Add(Me.chkbMonday12)
+        Me.Panel3.Controls.Add(Me.Label20)
+        Me.Panel3.Controls.Add(Me.Label21)
+        Me.Panel3.Controls.Add(Me.cbMinutes11)
+        Me.Panel3.Controls.Add(Me.cbHours11)
+        Me.Panel3.Controls.Add(Me.chkbSunday11)
+        Me.Panel3.Controls.Add(Me.chkbSatureday11)
+        Me.Panel3.Controls.Add(Me.chkbFriday11)
+        Me.Panel3.Controls.Add(Me.chkbThursday11)
+        Me.Panel3.Controls.Add(Me.chkbWednesday11)
+        Me.Panel3.Controls.Add(Me.chkbTuesday11)
+        Me.Panel3.Controls.Add(Me.chkbMonday11)
+        Me.Panel3.Controls.Add(Me.Label18)
+        Me.Panel3.Controls.Add(Me.Label19)
+        Me.Panel3.Controls.Add(Me.cbMinutes10)
+        Me.Panel3.Controls.Add(Me.cbHours10)
+        Me.Panel3.Controls.Add(Me.chkbSunday10)
+        Me.Panel3.Controls.Add(Me.chkbSatureday10)
+        Me.Panel3.Controls.Add(Me.chkbFriday10)
+        Me.Panel3.Controls.Add(Me.chkbThursday10)
+        Me.Panel3.Controls.Add(Me.chkbWednesday10)
+        Me.Panel3.Controls.Add(Me.chkbTuesday10)
+        Me.Panel3.Controls.Add(Me.chkbMonday10)
+        Me.Panel3.Controls.Add(Me.Label16)
+        Me.Panel3.Controls.Add(Me.Label17)
+        Me.Panel3.Controls.Add(Me.cbMinutes9)
+        Me.Panel3.Controls.Add(Me.cbHours9)
+        Me.Panel3.Controls.Add(Me.chkbSunday9)
+        Me.Panel3.Controls.Add(Me.chkbSatureday9)
+        Me.Panel3.Controls.Add(Me.chkbFriday9)
+        Me.Panel3.Controls.Add(Me.chkbThursday9)
+        Me.Panel3.Controls.Add(Me.chkbWednesday9)
+        Me.Panel3.Controls.Add(Me.chkbTuesday9)
+        Me.Panel3.Controls.Add(Me.chkbMonday9)
+        Me.Panel3.Controls.Add(Me.Label14)
+        Me.Panel3.Controls.Add(Me.Label15)
+        Me.Panel3.Controls.Add(Me.cbMinutes8)
+        Me.Panel3.Controls.Add(Me.cbHours8)
+        Me.Panel3.Controls.Add(Me.chkbSunday8)
+        Me.Panel3.Controls.Add(Me.chkbSatureday8)
+        Me.Panel3.Controls.Add(Me.chkbFriday8)
+        Me.Panel3.Controls.Add(Me.chkbThursday8)
+        Me.Panel3.Controls.Add(Me.chkbWednesday8)
+        Me.Panel3.Controls.Add(Me.chkbTuesday8)
+        Me.Panel3.Controls.Add(Me.chkbMonday8)
+        Me.Panel3.Controls.Add(Me.Label12)
+        Me.Panel3.Controls.Add(Me.Label13)
+        Me.Panel3.Controls.Add(Me.cbMinutes7)
+        Me.Panel3.Controls.Add(Me.cbHours7)
+        Me.Panel3.Controls.Add(Me.chkbSunday7)
+        Me.Panel3.Controls.Add(Me.chkbSatureday7)
+        Me.Panel3.Controls.Add(Me.chkbFriday7)
+        Me.Panel3.Controls.Add(Me.chkbThursday7)
+        Me.Panel3.Controls.Add(Me.chkbWednesday7)
+        Me.Panel3.Controls.Add(Me.chkbTuesday7)
+        Me.Panel3.Controls.Add(Me.chkbMonday7)
+        Me.Panel3.Controls.Add(Me.Label10)
+        Me.Panel3.Controls.Add(Me.Label11)
+        Me.Panel3.Controls.Add(Me.cbMinutes6)
+        Me.Panel3.Controls.Add(Me.cbHours6)
+        Me.Panel3.Controls.Add(Me.chkbSunday6)
+        Me.Panel3.Controls.Add(Me.chkbSatureday6)
+        Me.Panel3.Controls.Add(Me.chkbFriday6)
+        Me.Panel3.Controls.Add(Me.chkbThursday6)
+        Me.Panel3.Controls.Add(Me.chkbWednesday6)
+        Me.Panel3.Controls.Add(Me.chkbTuesday6)
+        Me.Panel3.Controls.Add(Me.chkbMonday6)
+        Me.Panel3.Controls.Add(Me.Label8)
+        Me.Panel3.Controls.Add(Me.Label9)
+        Me.Panel3.Controls.Add(Me.cbMinutes5)
+        Me.Panel3.Controls.Add(Me.cbHours5)
+        Me.Panel3.Controls.Add(Me.chkbSunday5)
+        Me.Panel3.Controls.Add(Me.chkbSatureday5)
+        Me.Panel3.Controls.Add(Me.chkbFriday5)
+        Me.Panel3.Controls.Add(Me.chkbThursday5)
+        Me.Panel3.Controls.Add(Me.chkbWednesday5)
+        Me.Panel3.Controls.Add(Me.chkbTuesday5)
+        Me.Panel3.Controls.Add(Me.chkbMonday5)
+        Me.Panel3.Controls.Add(Me.Label6)
+        Me.Panel3.Controls.Add(Me.Label7)
+        Me.Panel3.Controls.Add(Me.cbMinutes4)
+        Me.Panel3.Controls.Add(Me.cbHours4)
+        Me.Panel3.Controls.Add(Me.chkbSunday4)
+        Me.Panel3.Controls.Add(Me.chkbSatureday4)
+        Me.Panel3.Controls.Add(Me.chkbFriday4)
+        Me.Panel3.Controls.Add(Me.chkbThursday4)
+        Me.Panel3.Controls.Add(Me.chkbWednesday4)
+        Me.Panel3.Controls.Add(Me.chkbTuesday4)
+        Me.Panel3.Controls.Add(Me.chkbMonday4)
+        Me.Panel3.Controls.Add(Me.Label4)
+        Me.Panel3.Controls.Add(Me.Label5)
+        Me.Panel3.Controls.Add(Me.cbMinutes3)
+        Me.Panel3.Controls.Add(Me.cbHours3)
+        Me.Panel3.Controls.Add(Me.chkbSunday3)
+        Me.Panel3.Controls.Add(Me.chkbSatureday3)
+        Me.Panel3.Controls.Add(Me.chkbFriday3)
+        Me.Panel3.Controls.Add(Me.chkbThursday3)
+        Me.Panel3.Controls.Add(Me.chkbWednesday3)
+        Me.Panel3.Controls.Add(Me.chkbTuesday3)
+        Me.Panel3.Controls.Add(Me.chkbMonday3)
+        Me.Panel3.Controls.Add(Me.Label2)
+        Me.Panel3.Controls.Add(Me.Label3)
+        Me.Panel3.Controls.Add(Me.cbMinutes2)
+        Me.Panel3.Controls.Add(Me.cbHours2)
+        Me.Panel3.Controls.Add(Me.chkbSunday2)
+        Me.Panel3.Controls.Add(Me.chkbSatureday2)
+        Me.Panel3.Controls.Add(Me.chkbFriday2)
+        Me.Panel3.Controls.Add(Me.chkbThursday2)
+        Me.Panel3.Controls.Add(Me.chkbWednesday2)
+        Me.Panel3.Controls.Add(Me.chkbTuesday2)
+        Me.Panel3.Controls.Add(Me.chkbMonday2)
+        Me.Panel3.Controls.Add(Me.lblNumber1)
+        Me.Panel3.Controls.Add(Me.lblSunday)
+        Me.Panel3.Controls.Add(Me.lblSatureday)
+        Me.Panel3.Controls.Add(Me.lblFriday)
+        Me.Panel3.Controls.Add(Me.lblThursday)
+        Me.Panel3.Controls.Add(Me.lblWednesday)
+        Me.Panel3.Controls.Add(Me.lblTuesday)
+        Me.Panel3.Controls.Add(Me.lblMonday)
+        Me.Panel3.Controls.Add(Me.Label1)
+        Me.Panel3.Controls.Add(Me.cbAction1)
+        Me.Panel3.Controls.Add(Me.cbMinutes1)
+        Me.Panel3.Controls.Add(Me.cbHours1)
+        Me.Panel3.Controls.Add(Me.chkbSunday1)
+        Me.Panel3.Controls.Add(Me.chkbSatureday1)
+        Me.Panel3.Controls.Add(Me.chkbFriday1)
+        Me.Panel3.Controls.Add(Me.chkbThursday1)
+        Me.Panel3.Controls.Add(Me.chkbWednesday1)
+        Me.Panel3.Controls.Add(Me.chkbTuesday1)
+        Me.Panel3.Controls.Add(Me.chkbMonday1)
+        Me.Panel3.Controls.Add(Me.lblAction)
+        Me.Panel3.Controls.Add(Me.lblMinutes)
+        Me.Panel3.Controls.Add(Me.lblHours)
+        Me.Panel3.Controls.Add(Me.lblDay)
+        Me.Panel3.Location = New System.Drawing.Point(3, 43)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(648, 510)
+        Me.Panel3.TabIndex = 2
+        '
+        'nudActionIndex15
+        '
+        Me.nudActionIndex15.Location = New System.Drawing.Point(604, 442)
+        Me.nudActionIndex15.Minimum = New Decimal(New Integer() {100, 0, 0, -2147483648})
+        Me.nudActionIndex15.Name = "nudActionIndex15"
+        Me.nudActionIndex15.Size = New System.Drawing.Size(41, 20)
+        Me.nudActionIndex15.TabIndex = 234
+        '
+        'cbAction15
+        '
+        Me.cbAction15.FormattingEnabled = True
+        Me.cbAction15.Items.AddRange(New Object() {"-/-", "Verstellung Sollwert #1", "Verstellung Sollwert #2", "Verstellung Sollwert #3", "Verstellung Sollwert #4", "Verstellung Sollwert #5", "Verstellung Sollwert #6", "Raumbelegung ANWESEND / KOMFORT", "Raumbelegung ABWESEND / ABSENKUNG", "telvatra Hintergrundbeleuchtung NORMAL", "telvatra Hintergrundbeleuchtung AUS", "Signalton ""kurz""", "Signatlon ""lang""", "Meldungen ausblenden", "Meldung 1 einblenden", "Meldung 2 einblenden", "Meldung 3 einblenden", "Meldung 4 einblenden", "Meldung 5 einblenden", "Meldung 6 einblenden", "Meldung 7 einblenden", "Meldung 8 einblenden", "Lüfterstufe 1", "Lüfterstufe 2", "Lüfterstufe 3", "Lüfterstufe AUS", "Lüfterstufe AUTO", "Licht EIN ""kurzer Tastendruck""", "Licht AUS ""kurzer Tastendruck""", "Licht EIN ""langer Tastendruck""", "Licht AUS ""langer Tastendruck""", "Universal EIN ""kurzer Tastendruck""", "Universal AUS ""kurzer Tastendruck""", "Universal EIN ""langer Tastendruck""", "Universal AUS ""langer Tastendruck""", "Rollladen/Jalousie AUF ""kurzer Tastendruck""", "Rollladen/Jalousie AB ""kurzer Tastendruck""", "Rollladen/Jalousie AUF ""langer Tastendruck""", "Rollladen/Jalousie AB ""langer Tastendruck""", "Licht dimmen AUF ""kurzer Tastendruck""", "Licht dimmen AB ""kurzer Tastendruck""", "Licht dimmen AUF ""langer Tastendruck""", "Licht dimmen AB ""langer Tastendruck""", "Universal AUF ""kurzer Tastendruck""", "Universal AB ""kurzer Tastendruck""", "Universal AUF ""langer Tastendruck""", "Universal AB ""langer Tastendruck""", "Szene ""kurzer Tastendruck""", "Szene ""langer Tastendruck""", "Bild topimgXX.bmp ausblenden", "Bild topimg01.bmp einblenden", "Bild topimg02.bmp einblenden", "Bild topimg03.bmp einblenden", "Bild topimg04.bmp einblenden", "Bild topimg05.bmp einblenden", "Bild topimg06.bmp einblenden", "Bild topimg07.bmp einblenden", "Bild topimg08.bmp einblenden"})
+        Me.cbAction15.Location = New System.Drawing.Point(356, 442)
+        Me.cbAction15.Name = "cbAction15"
+        Me.cbAction15.Size = New System.Drawing.Size(242, 21)
+        Me.cbAction15.TabIndex = 232
+        '
+        'nudActionIndex14
+        '
+        Me.nudActionIndex14.Location = New System.Drawing.Point(604, 415)
+        Me.nudActionIndex14.Minimum = New Decimal(New Integer() {100, 0, 0, -2147483648})
+        Me.nudActionIndex14.Name = "nudActionIndex14"
+        Me.nudActionIndex14.Size = New System.Drawing.Size(41, 20)
+        Me.nudActionIndex14.TabIndex = 231
+        '
+        'cbAction14
+        '
+        Me.cbAction14.FormattingEnabled = True
+        Me.cbAction14.Items.AddRange(New Object() {"-/-", "Verstellung Sollwert #1", "Verstellung Sollwert #2", "Verstellung Sollwert #3", "Verstellung Sollwert #4", "Verstellung Sollwert #5", "Verstellung Sollwert #6", "Raumbelegung ANWESEND / KOMFORT", "Raumbelegung ABWESEND / ABSENKUNG", "telvatra Hintergrundbeleuchtung NORMAL", "telvatra Hintergrundbeleuchtung AUS", "Signalton ""kurz""", "Signatlon ""lang""", "Meldungen ausblenden", "Meldung 1 einblenden", "Meldung 2 einblenden", "Meldung 3 einblenden", "Meldung 4 einblenden", "Meldung 5 einblenden", "Meldung 6 einblenden", "Meldung 7 einblenden", "Meldung 8 einblenden", "Lüfterstufe 1", "Lüfterstufe 2", "Lüfterstufe 3", "Lüfterstufe AUS", "Lüfterstufe AUTO", "Licht EIN ""kurzer Tastendruck""", "Licht AUS ""kurzer Tastendruck""", "Licht EIN ""langer Tastendruck""", "Licht AUS ""langer Tastendruck""", "Universal EIN ""kurzer Tastendruck""", "Universal AUS ""kurzer Tastendruck""", "Universal EIN ""langer Tastendruck""", "Universal AUS ""langer Tastendruck""", "Rollladen/Jalousie AUF ""kurzer Tastendruck""", "Rollladen/Jalousie AB ""kurzer Tastendruck""", "Rollladen/Jalousie AUF ""langer Tastendruck""", "Rollladen/Jalousie AB ""langer Tastendruck""", "Licht dimmen AUF ""kurzer Tastendruck""", "Licht dimmen AB ""kurzer Tastendruck""", "Licht dimmen AUF ""langer Tastendruck""", "Licht dimmen AB ""langer Tastendruck""", "Universal AUF ""kurzer Tastendruck""", "Universal AB ""kurzer Tastendruck""", "Universal AUF ""langer Tastendruck""", "Universal AB ""langer Tastendruck""", "Szene ""kurzer Tastendruck""", "Szene ""langer Tastendruck""", "Bild topimgXX.bmp ausblenden", "Bild topimg01.bmp einblenden", "Bild topimg02.bmp einblenden", "Bild topimg03.bmp einblenden", "Bild topimg04.bmp einblenden", "Bild topimg05.bmp einblenden", "Bild topimg06.bmp einblenden", "Bild topimg07.bmp einblenden", "Bild topimg08.bmp einblenden"})
+        Me.cbAction14.Location = New System.Drawing.Point(356, 415)
+        Me.cbAction14.Name = "cbAction14"
+        Me.cbAction14.Size = New System.Drawing.Size(242, 21)
+        Me.cbAction14.TabIndex = 229
+        '
+        'nudActionIndex13
+        '
+        Me.nudActionIndex13.Location = New System.Drawing.Point(604, 388)
+        Me.nudActionIndex13.Minimum = New Decimal(New Integer() {100, 0, 0, -2147483648})
+        Me.nudActionIndex13.Name = "nudActionIndex13"
+        Me.nudActionIndex13.Size = New System.Drawing.Size(41, 20)
+        Me.nudActionIndex13.TabIndex = 228
+        '
+        'cbAction13
+        '
+        Me.cbAction13.FormattingEnabled = True
+        Me.cbAction13.Items.AddRange(New Object() {"-/-", "Verstellung Sollwert #1", "Verstellung Sollwert #2", "Verstellung Sollwert #3", "Verstellung Sollwert #4", "Verstellung Sollwert #5", "Verstellung Sollwert #6", "Raumbelegung ANWESEND / KOMFORT", "Raumbelegung ABWESEND / ABSENKUNG", "telvatra Hintergrundbeleuchtung NORMAL", "telvatra Hintergrundbeleuchtung AUS", "Signalton ""kurz""", "Signatlon ""lang""", "Meldungen ausblenden", "Meldung 1 einblenden", "Meldung 2 einblenden", "Meldung 3 einblenden", "Meldung 4 einblenden", "Meldung 5 einblenden", "Meldung 6 einblenden", "Meldung 7 einblenden", "Meldung 8 einblenden", "Lüfterstufe 1", "Lüfterstufe 2", "Lüfterstufe 3", "Lüfterstufe AUS", "Lüfterstufe AUTO", "Licht EIN ""kurzer Tastendruck""", "Licht AUS ""kurzer Tastendruck""", "Licht EIN ""langer Tastendruck""", "Licht AUS ""langer Tastendruck""", "Universal EIN ""kurzer Tastendruck""", "Universal AUS ""kurzer Tastendruck""", "Universal EIN ""langer Tastendruck""", "Universal AUS ""langer Tastendruck""", "Rollladen/Jalousie AUF ""kurzer Tastendruck""", "Rollladen/Jalousie AB ""kurzer Tastendruck""", "Rollladen/Jalousie AUF ""langer Tastendruck""", "Rollladen/Jalousie AB ""langer Tastendruck""", "Licht dimmen AUF ""kurzer Tastendruck""", "Licht dimmen AB ""kurzer Tastendruck""", "Licht dimmen AUF ""langer Tastendruck""", "Licht dimmen AB ""langer Tastendruck""", "Universal AUF ""kurzer Tastendruck""", "Universal AB ""kurzer Tastendruck""", "Universal AUF ""langer Tastendruck""", "Universal AB ""langer Tastendruck""", "Szene ""kurzer Tastendruck""", "Szene ""langer Tastendruck""", "Bild topimgXX.bmp ausblenden", "Bild topimg01.bmp einblenden", "Bild topimg02.bmp einblenden", "Bild topimg03.bmp einblenden", "Bild topimg04.bmp einblenden", "Bild topimg05.bmp einblenden", "Bild topimg06.bmp einblenden", "Bild topimg07.bmp einblenden", "Bild topimg08.bmp einblenden"})
+        Me.cbAction13.Location = New System.Drawing.Point(356, 388)
+        Me.cbAction13.Name = "cbAction13"
+        Me.cbAction13.Size = New System.Drawing.Size(242, 21)
+        Me.cbAction13.TabIndex = 226
+        '
+        'nudActionIndex12
+        '
+        Me.nudActionIndex12.Location = New System.Drawing.Point(604, 363)
+        Me.nudActionIndex12.Minimum = New Decimal(New Integer() {100, 0, 0, -2147483648})
+        Me.nudActionIndex12.Name = "nudActionIndex12"
+        Me.nudActionIndex12.Size = New System.Drawing.Size(41, 20)
+        Me.nudActionIndex12.TabIndex = 225
+        '
+        'cbAction12
+        '
+        Me.cbAction12.FormattingEnabled = True
+        Me.cbAction12.Items.AddRange(New Object() {"-/-", "Verstellung Sollwert #1", "Verstellung Sollwert #2", "Verstellung Sollwert #3", "Verstellung Sollwert #4", "Verstellung Sollwert #5", "Verstellung Sollwert #6", "Raumbelegung ANWESEND / KOMFORT", "Raumbelegung ABWESEND / ABSENKUNG", "telvatra Hintergrundbeleuchtung NORMAL", "telvatra Hintergrundbeleuchtung AUS", "Signalton ""kurz""", "Signatlon ""lang""", "Meldungen ausblenden", "Meldung 1 einblenden", "Meldung 2 einblenden", "Meldung 3 einblenden", "Meldung 4 einblenden", "Meldung 5 einblenden", "Meldung 6 einblenden", "Meldung 7 einblenden", "Meldung 8 einblenden", "Lüfterstufe 1", "Lüfterstufe 2", "Lüfterstufe 3", "Lüfterstufe AUS", "Lüfterstufe AUTO", "Licht EIN ""kurzer Tastendruck""", "Licht AUS ""kurzer Tastendruck""", "Licht EIN ""langer Tastendruck""", "Licht AUS ""langer Tastendruck""", "Universal EIN ""kurzer Tastendruck""", "Universal AUS ""kurzer Tastendruck""", "Universal EIN ""langer Tastendruck""", "Universal AUS ""langer Tastendruck""", "Rollladen/Jalousie AUF ""kurzer Tastendruck""", "Rollladen/Jalousie AB ""kurzer Tastendruck""", "Rollladen/Jalousie AUF ""langer Tastendruck""", "Rollladen/Jalousie AB ""langer Tastendruck""", "Licht dimmen AUF ""kurzer Tastendruck""", "Licht dimmen AB ""kurzer Tastendruck""", "Licht dimmen AUF ""langer Tastendruck""", "Licht dimmen AB ""langer Tastendruck""", "Universal AUF ""kurzer Tastendruck""", "Universal AB ""kurzer Tastendruck""", "Universal AUF ""langer Tastendruck""", "Universal AB ""langer Tastendruck""", "Szene ""kurzer Tastendruck""", "Szene ""langer Tastendruck""", "Bild topimgXX.bmp ausblenden", "Bild topimg01.bmp einblenden", "Bild topimg02.bmp einblenden", "Bild topimg03.bmp einblenden", "Bild topimg04.bmp einblenden", "Bild topimg05.bmp einblenden", "Bild topimg06.bmp einblenden", "Bild topimg07.bmp einblenden", "Bild topimg08.bmp einblenden"})
+        Me.cbAction12.Location = New System.Drawing.Point(356, 363)
+        Me.cbAction12.Name = "cbAction12"
+        Me.cbAction12.Size = New System.Drawing.Size(242, 21)
+        Me.cbAction12.TabIndex = 223
+        '
+        'nudActionIndex11
+        '
+        Me.nudActionIndex11.Location = New System.Drawing.Point(604, 336)
+        Me.nudActionIndex11.Minimum = New Decimal(New Integer() {100, 0, 0, -2147483648})
+        Me.nudActionIndex11.Name = "nudActionIndex11"
+        Me.nudActionIndex11.Size = New System.Drawing.Size(41, 20)
+        Me.nudActionIndex11.TabIndex = 222
+        '
+        'cbAction11
+        '
+        Me.cbAction11.FormattingEnabled = True
+        Me.cbAction11.Items.AddRange(New Object() {"-/-", "Verstellung Sollwert #1", "Verstellung Sollwert #2", "Verstellung Sollwert #3", "Verstellung Sollwert #4", "Verstellung Sollwert #5", "Verstellung Sollwert #6", "Raumbelegung ANWESEND / KOMFORT", "Raumbelegung ABWESEND / ABSENKUNG", "telvatra Hintergrundbeleuchtung NORMAL", "telvatra Hintergrundbeleuchtung AUS", "Signalton ""kurz""", "Signatlon ""lang""", "Meldungen ausblenden", "Meldung 1 einblenden", "Meldung 2 einblenden", "Meldung 3 einblenden", "Meldung 4 einblenden", "Meldung 5 einblenden", "Meldung 6 einblenden", "Meldung 7 einblenden", "Meldung 8 einblenden", "Lüfterstufe 1", "Lüfterstufe 2", "Lüfterstufe 3", "Lüfterstufe AUS", "Lüfterstufe AUTO", "Licht EIN ""kurzer Tastendruck""", "Licht AUS ""kurzer Tastendruck""", "Licht EIN ""langer Tastendruck""", "Licht AUS ""langer Tastendruck""", "Universal EIN ""kurzer Tastendruck""", "Universal AUS ""kurzer Tastendruck""", "Universal EIN ""langer Tastendruck""", "Universal AUS ""langer Tastendruck""", "Rollladen/Jalousie AUF ""kurzer Tastendruck""", "Rollladen/Jalousie AB ""kurzer Tastendruck""", "Rollladen/Jalousie AUF ""langer Tastendruck""", "Rollladen/Jalousie AB ""langer Tastendruck""", "Licht dimmen AUF ""kurzer Tastendruck""", "Licht dimmen AB ""kurzer Tastendruck""", "Licht dimmen AUF ""langer Tastendruck""", "Licht dimmen AB ""langer Tastendruck""", "Universal AUF ""kurzer Tastendruck""", "Universal AB ""kurzer Tastendruck""", "Universal AUF ""langer Tastendruck""", "Universal AB ""langer Tastendruck""", "Szene ""kurzer Tastendruck""", "Szene ""langer Tastendruck""", "Bild topimgXX.bmp ausblenden", "Bild topimg01.bmp einblenden", "Bild topimg02.bmp einblenden", "Bild topimg03.bmp einblenden", "Bild topimg04.bmp einblenden", "Bild topimg05.bmp einblenden", "Bild topimg06.bmp einblenden", "Bild topimg07.bmp einblenden", "Bild topimg08.bmp einblenden"})
+        Me.cbAction11.Location = New System.Drawing.Point(356, 336)
+        Me.cbAction11.Name = "cbAction11"
+        Me.cbAction11.Size = New System.Drawing.Size(242, 21)
+        Me.cbAction11.TabIndex = 220
+        '
+        'nudActionIndex10
+        '
+        Me.nudActionIndex10.Location = New System.Drawing.Point(604, 307)
+        Me.nudActionIndex10.Minimum = New Decimal(New Integer() {100, 0, 0, -2147483648})
+        Me.nudActionIndex10.Name = "nudActionIndex10"
+        Me.nudActionIndex10.Size = New System.Drawing.Size(41, 20)
+        Me.nudActionIndex10.TabIndex = 219
+        '
+        'cbAction10
+        '
+        Me.cbAction10.FormattingEnabled = True
+        Me.cbAction10.Items.AddRange(New Object() {"-/-", "Verstellung Sollwert #1", "Verstellung Sollwert #2", "Verstellung Sollwert #3", "Verstellung Sollwert #4", "Verstellung Sollwert #5", "Verstellung Sollwert #6", "Raumbelegung ANWESEND / KOMFORT", "Raumbelegung ABWESEND / ABSENKUNG", "telvatra Hintergrundbeleuchtung NORMAL", "telvatra Hintergrundbeleuchtung AUS", "Signalton ""kurz""", "Signatlon ""lang""", "Meldungen ausblenden", "Meldung 1 einblenden", "Meldung 2 einblenden", "Meldung 3 einblenden", "Meldung 4 einblenden", "Meldung 5 einblenden", "Meldung 6 einblenden", "Meldung 7 einblenden", "Meldung 8 einblenden", "Lüfterstufe 1", "Lüfterstufe 2", "Lüfterstufe 3", "Lüfterstufe AUS", "Lüfterstufe AUTO", "Licht EIN ""kurzer Tastendruck""", "Licht AUS ""kurzer Tastendruck""", "Licht EIN ""langer Tastendruck""", "Licht AUS ""langer Tastendruck""", "Universal EIN ""kurzer Tastendruck""", "Universal AUS ""kurzer Tastendruck""", "Universal EIN ""langer Tastendruck""", "Universal AUS ""langer Tastendruck""", "Rollladen/Jalousie AUF ""kurzer Tastendruck""", "Rollladen/Jalousie AB ""kurzer Tastendruck""", "Rollladen/Jalousie AUF ""langer Tastendruck""", "Rollladen/Jalousie AB ""langer Tastendruck""", "Licht dimmen AUF ""kurzer Tastendruck""", "Licht dimmen AB ""kurzer Tastendruck""", "Licht dimmen AUF ""langer Tastendruck""", "Licht dimmen AB ""langer Tastendruck""", "Universal AUF ""kurzer Tastendruck""", "Universal AB ""kurzer Tastendruck""", "Universal AUF ""langer Tastendruck""", "Universal AB ""langer Tastendruck""", "Szene ""kurzer Tastendruck""", "Szene ""langer Tastendruck""", "Bild topimgXX.bmp ausblenden", "Bild topimg01.bmp einblenden", "Bild topimg02.bmp einblenden", "Bild topimg03.bmp einblenden", "Bild topimg04.bmp einblenden", "Bild topimg05.bmp einblenden", "Bild topimg06.bmp einblenden", "Bild topimg07.bmp einblenden", "Bild topimg08.bmp einblenden"})
+        Me.cbAction10.Location = New System.Drawing.Point(356, 307)
+        Me.cbAction10.Name = "cbAction10"
+        Me.cbAction10.Size = New System.Drawing.Size(242, 21)
+        Me.cbAction10.TabIndex = 217
+        '
+        'nudActionIndex9
+        '
+        Me.nudActionIndex9.Location = New System.Drawing.Point(604, 280)
+        Me.nudActionIndex9.Minimum = New Decimal(New Integer() {100, 0, 0, -2147483648})
+        Me.nudActionIndex9.Name = "nudActionIndex9"
+        Me.nudActionIndex9.Size = New System.Drawing.Size(41, 20)
+        Me.nudActionIndex9.TabIndex = 216
+        '
+        'cbAction9
+        '
+        Me.cbAction9.FormattingEnabled = True
+        Me.cbAction9.Items.AddRange(New Object() {"-/-", "Verstellung Sollwert #1", "Verstellung Sollwert #2", "Verstellung Sollwert #3", "Verstellung Sollwert #4", "Verstellung Sollwert #5", "Verstellung Sollwert #6", "Raumbelegung ANWESEND / KOMFORT", "Raumbelegung ABWESEND / ABSENKUNG", "telvatra Hintergrundbeleuchtung NORMAL", "telvatra Hintergrundbeleuchtung AUS", "Signalton ""kurz""", "Signatlon ""lang""", "Meldungen ausblenden", "Meldung 1 einblenden", "Meldung 2 einblenden", "Meldung 3 einblenden", "Meldung 4 einblenden", "Meldung 5 einblenden", "Meldung 6 einblenden", "Meldung 7 einblenden", "Meldung 8 einblenden", "Lüfterstufe 1", "Lüfterstufe 2", "Lüfterstufe 3", "Lüfterstufe AUS", "Lüfterstufe AUTO", "Licht EIN ""kurzer Tastendruck""", "Licht AUS ""kurzer Tastendruck""", "Licht EIN ""langer Tastendruck""", "Licht AUS ""langer Tastendruck""", "Universal EIN ""kurzer Tastendruck""", "Universal AUS ""kurzer Tastendruck""", "Universal EIN ""langer Tastendruck""", "Universal AUS ""langer Tastendruck""", "Rollladen/Jalousie AUF ""kurzer Tastendruck""", "Rollladen/Jalousie AB ""kurzer Tastendruck""", "Rollladen/Jalousie AUF ""langer Tastendruck""", "Rollladen/Jalousie AB ""langer Tastendruck""", "Licht dimmen AUF ""kurzer Tastendruck""", "Licht dimmen AB ""kurzer Tastendruck""", "Licht dimmen AUF ""langer Tastendruck""", "Licht dimmen AB ""langer Tastendruck""", "Universal AUF ""kurzer Tastendruck""", "Universal AB ""kurzer Tastendruck""", "Universal AUF ""langer Tastendruck""", "Universal AB ""langer Tastendruck""", "Szene ""kurzer Tastendruck""", "Szene ""langer Tastendruck""", "Bild topimgXX.bmp ausblenden", "Bild topimg01.bmp einblenden", "Bild topimg02.bmp einblenden", "Bild topimg03.bmp einblenden", "Bild topimg04.bmp einblenden", "Bild topimg05.bmp einblenden", "Bild topimg06.bmp einblenden", "Bild topimg07.bmp einblenden", "Bild topimg08.bmp einblenden"})
+        Me.cbAction9.Location = New System.Drawing.Point(356, 280)
+        Me.cbAction9.Name = "cbAction9"
+        Me.cbAction9.Size = New System.Drawing.Size(242, 21)
+        Me.cbAction9.TabIndex = 214
+        '
+        'nudActionIndex8
+        '
+        Me.nudActionIndex8.Location = New System.Drawing.Point(604, 253)
+        Me.nudActionIndex8.Minimum = New Decimal(New Integer() {100, 0, 0, -2147483648})
+        Me.nudActionIndex8.Name = "nudActionIndex8"
+        Me.nudActionIndex8.Size = New System.Drawing.Size(41, 20)
+        Me.nudActionIndex8.TabIndex = 213
+        '
+        'cbAction8
+        '
+        Me.cbAction8.FormattingEnabled = True
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+
+    End Sub
+
+End Class
