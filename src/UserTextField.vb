@@ -11,7 +11,7 @@ Public Class UserTextField
     ''' <summary>
     ''' Valid indexes are 0 through count; anything else throws IndexOutOfRangeException.
     ''' </summary>
-    Default Public Property c(ByVal i As Integer) As String
+    Default Public Property Item(ByVal i As Integer) As String
         Get
             Return mStringArray(i)
         End Get

@@ -1,0 +1,16 @@
+''' <summary>
+''' Deutet ein 16-Bit-Registerwort als Zweierkomplement um (65535 &lt;-&gt; -1), ohne Überlauf.
+''' </summary>
+Public Module Wandeln
+
+    Public Function ConvertUShortToShort(ByVal value As UShort) As Short
+        If value > 32767 Then Return CShort(CInt(value) - 65536)
+        Return CShort(value)
+    End Function
+
+    Public Function ConvertShortToUShort(ByVal value As Short) As UShort
+        If value < 0 Then Return CUShort(CInt(value) + 65536)
+        Return CUShort(value)
+    End Function
+
+End Module
