@@ -277,6 +277,76 @@ Partial Public Class EnOceanDevDesc
     End Function
 
     ''' <summary>
+    ''' Builds the topic tree in the main window with German (1031) or English (1033) captions; any
+    ''' other id gets the German ones. Node Names are the Case names of SelectTopic.
+    ''' </summary>
+    Public Function AssembleTreeView(ByVal id As Integer) As Boolean Implements IDevDesc.AssembleTreeView
+        Dim en As Boolean = (id = 1033)
+        Dim node As TreeNode
+        Dim i As Integer
+        With frmMain.tvTopics.Nodes
+            .Clear()
+            .Add("Common", If(en, "General", "Allgemein"))
+            .Add("Display", "Display")
+            .Add("Buttons", If(en, "Buttons", "Tasten"))
+            node = .Add("Setpoints", If(en, "Setpoints", "Sollwerte"))
+            For i = 1 To 6
+                node.Nodes.Add("Setpoint" & i, If(en, "Setpoint ", "Sollwert ") & i)
+            Next
+            .Add("Occupancy", If(en, "Room Occupancy", "Raumbelegung"))
+            .Add("Fan coil", If(en, "Fan", "Lüfter"))
+            .Add("Messages", If(en, "Text Messages", "Textmeldungen"))
+            .Add("Inputs", If(en, "Inputs", "Eingänge"))
+            node = .Add("ExternalValues", If(en, "External Values", "Externe Werte"))
+            For i = 1 To 6
+                node.Nodes.Add("ExternalValue" & i, If(en, "External Value ", "Externer Wert ") & i)
+            Next
+            .Add("TimeTable", If(en, "Time Table", "Zeitprogramm"))
+            .Add("Actuators", If(en, "Valve Actuators", "Stellantriebe"))
+            node = .Add("Sensors", If(en, "Sensors", "Sensoren"))
+            For i = 1 To 20
+                node.Nodes.Add("Sensor" & i, "Sensor " & i)
+            Next
+        End With
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Every page SelectTopic can show, in tree order.
+    ''' </summary>
+    Private Function TopicPages() As Control()
+        Return New Control() {uctlCommon1, uctlLCD1, uctlButtons1, uctlSetpoint1, uctlSetpoint2, uctlSetpoint3,
+            uctlSetpoint4, uctlSetpoint5, uctlSetpoint6, uctlOccupancy1, uctlFanCoil1, uctlMessages1, uctlInputs1,
+            uctlExtValue1, uctlExtValue2, uctlExtValue3, uctlExtValue4, uctlExtValue5, uctlExtValue6, uctlTimeTable1,
+            uctlValveActuator1, uctlSensor1, uctlSensor2, uctlSensor3, uctlSensor4, uctlSensor5, uctlSensor6,
+            uctlSensor7, uctlSensor8, uctlSensor9, uctlSensor10, uctlSensor11, uctlSensor12, uctlSensor13,
+            uctlSensor14, uctlSensor15, uctlSensor16, uctlSensor17, uctlSensor18, uctlSensor19, uctlSensor20}
+    End Function
+
+    ''' <summary>
+    ''' Puts every topic page into the right side of the main window and numbers the setpoint and
+    ''' external value pages. The EnOcean parameters (same size as the Modbus port settings, and no
+    ''' topic of their own) go into pnlCommon.
+    ''' </summary>
+    Public Function AddUserControls() As Boolean Implements IDevDesc.AddUserControls
+        Dim sp() As uctlSetpoint = {uctlSetpoint1, uctlSetpoint2, uctlSetpoint3, uctlSetpoint4, uctlSetpoint5, uctlSetpoint6}
+        Dim ev() As uctlExtValues = {uctlExtValue1, uctlExtValue2, uctlExtValue3, uctlExtValue4, uctlExtValue5, uctlExtValue6}
+        frmMain.SplitContainer1.Panel2.Controls.AddRange(TopicPages())
+        For i As Integer = 0 To 5
+            sp(i).lblIndex.Text = CStr(i + 1)
+            ev(i).lblIndex.Text = CStr(i + 1)
+        Next
+        frmMain.pnlCommon.Controls.Add(uctlEnOcean1)
+        Return True
+    End Function
+
+    Private Sub HideControls()
+        For Each c As Control In TopicPages()
+            c.Visible = False
+        Next
+    End Sub
+
+    ''' <summary>
     ''' This list must name every panel that SelectTopic can show, or that panel stays editable
     ''' while the rest are locked; EnableAllControls must list the same panels.
     ''' </summary>

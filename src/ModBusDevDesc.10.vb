@@ -5,19 +5,6 @@ Partial Public Class ModBusDevDesc
     Implements IDevDesc
 
 
-#Region "MODBUS MAPPING"
-    ''' <summary>
-    ''' Exclusive end: config coils are addresses 0 to &amp;H33, 52 in all, sent as blocks of 16,
-    ''' 16, 16 and 4.
-    ''' </summary>
-    Public Const END_CFGCOILS As Integer = &H33 + 1
-    Public Const START_COILS As Integer = &H100
-    ''' <summary>
-    ''' Exclusive end: operating coils &amp;H100 to &amp;H109, 10 in all, go in one request.
-    ''' </summary>
-    Public Const END_COILS As Integer = &H109 + 1
-
-#End Region
     Public Function sio_writeConfigCoils(ByVal slaveId As Integer)
         ' Entering this state restarts at address 0; later calls in the same state continue where
         ' the last request stopped.

@@ -24,10 +24,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX1.ReadValueFromCtrl(uctlEOGateRX1.tbORG, i - MB_EOGATE_ORG_RX1)
             ElseIf (i >= MB_EOGATE_FUNC_RX1) And (i < MB_EOGATE_TYPE_RX1) Then
                 'set EO Gate RX1 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX1.ReadValueFromCtrl(uctlEOGateRX1.tbTYPE, i - MB_EOGATE_FUNC_RX1)
+                result(i - startAddress) = uctlEOGateRX1.ReadValueFromCtrl(uctlEOGateRX1.tbFUNC, i - MB_EOGATE_FUNC_RX1)
             ElseIf (i >= MB_EOGATE_TYPE_RX1) And (i < MB_EOGATE_DB3_RX1) Then
                 'set EO Gate RX1 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX1.ReadValueFromCtrl(uctlEOGateRX1.tbFUNC, i - MB_EOGATE_TYPE_RX1)
+                result(i - startAddress) = uctlEOGateRX1.ReadValueFromCtrl(uctlEOGateRX1.tbTYPE, i - MB_EOGATE_TYPE_RX1)
             ElseIf (i >= MB_EOGATE_ID3_RX1) And (i < MB_EOGATE_ID2_RX1) Then
                 'set EO Gate RX1 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX1.ReadValueFromCtrl(uctlEOGateRX1.tbID3, i - MB_EOGATE_ID3_RX1)
@@ -50,10 +50,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX2.ReadValueFromCtrl(uctlEOGateRX2.tbORG, i - MB_EOGATE_ORG_RX2)
             ElseIf (i >= MB_EOGATE_FUNC_RX2) And (i < MB_EOGATE_TYPE_RX2) Then
                 'set EO Gate RX2 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX2.ReadValueFromCtrl(uctlEOGateRX2.tbTYPE, i - MB_EOGATE_FUNC_RX2)
+                result(i - startAddress) = uctlEOGateRX2.ReadValueFromCtrl(uctlEOGateRX2.tbFUNC, i - MB_EOGATE_FUNC_RX2)
             ElseIf (i >= MB_EOGATE_TYPE_RX2) And (i < MB_EOGATE_DB3_RX2) Then
                 'set EO Gate RX2 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX2.ReadValueFromCtrl(uctlEOGateRX2.tbFUNC, i - MB_EOGATE_TYPE_RX2)
+                result(i - startAddress) = uctlEOGateRX2.ReadValueFromCtrl(uctlEOGateRX2.tbTYPE, i - MB_EOGATE_TYPE_RX2)
             ElseIf (i >= MB_EOGATE_ID3_RX2) And (i < MB_EOGATE_ID2_RX2) Then
                 'set EO Gate RX2 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX2.ReadValueFromCtrl(uctlEOGateRX2.tbID3, i - MB_EOGATE_ID3_RX2)
@@ -75,10 +75,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX3.ReadValueFromCtrl(uctlEOGateRX3.tbORG, i - MB_EOGATE_ORG_RX3)
             ElseIf (i >= MB_EOGATE_FUNC_RX3) And (i < MB_EOGATE_TYPE_RX3) Then
                 'set EO Gate RX3 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX3.ReadValueFromCtrl(uctlEOGateRX3.tbTYPE, i - MB_EOGATE_FUNC_RX3)
+                result(i - startAddress) = uctlEOGateRX3.ReadValueFromCtrl(uctlEOGateRX3.tbFUNC, i - MB_EOGATE_FUNC_RX3)
             ElseIf (i >= MB_EOGATE_TYPE_RX3) And (i < MB_EOGATE_DB3_RX3) Then
                 'set EO Gate RX3 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX3.ReadValueFromCtrl(uctlEOGateRX3.tbFUNC, i - MB_EOGATE_TYPE_RX3)
+                result(i - startAddress) = uctlEOGateRX3.ReadValueFromCtrl(uctlEOGateRX3.tbTYPE, i - MB_EOGATE_TYPE_RX3)
             ElseIf (i >= MB_EOGATE_ID3_RX3) And (i < MB_EOGATE_ID2_RX3) Then
                 'set EO Gate RX3 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX3.ReadValueFromCtrl(uctlEOGateRX3.tbID3, i - MB_EOGATE_ID3_RX3)
@@ -100,10 +100,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX4.ReadValueFromCtrl(uctlEOGateRX4.tbORG, i - MB_EOGATE_ORG_RX4)
             ElseIf (i >= MB_EOGATE_FUNC_RX4) And (i < MB_EOGATE_TYPE_RX4) Then
                 'set EO Gate RX4 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX4.ReadValueFromCtrl(uctlEOGateRX4.tbTYPE, i - MB_EOGATE_FUNC_RX4)
+                result(i - startAddress) = uctlEOGateRX4.ReadValueFromCtrl(uctlEOGateRX4.tbFUNC, i - MB_EOGATE_FUNC_RX4)
             ElseIf (i >= MB_EOGATE_TYPE_RX4) And (i < MB_EOGATE_DB3_RX4) Then
                 'set EO Gate RX4 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX4.ReadValueFromCtrl(uctlEOGateRX4.tbFUNC, i - MB_EOGATE_TYPE_RX4)
+                result(i - startAddress) = uctlEOGateRX4.ReadValueFromCtrl(uctlEOGateRX4.tbTYPE, i - MB_EOGATE_TYPE_RX4)
             ElseIf (i >= MB_EOGATE_ID3_RX4) And (i < MB_EOGATE_ID2_RX4) Then
                 'set EO Gate RX4 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX4.ReadValueFromCtrl(uctlEOGateRX4.tbID3, i - MB_EOGATE_ID3_RX4)
@@ -125,10 +125,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX5.ReadValueFromCtrl(uctlEOGateRX5.tbORG, i - MB_EOGATE_ORG_RX5)
             ElseIf (i >= MB_EOGATE_FUNC_RX5) And (i < MB_EOGATE_TYPE_RX5) Then
                 'set EO Gate RX5 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX5.ReadValueFromCtrl(uctlEOGateRX5.tbTYPE, i - MB_EOGATE_FUNC_RX5)
+                result(i - startAddress) = uctlEOGateRX5.ReadValueFromCtrl(uctlEOGateRX5.tbFUNC, i - MB_EOGATE_FUNC_RX5)
             ElseIf (i >= MB_EOGATE_TYPE_RX5) And (i < MB_EOGATE_DB3_RX5) Then
                 'set EO Gate RX5 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX5.ReadValueFromCtrl(uctlEOGateRX5.tbFUNC, i - MB_EOGATE_TYPE_RX5)
+                result(i - startAddress) = uctlEOGateRX5.ReadValueFromCtrl(uctlEOGateRX5.tbTYPE, i - MB_EOGATE_TYPE_RX5)
             ElseIf (i >= MB_EOGATE_ID3_RX5) And (i < MB_EOGATE_ID2_RX5) Then
                 'set EO Gate RX5 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX5.ReadValueFromCtrl(uctlEOGateRX5.tbID3, i - MB_EOGATE_ID3_RX5)
@@ -150,10 +150,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX6.ReadValueFromCtrl(uctlEOGateRX6.tbORG, i - MB_EOGATE_ORG_RX6)
             ElseIf (i >= MB_EOGATE_FUNC_RX6) And (i < MB_EOGATE_TYPE_RX6) Then
                 'set EO Gate RX6 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX6.ReadValueFromCtrl(uctlEOGateRX6.tbTYPE, i - MB_EOGATE_FUNC_RX6)
+                result(i - startAddress) = uctlEOGateRX6.ReadValueFromCtrl(uctlEOGateRX6.tbFUNC, i - MB_EOGATE_FUNC_RX6)
             ElseIf (i >= MB_EOGATE_TYPE_RX6) And (i < MB_EOGATE_DB3_RX6) Then
                 'set EO Gate RX6 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX6.ReadValueFromCtrl(uctlEOGateRX6.tbFUNC, i - MB_EOGATE_TYPE_RX6)
+                result(i - startAddress) = uctlEOGateRX6.ReadValueFromCtrl(uctlEOGateRX6.tbTYPE, i - MB_EOGATE_TYPE_RX6)
             ElseIf (i >= MB_EOGATE_ID3_RX6) And (i < MB_EOGATE_ID2_RX6) Then
                 'set EO Gate RX6 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX6.ReadValueFromCtrl(uctlEOGateRX6.tbID3, i - MB_EOGATE_ID3_RX6)
@@ -175,10 +175,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX7.ReadValueFromCtrl(uctlEOGateRX7.tbORG, i - MB_EOGATE_ORG_RX7)
             ElseIf (i >= MB_EOGATE_FUNC_RX7) And (i < MB_EOGATE_TYPE_RX7) Then
                 'set EO Gate RX7 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX7.ReadValueFromCtrl(uctlEOGateRX7.tbTYPE, i - MB_EOGATE_FUNC_RX7)
+                result(i - startAddress) = uctlEOGateRX7.ReadValueFromCtrl(uctlEOGateRX7.tbFUNC, i - MB_EOGATE_FUNC_RX7)
             ElseIf (i >= MB_EOGATE_TYPE_RX7) And (i < MB_EOGATE_DB3_RX7) Then
                 'set EO Gate RX7 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX7.ReadValueFromCtrl(uctlEOGateRX7.tbFUNC, i - MB_EOGATE_TYPE_RX7)
+                result(i - startAddress) = uctlEOGateRX7.ReadValueFromCtrl(uctlEOGateRX7.tbTYPE, i - MB_EOGATE_TYPE_RX7)
             ElseIf (i >= MB_EOGATE_ID3_RX7) And (i < MB_EOGATE_ID2_RX7) Then
                 'set EO Gate RX7 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX7.ReadValueFromCtrl(uctlEOGateRX7.tbID3, i - MB_EOGATE_ID3_RX7)
@@ -200,10 +200,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX8.ReadValueFromCtrl(uctlEOGateRX8.tbORG, i - MB_EOGATE_ORG_RX8)
             ElseIf (i >= MB_EOGATE_FUNC_RX8) And (i < MB_EOGATE_TYPE_RX8) Then
                 'set EO Gate RX8 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX8.ReadValueFromCtrl(uctlEOGateRX8.tbTYPE, i - MB_EOGATE_FUNC_RX8)
+                result(i - startAddress) = uctlEOGateRX8.ReadValueFromCtrl(uctlEOGateRX8.tbFUNC, i - MB_EOGATE_FUNC_RX8)
             ElseIf (i >= MB_EOGATE_TYPE_RX8) And (i < MB_EOGATE_DB3_RX8) Then
                 'set EO Gate RX8 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX8.ReadValueFromCtrl(uctlEOGateRX8.tbFUNC, i - MB_EOGATE_TYPE_RX8)
+                result(i - startAddress) = uctlEOGateRX8.ReadValueFromCtrl(uctlEOGateRX8.tbTYPE, i - MB_EOGATE_TYPE_RX8)
             ElseIf (i >= MB_EOGATE_ID3_RX8) And (i < MB_EOGATE_ID2_RX8) Then
                 'set EO Gate RX8 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX8.ReadValueFromCtrl(uctlEOGateRX8.tbID3, i - MB_EOGATE_ID3_RX8)
@@ -225,10 +225,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX9.ReadValueFromCtrl(uctlEOGateRX9.tbORG, i - MB_EOGATE_ORG_RX9)
             ElseIf (i >= MB_EOGATE_FUNC_RX9) And (i < MB_EOGATE_TYPE_RX9) Then
                 'set EO Gate RX9 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX9.ReadValueFromCtrl(uctlEOGateRX9.tbTYPE, i - MB_EOGATE_FUNC_RX9)
+                result(i - startAddress) = uctlEOGateRX9.ReadValueFromCtrl(uctlEOGateRX9.tbFUNC, i - MB_EOGATE_FUNC_RX9)
             ElseIf (i >= MB_EOGATE_TYPE_RX9) And (i < MB_EOGATE_DB3_RX9) Then
                 'set EO Gate RX9 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX9.ReadValueFromCtrl(uctlEOGateRX9.tbFUNC, i - MB_EOGATE_TYPE_RX9)
+                result(i - startAddress) = uctlEOGateRX9.ReadValueFromCtrl(uctlEOGateRX9.tbTYPE, i - MB_EOGATE_TYPE_RX9)
             ElseIf (i >= MB_EOGATE_ID3_RX9) And (i < MB_EOGATE_ID2_RX9) Then
                 'set EO Gate RX9 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX9.ReadValueFromCtrl(uctlEOGateRX9.tbID3, i - MB_EOGATE_ID3_RX9)
@@ -251,10 +251,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX10.ReadValueFromCtrl(uctlEOGateRX10.tbORG, i - MB_EOGATE_ORG_RX10)
             ElseIf (i >= MB_EOGATE_FUNC_RX10) And (i < MB_EOGATE_TYPE_RX10) Then
                 ' set EO Gate RX10 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX10.ReadValueFromCtrl(uctlEOGateRX10.tbTYPE, i - MB_EOGATE_FUNC_RX10)
+                result(i - startAddress) = uctlEOGateRX10.ReadValueFromCtrl(uctlEOGateRX10.tbFUNC, i - MB_EOGATE_FUNC_RX10)
             ElseIf (i >= MB_EOGATE_TYPE_RX10) And (i < MB_EOGATE_DB3_RX10) Then
                 ' set EO Gate RX10 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX10.ReadValueFromCtrl(uctlEOGateRX10.tbFUNC, i - MB_EOGATE_TYPE_RX10)
+                result(i - startAddress) = uctlEOGateRX10.ReadValueFromCtrl(uctlEOGateRX10.tbTYPE, i - MB_EOGATE_TYPE_RX10)
             ElseIf (i >= MB_EOGATE_ID3_RX10) And (i < MB_EOGATE_ID2_RX10) Then
                 ' set EO Gate RX10 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX10.ReadValueFromCtrl(uctlEOGateRX10.tbID3, i - MB_EOGATE_ID3_RX10)
@@ -278,10 +278,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX11.ReadValueFromCtrl(uctlEOGateRX11.tbORG, i - MB_EOGATE_ORG_RX11)
             ElseIf (i >= MB_EOGATE_FUNC_RX11) And (i < MB_EOGATE_TYPE_RX11) Then
                 ' set EO Gate RX11 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX11.ReadValueFromCtrl(uctlEOGateRX11.tbTYPE, i - MB_EOGATE_FUNC_RX11)
+                result(i - startAddress) = uctlEOGateRX11.ReadValueFromCtrl(uctlEOGateRX11.tbFUNC, i - MB_EOGATE_FUNC_RX11)
             ElseIf (i >= MB_EOGATE_TYPE_RX11) And (i < MB_EOGATE_DB3_RX11) Then
                 ' set EO Gate RX11 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX11.ReadValueFromCtrl(uctlEOGateRX11.tbFUNC, i - MB_EOGATE_TYPE_RX11)
+                result(i - startAddress) = uctlEOGateRX11.ReadValueFromCtrl(uctlEOGateRX11.tbTYPE, i - MB_EOGATE_TYPE_RX11)
             ElseIf (i >= MB_EOGATE_ID3_RX11) And (i < MB_EOGATE_ID2_RX11) Then
                 ' set EO Gate RX11 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX11.ReadValueFromCtrl(uctlEOGateRX11.tbID3, i - MB_EOGATE_ID3_RX11)
@@ -303,10 +303,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX12.ReadValueFromCtrl(uctlEOGateRX12.tbORG, i - MB_EOGATE_ORG_RX12)
             ElseIf (i >= MB_EOGATE_FUNC_RX12) And (i < MB_EOGATE_TYPE_RX12) Then
                 ' set EO Gate RX12 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX12.ReadValueFromCtrl(uctlEOGateRX12.tbTYPE, i - MB_EOGATE_FUNC_RX12)
+                result(i - startAddress) = uctlEOGateRX12.ReadValueFromCtrl(uctlEOGateRX12.tbFUNC, i - MB_EOGATE_FUNC_RX12)
             ElseIf (i >= MB_EOGATE_TYPE_RX12) And (i < MB_EOGATE_DB3_RX12) Then
                 ' set EO Gate RX12 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX12.ReadValueFromCtrl(uctlEOGateRX12.tbFUNC, i - MB_EOGATE_TYPE_RX12)
+                result(i - startAddress) = uctlEOGateRX12.ReadValueFromCtrl(uctlEOGateRX12.tbTYPE, i - MB_EOGATE_TYPE_RX12)
             ElseIf (i >= MB_EOGATE_ID3_RX12) And (i < MB_EOGATE_ID2_RX12) Then
                 ' set EO Gate RX12 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX12.ReadValueFromCtrl(uctlEOGateRX12.tbID3, i - MB_EOGATE_ID3_RX12)
@@ -329,10 +329,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX13.ReadValueFromCtrl(uctlEOGateRX13.tbORG, i - MB_EOGATE_ORG_RX13)
             ElseIf (i >= MB_EOGATE_FUNC_RX13) And (i < MB_EOGATE_TYPE_RX13) Then
                 ' set EO Gate RX13 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX13.ReadValueFromCtrl(uctlEOGateRX13.tbTYPE, i - MB_EOGATE_FUNC_RX13)
+                result(i - startAddress) = uctlEOGateRX13.ReadValueFromCtrl(uctlEOGateRX13.tbFUNC, i - MB_EOGATE_FUNC_RX13)
             ElseIf (i >= MB_EOGATE_TYPE_RX13) And (i < MB_EOGATE_DB3_RX13) Then
                 ' set EO Gate RX13 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX13.ReadValueFromCtrl(uctlEOGateRX13.tbFUNC, i - MB_EOGATE_TYPE_RX13)
+                result(i - startAddress) = uctlEOGateRX13.ReadValueFromCtrl(uctlEOGateRX13.tbTYPE, i - MB_EOGATE_TYPE_RX13)
             ElseIf (i >= MB_EOGATE_ID3_RX13) And (i < MB_EOGATE_ID2_RX13) Then
                 ' set EO Gate RX13 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX13.ReadValueFromCtrl(uctlEOGateRX13.tbID3, i - MB_EOGATE_ID3_RX13)
@@ -355,10 +355,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX14.ReadValueFromCtrl(uctlEOGateRX14.tbORG, i - MB_EOGATE_ORG_RX14)
             ElseIf (i >= MB_EOGATE_FUNC_RX14) And (i < MB_EOGATE_TYPE_RX14) Then
                 ' set EO Gate RX14 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX14.ReadValueFromCtrl(uctlEOGateRX14.tbTYPE, i - MB_EOGATE_FUNC_RX14)
+                result(i - startAddress) = uctlEOGateRX14.ReadValueFromCtrl(uctlEOGateRX14.tbFUNC, i - MB_EOGATE_FUNC_RX14)
             ElseIf (i >= MB_EOGATE_TYPE_RX14) And (i < MB_EOGATE_DB3_RX14) Then
                 ' set EO Gate RX14 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX14.ReadValueFromCtrl(uctlEOGateRX14.tbFUNC, i - MB_EOGATE_TYPE_RX14)
+                result(i - startAddress) = uctlEOGateRX14.ReadValueFromCtrl(uctlEOGateRX14.tbTYPE, i - MB_EOGATE_TYPE_RX14)
             ElseIf (i >= MB_EOGATE_ID3_RX14) And (i < MB_EOGATE_ID2_RX14) Then
                 ' set EO Gate RX14 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX14.ReadValueFromCtrl(uctlEOGateRX14.tbID3, i - MB_EOGATE_ID3_RX14)
@@ -380,10 +380,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX15.ReadValueFromCtrl(uctlEOGateRX15.tbORG, i - MB_EOGATE_ORG_RX15)
             ElseIf (i >= MB_EOGATE_FUNC_RX15) And (i < MB_EOGATE_TYPE_RX15) Then
                 ' set EO Gate RX15 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX15.ReadValueFromCtrl(uctlEOGateRX15.tbTYPE, i - MB_EOGATE_FUNC_RX15)
+                result(i - startAddress) = uctlEOGateRX15.ReadValueFromCtrl(uctlEOGateRX15.tbFUNC, i - MB_EOGATE_FUNC_RX15)
             ElseIf (i >= MB_EOGATE_TYPE_RX15) And (i < MB_EOGATE_DB3_RX15) Then
                 ' set EO Gate RX15 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX15.ReadValueFromCtrl(uctlEOGateRX15.tbFUNC, i - MB_EOGATE_TYPE_RX15)
+                result(i - startAddress) = uctlEOGateRX15.ReadValueFromCtrl(uctlEOGateRX15.tbTYPE, i - MB_EOGATE_TYPE_RX15)
             ElseIf (i >= MB_EOGATE_ID3_RX15) And (i < MB_EOGATE_ID2_RX15) Then
                 ' set EO Gate RX15 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX15.ReadValueFromCtrl(uctlEOGateRX15.tbID3, i - MB_EOGATE_ID3_RX15)
@@ -405,10 +405,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX16.ReadValueFromCtrl(uctlEOGateRX16.tbORG, i - MB_EOGATE_ORG_RX16)
             ElseIf (i >= MB_EOGATE_FUNC_RX16) And (i < MB_EOGATE_TYPE_RX16) Then
                 ' set EO Gate RX16 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX16.ReadValueFromCtrl(uctlEOGateRX16.tbTYPE, i - MB_EOGATE_FUNC_RX16)
+                result(i - startAddress) = uctlEOGateRX16.ReadValueFromCtrl(uctlEOGateRX16.tbFUNC, i - MB_EOGATE_FUNC_RX16)
             ElseIf (i >= MB_EOGATE_TYPE_RX16) And (i < MB_EOGATE_DB3_RX16) Then
                 ' set EO Gate RX16 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX16.ReadValueFromCtrl(uctlEOGateRX16.tbFUNC, i - MB_EOGATE_TYPE_RX16)
+                result(i - startAddress) = uctlEOGateRX16.ReadValueFromCtrl(uctlEOGateRX16.tbTYPE, i - MB_EOGATE_TYPE_RX16)
             ElseIf (i >= MB_EOGATE_ID3_RX16) And (i < MB_EOGATE_ID2_RX16) Then
                 ' set EO Gate RX16 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX16.ReadValueFromCtrl(uctlEOGateRX16.tbID3, i - MB_EOGATE_ID3_RX16)
@@ -430,10 +430,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX17.ReadValueFromCtrl(uctlEOGateRX17.tbORG, i - MB_EOGATE_ORG_RX17)
             ElseIf (i >= MB_EOGATE_FUNC_RX17) And (i < MB_EOGATE_TYPE_RX17) Then
                 ' set EO Gate RX17 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX17.ReadValueFromCtrl(uctlEOGateRX17.tbTYPE, i - MB_EOGATE_FUNC_RX17)
+                result(i - startAddress) = uctlEOGateRX17.ReadValueFromCtrl(uctlEOGateRX17.tbFUNC, i - MB_EOGATE_FUNC_RX17)
             ElseIf (i >= MB_EOGATE_TYPE_RX17) And (i < MB_EOGATE_DB3_RX17) Then
                 ' set EO Gate RX17 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX17.ReadValueFromCtrl(uctlEOGateRX17.tbFUNC, i - MB_EOGATE_TYPE_RX17)
+                result(i - startAddress) = uctlEOGateRX17.ReadValueFromCtrl(uctlEOGateRX17.tbTYPE, i - MB_EOGATE_TYPE_RX17)
             ElseIf (i >= MB_EOGATE_ID3_RX17) And (i < MB_EOGATE_ID2_RX17) Then
                 ' set EO Gate RX17 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX17.ReadValueFromCtrl(uctlEOGateRX17.tbID3, i - MB_EOGATE_ID3_RX17)
@@ -456,10 +456,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX18.ReadValueFromCtrl(uctlEOGateRX18.tbORG, i - MB_EOGATE_ORG_RX18)
             ElseIf (i >= MB_EOGATE_FUNC_RX18) And (i < MB_EOGATE_TYPE_RX18) Then
                 ' set EO Gate RX18 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX18.ReadValueFromCtrl(uctlEOGateRX18.tbTYPE, i - MB_EOGATE_FUNC_RX18)
+                result(i - startAddress) = uctlEOGateRX18.ReadValueFromCtrl(uctlEOGateRX18.tbFUNC, i - MB_EOGATE_FUNC_RX18)
             ElseIf (i >= MB_EOGATE_TYPE_RX18) And (i < MB_EOGATE_DB3_RX18) Then
                 ' set EO Gate RX18 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX18.ReadValueFromCtrl(uctlEOGateRX18.tbFUNC, i - MB_EOGATE_TYPE_RX18)
+                result(i - startAddress) = uctlEOGateRX18.ReadValueFromCtrl(uctlEOGateRX18.tbTYPE, i - MB_EOGATE_TYPE_RX18)
             ElseIf (i >= MB_EOGATE_ID3_RX18) And (i < MB_EOGATE_ID2_RX18) Then
                 ' set EO Gate RX18 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX18.ReadValueFromCtrl(uctlEOGateRX18.tbID3, i - MB_EOGATE_ID3_RX18)
@@ -481,10 +481,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX19.ReadValueFromCtrl(uctlEOGateRX19.tbORG, i - MB_EOGATE_ORG_RX19)
             ElseIf (i >= MB_EOGATE_FUNC_RX19) And (i < MB_EOGATE_TYPE_RX19) Then
                 ' set EO Gate RX19 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX19.ReadValueFromCtrl(uctlEOGateRX19.tbTYPE, i - MB_EOGATE_FUNC_RX19)
+                result(i - startAddress) = uctlEOGateRX19.ReadValueFromCtrl(uctlEOGateRX19.tbFUNC, i - MB_EOGATE_FUNC_RX19)
             ElseIf (i >= MB_EOGATE_TYPE_RX19) And (i < MB_EOGATE_DB3_RX19) Then
                 ' set EO Gate RX19 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX19.ReadValueFromCtrl(uctlEOGateRX19.tbFUNC, i - MB_EOGATE_TYPE_RX19)
+                result(i - startAddress) = uctlEOGateRX19.ReadValueFromCtrl(uctlEOGateRX19.tbTYPE, i - MB_EOGATE_TYPE_RX19)
             ElseIf (i >= MB_EOGATE_ID3_RX19) And (i < MB_EOGATE_ID2_RX19) Then
                 ' set EO Gate RX19 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX19.ReadValueFromCtrl(uctlEOGateRX19.tbID3, i - MB_EOGATE_ID3_RX19)
@@ -506,10 +506,10 @@ Partial Public Class ModBusDevDesc
                 result(i - startAddress) = uctlEOGateRX20.ReadValueFromCtrl(uctlEOGateRX20.tbORG, i - MB_EOGATE_ORG_RX20)
             ElseIf (i >= MB_EOGATE_FUNC_RX20) And (i < MB_EOGATE_TYPE_RX20) Then
                 ' set EO Gate RX20 stored received data FUNC value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX20.ReadValueFromCtrl(uctlEOGateRX20.tbTYPE, i - MB_EOGATE_FUNC_RX20)
+                result(i - startAddress) = uctlEOGateRX20.ReadValueFromCtrl(uctlEOGateRX20.tbFUNC, i - MB_EOGATE_FUNC_RX20)
             ElseIf (i >= MB_EOGATE_TYPE_RX20) And (i < MB_EOGATE_DB3_RX20) Then
                 ' set EO Gate RX20 stored received data TYPE value to EO gate ctrl
-                result(i - startAddress) = uctlEOGateRX20.ReadValueFromCtrl(uctlEOGateRX20.tbFUNC, i - MB_EOGATE_TYPE_RX20)
+                result(i - startAddress) = uctlEOGateRX20.ReadValueFromCtrl(uctlEOGateRX20.tbTYPE, i - MB_EOGATE_TYPE_RX20)
             ElseIf (i >= MB_EOGATE_ID3_RX20) And (i < MB_EOGATE_ID2_RX20) Then
                 ' set EO Gate RX20 stored received data ID3 value to EO gate ctrl
                 result(i - startAddress) = uctlEOGateRX20.ReadValueFromCtrl(uctlEOGateRX20.tbID3, i - MB_EOGATE_ID3_RX20)

@@ -3,17 +3,6 @@ Option Explicit On
 Partial Public Class ModBusDevDesc
     Implements IDevDesc
 
-#Region "Private fields"
-
-    ''' <summary>
-    ''' This is the first register of the message block. Eight messages follow back to back, seven
-    ''' registers each. Message k starts at START_MESSAGES + 7 * (k - 1), so message 3 starts at
-    ''' &amp;H200 + 14 = &amp;H20E, which matches the bounds tested in ReadMessages.
-    ''' </summary>
-    Public Const START_MESSAGES As Integer = &H200
-
-#End Region
-
 #Region "DevVirtualMap read"
 
     ''' <summary>
@@ -76,120 +65,120 @@ Partial Public Class ModBusDevDesc
         For addr = startAddress To startAddress + numRegisters - 1
             ' The array index is addr - startAddress, so the same coil lands at a different index
             ' depending on where the request begins. If the request starts two addresses before
-            ' CFGIN_ShowHumid, that coil is entry 2.
+            ' MB_SHOW_HUMI_CC, that coil is entry 2.
             Select Case addr
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ShowTemp
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_TEMP_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.cbShowTemp))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ShowHumid
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_HUMI_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.cbShowHumid))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_TempResolution
+                Case T_ADDRESS_CONFIGCOILS.MB_TEMPERATURE_RESOLUTION_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.cbTempResolution))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_HumidResolution
+                Case T_ADDRESS_CONFIGCOILS.MB_HUMIDITY_RESOLUTION_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.cbHumidResolution))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_EnableDevice
+                Case T_ADDRESS_CONFIGCOILS.MB_BUTTON_ENABLE_DEV_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.cbEnableDevice))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_UnitTemperature
+                Case T_ADDRESS_CONFIGCOILS.MB_TEMPERATURE_UNIT_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.cbUnitTemperature))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ShowFan
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_FAN_STAGE_RESET_CC
                     ' ShowFan and ShowStageAuto come from the fan-coil panel, and ShowOccup comes
                     ' from the occupancy panel. The display coils are not all on the common or LCD
                     ' panels.
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlFanCoil1.ReadValueFromCtrl(Me.uctlFanCoil1.cbShowFan))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ShowOccup
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_OCCUPANCY_RESET_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlOccupancy1.ReadValueFromCtrl(Me.uctlOccupancy1.cbShowOccup))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ShowLineA
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_LINE_A_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbShowLineA))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ShowLineB
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_LINE_B_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbShowLineB))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ShowLineC
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_LINE_C_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbShowLineC))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ShowLineD
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_LINE_D_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbShowLineD))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ShowLineE
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_LINE_E_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbShowLineE))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ShowStageAuto
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_AUTO_FAN_STAGE_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlFanCoil1.ReadValueFromCtrl(Me.uctlFanCoil1.cbShowStageAuto))
                 ' Each of the six external-value panels owns exactly two coils, Resolution and
                 ' ShowDisplay. Panel n feeds only the CFGIN_ExtVALn pair.
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ExtVAL1_Resolution
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_EXT_VALUE1_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlExtValue1.ReadValueFromCtrl(Me.uctlExtValue1.cbResolution))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ExtVAL1_ShowDisplay
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EXT_VALUE1_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlExtValue1.ReadValueFromCtrl(Me.uctlExtValue1.cbShowDisplay))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ExtVAL2_Resolution
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_EXT_VALUE2_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlExtValue2.ReadValueFromCtrl(Me.uctlExtValue2.cbResolution))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ExtVAL2_ShowDisplay
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EXT_VALUE2_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlExtValue2.ReadValueFromCtrl(Me.uctlExtValue2.cbShowDisplay))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ExtVAL3_Resolution
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_EXT_VALUE3_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlExtValue3.ReadValueFromCtrl(Me.uctlExtValue3.cbResolution))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ExtVAL3_ShowDisplay
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EXT_VALUE3_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlExtValue3.ReadValueFromCtrl(Me.uctlExtValue3.cbShowDisplay))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ExtVAL4_Resolution
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_EXT_VALUE4_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlExtValue4.ReadValueFromCtrl(Me.uctlExtValue4.cbResolution))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ExtVAL4_ShowDisplay
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EXT_VALUE4_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlExtValue4.ReadValueFromCtrl(Me.uctlExtValue4.cbShowDisplay))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ExtVAL5_Resolution
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_EXT_VALUE5_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlExtValue5.ReadValueFromCtrl(Me.uctlExtValue5.cbResolution))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ExtVAL5_ShowDisplay
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EXT_VALUE5_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlExtValue5.ReadValueFromCtrl(Me.uctlExtValue5.cbShowDisplay))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ExtVAL6_Resolution
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_EXT_VALUE6_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlExtValue6.ReadValueFromCtrl(Me.uctlExtValue6.cbResolution))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ExtVAL6_ShowDisplay
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EXT_VALUE6_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlExtValue6.ReadValueFromCtrl(Me.uctlExtValue6.cbShowDisplay))
                 ' Each setpoint panel owns four coils: ResolutionStp, Modify, ShowEffective and
                 ' ShowOffset. Panel n feeds only the CFGIN_OffsetSetpointn group.
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint1_ResolutionStp
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_SETP1_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint1.ReadValueFromCtrl(Me.uctlSetpoint1.cbResolutionStp))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint1_Modify
+                Case T_ADDRESS_CONFIGCOILS.MB_MODIFY_SETP1_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint1.ReadValueFromCtrl(Me.uctlSetpoint1.cbModify))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint1_ShowEffective
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EFF_SETP1_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint1.ReadValueFromCtrl(Me.uctlSetpoint1.cbShowEffective))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint1_ShowOffset
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_OFFS_SETP1_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint1.ReadValueFromCtrl(Me.uctlSetpoint1.cbShowOffset))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint2_ResolutionStp
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_SETP2_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint2.ReadValueFromCtrl(Me.uctlSetpoint2.cbResolutionStp))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint2_Modify
+                Case T_ADDRESS_CONFIGCOILS.MB_MODIFY_SETP2_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint2.ReadValueFromCtrl(Me.uctlSetpoint2.cbModify))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint2_ShowEffective
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EFF_SETP2_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint2.ReadValueFromCtrl(Me.uctlSetpoint2.cbShowEffective))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint2_ShowOffset
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_OFFS_SETP2_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint2.ReadValueFromCtrl(Me.uctlSetpoint2.cbShowOffset))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint3_ResolutionStp
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_SETP3_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint3.ReadValueFromCtrl(Me.uctlSetpoint3.cbResolutionStp))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint3_Modify
+                Case T_ADDRESS_CONFIGCOILS.MB_MODIFY_SETP3_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint3.ReadValueFromCtrl(Me.uctlSetpoint3.cbModify))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint3_ShowEffective
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EFF_SETP3_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint3.ReadValueFromCtrl(Me.uctlSetpoint3.cbShowEffective))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint3_ShowOffset
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_OFFS_SETP3_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint3.ReadValueFromCtrl(Me.uctlSetpoint3.cbShowOffset))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint4_ResolutionStp
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_SETP4_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint4.ReadValueFromCtrl(Me.uctlSetpoint4.cbResolutionStp))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint4_Modify
+                Case T_ADDRESS_CONFIGCOILS.MB_MODIFY_SETP4_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint4.ReadValueFromCtrl(Me.uctlSetpoint4.cbModify))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint4_ShowEffective
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EFF_SETP4_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint4.ReadValueFromCtrl(Me.uctlSetpoint4.cbShowEffective))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint4_ShowOffset
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_OFFS_SETP4_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint4.ReadValueFromCtrl(Me.uctlSetpoint4.cbShowOffset))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint5_ResolutionStp
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_SETP5_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint5.ReadValueFromCtrl(Me.uctlSetpoint5.cbResolutionStp))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint5_Modify
+                Case T_ADDRESS_CONFIGCOILS.MB_MODIFY_SETP5_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint5.ReadValueFromCtrl(Me.uctlSetpoint5.cbModify))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint5_ShowEffective
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EFF_SETP5_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint5.ReadValueFromCtrl(Me.uctlSetpoint5.cbShowEffective))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint5_ShowOffset
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_OFFS_SETP5_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint5.ReadValueFromCtrl(Me.uctlSetpoint5.cbShowOffset))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint6_ResolutionStp
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_SETP6_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint6.ReadValueFromCtrl(Me.uctlSetpoint6.cbResolutionStp))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint6_Modify
+                Case T_ADDRESS_CONFIGCOILS.MB_MODIFY_SETP6_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint6.ReadValueFromCtrl(Me.uctlSetpoint6.cbModify))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint6_ShowEffective
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EFF_SETP6_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint6.ReadValueFromCtrl(Me.uctlSetpoint6.cbShowEffective))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_OffsetSetpoint6_ShowOffset
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_OFFS_SETP6_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlSetpoint6.ReadValueFromCtrl(Me.uctlSetpoint6.cbShowOffset))
                 ' ShowIndex and ShowIndex0 are read from the common panel, not from the setpoint
                 ' panels handled just above.
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ShowIndex
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_INDEX_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.cbShowIndex))
-                Case T_ADDRESS_CONFIGCOILS.CFGIN_ShowIndex0
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_INDEX0_CC
                     configcoilsVal(addr - startAddress) = CBool(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.cbShowIndex0))
             End Select
         Next
@@ -213,264 +202,264 @@ Partial Public Class ModBusDevDesc
             Select Case addr
                 ' The six clock registers each come from a separate numeric field and are
                 ' converted one by one. No cross-check between day, month and year happens here.
-                Case T_ADDRESS_HOLDINGREG.SECONDS_SET
+                Case T_ADDRESS_HOLDINGREG.MB_SECONDS_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.nudSecond))
 
-                Case T_ADDRESS_HOLDINGREG.MINUTES_SET
+                Case T_ADDRESS_HOLDINGREG.MB_MINUTES_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.nudMinute))
 
-                Case T_ADDRESS_HOLDINGREG.HOURS_SET
+                Case T_ADDRESS_HOLDINGREG.MB_HOURS_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.nudHour))
 
-                Case T_ADDRESS_HOLDINGREG.DAYS_SET
+                Case T_ADDRESS_HOLDINGREG.MB_DAYS_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.nudDay))
 
-                Case T_ADDRESS_HOLDINGREG.MONTHS_SET
+                Case T_ADDRESS_HOLDINGREG.MB_MONTHS_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.nudMonth))
 
-                Case T_ADDRESS_HOLDINGREG.YEARS_SET
+                Case T_ADDRESS_HOLDINGREG.MB_YEARS_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.nudYear))
 
-                Case T_ADDRESS_HOLDINGREG.STAGEIN
+                Case T_ADDRESS_HOLDINGREG.MB_FAN_COIL_STAGE_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlFanCoil1.ReadValueFromCtrl(Me.uctlFanCoil1.cbStageIn))
 
-                Case T_ADDRESS_HOLDINGREG.OCCUPIN
+                Case T_ADDRESS_HOLDINGREG.MB_OCCUPANCY_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlOccupancy1.ReadValueFromCtrl(Me.uctlOccupancy1.cbOccupIn))
 
                 ' This delay is the occupancy panel's lowering delay. Each controller has its own
-                ' CTRnDELAYIN from its own panel further down.
-                Case T_ADDRESS_HOLDINGREG.DELAYIN
+                ' MB_CTRn_TRIGGER_LOWERING_DELAY_IR from its own panel further down.
+                Case T_ADDRESS_HOLDINGREG.MB_OCCUPANCY_DELAY_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlOccupancy1.ReadValueFromCtrl(Me.uctlOccupancy1.nudTriggerLoweringDelay))
 
                 ' The show-message flag uses the message panel's two-argument read with index 0.
                 ' That is the same overload ReadMessages calls with a register offset.
-                Case T_ADDRESS_HOLDINGREG.SHOW_MESSAGE
+                Case T_ADDRESS_HOLDINGREG.MB_MESSAGE_NR_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlMessages1.ReadValueFromCtrl(Me.uctlMessages1.cbShowMessage, 0))
 
-                Case T_ADDRESS_HOLDINGREG.EXTTEMP
+                Case T_ADDRESS_HOLDINGREG.MB_EXT_TEMPERATURE_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.nudExtTemp))
 
-                Case T_ADDRESS_HOLDINGREG.EXTHUMID
+                Case T_ADDRESS_HOLDINGREG.MB_EXT_HUMIDITY_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.nudExtHumid))
 
-                Case T_ADDRESS_HOLDINGREG.BEXTVALIN1
+                Case T_ADDRESS_HOLDINGREG.MB_VALUE1_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlExtValue1.ReadValueFromCtrl(Me.uctlExtValue1.nudBExtValIn))
 
-                Case T_ADDRESS_HOLDINGREG.BEXTVALIN2
+                Case T_ADDRESS_HOLDINGREG.MB_VALUE2_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlExtValue2.ReadValueFromCtrl(Me.uctlExtValue2.nudBExtValIn))
 
-                Case T_ADDRESS_HOLDINGREG.BEXTVALIN3
+                Case T_ADDRESS_HOLDINGREG.MB_VALUE3_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlExtValue3.ReadValueFromCtrl(Me.uctlExtValue3.nudBExtValIn))
 
-                Case T_ADDRESS_HOLDINGREG.BEXTVALIN4
+                Case T_ADDRESS_HOLDINGREG.MB_VALUE4_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlExtValue4.ReadValueFromCtrl(Me.uctlExtValue4.nudBExtValIn))
 
-                Case T_ADDRESS_HOLDINGREG.BEXTVALIN5
+                Case T_ADDRESS_HOLDINGREG.MB_VALUE5_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlExtValue5.ReadValueFromCtrl(Me.uctlExtValue5.nudBExtValIn))
 
-                Case T_ADDRESS_HOLDINGREG.BEXTVALIN6
+                Case T_ADDRESS_HOLDINGREG.MB_VALUE6_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlExtValue6.ReadValueFromCtrl(Me.uctlExtValue6.nudBExtValIn))
 
                 ' For setpoint n, both the offset register OSTVALn and the base register BSTVALn
                 ' are read from uctlSetpointn. The six pairs follow the same pattern.
-                Case T_ADDRESS_HOLDINGREG.OSTVAL1
+                Case T_ADDRESS_HOLDINGREG.MB_SETP1_OS_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlSetpoint1.ReadValueFromCtrl(Me.uctlSetpoint1.nudOffsetInput))
 
-                Case T_ADDRESS_HOLDINGREG.BSTVAL1
+                Case T_ADDRESS_HOLDINGREG.MB_BASE1_SETP_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlSetpoint1.ReadValueFromCtrl(Me.uctlSetpoint1.nudBaseInput))
 
-                Case T_ADDRESS_HOLDINGREG.OSTVAL2
+                Case T_ADDRESS_HOLDINGREG.MB_SETP2_OS_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlSetpoint2.ReadValueFromCtrl(Me.uctlSetpoint2.nudOffsetInput))
 
-                Case T_ADDRESS_HOLDINGREG.BSTVAL2
+                Case T_ADDRESS_HOLDINGREG.MB_BASE2_SETP_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlSetpoint2.ReadValueFromCtrl(Me.uctlSetpoint2.nudBaseInput))
 
-                Case T_ADDRESS_HOLDINGREG.OSTVAL3
+                Case T_ADDRESS_HOLDINGREG.MB_SETP3_OS_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlSetpoint3.ReadValueFromCtrl(Me.uctlSetpoint3.nudOffsetInput))
 
-                Case T_ADDRESS_HOLDINGREG.BSTVAL3
+                Case T_ADDRESS_HOLDINGREG.MB_BASE3_SETP_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlSetpoint3.ReadValueFromCtrl(Me.uctlSetpoint3.nudBaseInput))
 
-                Case T_ADDRESS_HOLDINGREG.OSTVAL4
+                Case T_ADDRESS_HOLDINGREG.MB_SETP4_OS_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlSetpoint4.ReadValueFromCtrl(Me.uctlSetpoint4.nudOffsetInput))
 
-                Case T_ADDRESS_HOLDINGREG.BSTVAL4
+                Case T_ADDRESS_HOLDINGREG.MB_BASE4_SETP_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlSetpoint4.ReadValueFromCtrl(Me.uctlSetpoint4.nudBaseInput))
 
-                Case T_ADDRESS_HOLDINGREG.OSTVAL5
+                Case T_ADDRESS_HOLDINGREG.MB_SETP5_OS_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlSetpoint5.ReadValueFromCtrl(Me.uctlSetpoint5.nudOffsetInput))
 
-                Case T_ADDRESS_HOLDINGREG.BSTVAL5
+                Case T_ADDRESS_HOLDINGREG.MB_BASE5_SETP_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlSetpoint5.ReadValueFromCtrl(Me.uctlSetpoint5.nudBaseInput))
 
-                Case T_ADDRESS_HOLDINGREG.OSTVAL6
+                Case T_ADDRESS_HOLDINGREG.MB_SETP6_OS_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlSetpoint6.ReadValueFromCtrl(Me.uctlSetpoint6.nudOffsetInput))
 
-                Case T_ADDRESS_HOLDINGREG.BSTVAL6
+                Case T_ADDRESS_HOLDINGREG.MB_BASE6_SETP_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlSetpoint6.ReadValueFromCtrl(Me.uctlSetpoint6.nudBaseInput))
 
-                ' Controller n supplies eight registers, CTRnVALUE through CTRnOFFSETIN, all read
+                ' Controller n supplies eight registers, MB_CTRn_VALUE_IR through MB_CTRn_SETPOINT_ADJUSTMENT_IR, all read
                 ' from uctlControllern. The six blocks repeat the same eight controls, so a change
                 ' to one block has to be repeated in the other five to keep them aligned.
-                Case T_ADDRESS_HOLDINGREG.CTR1VALUE
+                Case T_ADDRESS_HOLDINGREG.MB_CTR1_VALUE_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController1.ReadValueFromCtrl(Me.uctlController1.nudValue))
 
-                Case T_ADDRESS_HOLDINGREG.CTR1HOLDOFFIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR1_OCCUPANCY_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController1.ReadValueFromCtrl(Me.uctlController1.cbOccupInCtr))
 
-                Case T_ADDRESS_HOLDINGREG.CTR1SUPDISABLEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR1_HOLD_OFF_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController1.ReadValueFromCtrl(Me.uctlController1.cbHoldOffIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR1VALUEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR1_MODE_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController1.ReadValueFromCtrl(Me.uctlController1.cbModeIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR1BASEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR1_BASE_SETPOINT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController1.ReadValueFromCtrl(Me.uctlController1.nudBaseIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR1DEWPOINTIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR1_DEW_POINT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController1.ReadValueFromCtrl(Me.uctlController1.cbDewpointIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR1DELAYIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR1_TRIGGER_LOWERING_DELAY_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController1.ReadValueFromCtrl(Me.uctlController1.nudTriggerLoweringDelayCtr))
 
-                Case T_ADDRESS_HOLDINGREG.CTR1OFFSETIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR1_SETPOINT_ADJUSTMENT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController1.ReadValueFromCtrl(Me.uctlController1.nudOffsetIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR2VALUE
+                Case T_ADDRESS_HOLDINGREG.MB_CTR2_VALUE_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController2.ReadValueFromCtrl(Me.uctlController2.nudValue))
 
-                Case T_ADDRESS_HOLDINGREG.CTR2HOLDOFFIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR2_OCCUPANCY_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController2.ReadValueFromCtrl(Me.uctlController2.cbOccupInCtr))
 
-                Case T_ADDRESS_HOLDINGREG.CTR2SUPDISABLEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR2_HOLD_OFF_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController2.ReadValueFromCtrl(Me.uctlController2.cbHoldOffIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR2VALUEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR2_MODE_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController2.ReadValueFromCtrl(Me.uctlController2.cbModeIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR2BASEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR2_BASE_SETPOINT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController2.ReadValueFromCtrl(Me.uctlController2.nudBaseIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR2DEWPOINTIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR2_DEW_POINT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController2.ReadValueFromCtrl(Me.uctlController2.cbDewpointIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR2DELAYIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR2_TRIGGER_LOWERING_DELAY_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController2.ReadValueFromCtrl(Me.uctlController2.nudTriggerLoweringDelayCtr))
 
-                Case T_ADDRESS_HOLDINGREG.CTR2OFFSETIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR2_SETPOINT_ADJUSTMENT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController2.ReadValueFromCtrl(Me.uctlController2.nudOffsetIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR3VALUE
+                Case T_ADDRESS_HOLDINGREG.MB_CTR3_VALUE_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController3.ReadValueFromCtrl(Me.uctlController3.nudValue))
 
-                Case T_ADDRESS_HOLDINGREG.CTR3HOLDOFFIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR3_OCCUPANCY_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController3.ReadValueFromCtrl(Me.uctlController3.cbOccupInCtr))
 
-                Case T_ADDRESS_HOLDINGREG.CTR3SUPDISABLEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR3_HOLD_OFF_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController3.ReadValueFromCtrl(Me.uctlController3.cbHoldOffIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR3VALUEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR3_MODE_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController3.ReadValueFromCtrl(Me.uctlController3.cbModeIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR3BASEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR3_BASE_SETPOINT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController3.ReadValueFromCtrl(Me.uctlController3.nudBaseIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR3DEWPOINTIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR3_DEW_POINT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController3.ReadValueFromCtrl(Me.uctlController3.cbDewpointIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR3DELAYIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR3_TRIGGER_LOWERING_DELAY_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController3.ReadValueFromCtrl(Me.uctlController3.nudTriggerLoweringDelayCtr))
 
-                Case T_ADDRESS_HOLDINGREG.CTR3OFFSETIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR3_SETPOINT_ADJUSTMENT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController3.ReadValueFromCtrl(Me.uctlController3.nudOffsetIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR4VALUE
+                Case T_ADDRESS_HOLDINGREG.MB_CTR4_VALUE_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController4.ReadValueFromCtrl(Me.uctlController4.nudValue))
 
-                Case T_ADDRESS_HOLDINGREG.CTR4HOLDOFFIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR4_OCCUPANCY_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController4.ReadValueFromCtrl(Me.uctlController4.cbOccupInCtr))
 
-                Case T_ADDRESS_HOLDINGREG.CTR4SUPDISABLEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR4_HOLD_OFF_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController4.ReadValueFromCtrl(Me.uctlController4.cbHoldOffIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR4VALUEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR4_MODE_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController4.ReadValueFromCtrl(Me.uctlController4.cbModeIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR4BASEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR4_BASE_SETPOINT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController4.ReadValueFromCtrl(Me.uctlController4.nudBaseIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR4DEWPOINTIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR4_DEW_POINT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController4.ReadValueFromCtrl(Me.uctlController4.cbDewpointIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR4DELAYIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR4_TRIGGER_LOWERING_DELAY_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController4.ReadValueFromCtrl(Me.uctlController4.nudTriggerLoweringDelayCtr))
 
-                Case T_ADDRESS_HOLDINGREG.CTR4OFFSETIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR4_SETPOINT_ADJUSTMENT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController4.ReadValueFromCtrl(Me.uctlController4.nudOffsetIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR5VALUE
+                Case T_ADDRESS_HOLDINGREG.MB_CTR5_VALUE_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController5.ReadValueFromCtrl(Me.uctlController5.nudValue))
 
-                Case T_ADDRESS_HOLDINGREG.CTR5HOLDOFFIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR5_OCCUPANCY_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController5.ReadValueFromCtrl(Me.uctlController5.cbOccupInCtr))
 
-                Case T_ADDRESS_HOLDINGREG.CTR5SUPDISABLEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR5_HOLD_OFF_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController5.ReadValueFromCtrl(Me.uctlController5.cbHoldOffIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR5VALUEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR5_MODE_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController5.ReadValueFromCtrl(Me.uctlController5.cbModeIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR5BASEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR5_BASE_SETPOINT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController5.ReadValueFromCtrl(Me.uctlController5.nudBaseIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR5DEWPOINTIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR5_DEW_POINT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController5.ReadValueFromCtrl(Me.uctlController5.cbDewpointIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR5DELAYIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR5_TRIGGER_LOWERING_DELAY_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController5.ReadValueFromCtrl(Me.uctlController5.nudTriggerLoweringDelayCtr))
 
-                Case T_ADDRESS_HOLDINGREG.CTR5OFFSETIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR5_SETPOINT_ADJUSTMENT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController5.ReadValueFromCtrl(Me.uctlController5.nudOffsetIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR6VALUE
+                Case T_ADDRESS_HOLDINGREG.MB_CTR6_VALUE_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController6.ReadValueFromCtrl(Me.uctlController6.nudValue))
 
-                Case T_ADDRESS_HOLDINGREG.CTR6HOLDOFFIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR6_OCCUPANCY_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController6.ReadValueFromCtrl(Me.uctlController6.cbOccupInCtr))
 
-                Case T_ADDRESS_HOLDINGREG.CTR6SUPDISABLEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR6_HOLD_OFF_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController6.ReadValueFromCtrl(Me.uctlController6.cbHoldOffIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR6VALUEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR6_MODE_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController6.ReadValueFromCtrl(Me.uctlController6.cbModeIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR6BASEIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR6_BASE_SETPOINT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController6.ReadValueFromCtrl(Me.uctlController6.nudBaseIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR6DEWPOINTIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR6_DEW_POINT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController6.ReadValueFromCtrl(Me.uctlController6.cbDewpointIn))
 
-                Case T_ADDRESS_HOLDINGREG.CTR6DELAYIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR6_TRIGGER_LOWERING_DELAY_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController6.ReadValueFromCtrl(Me.uctlController6.nudTriggerLoweringDelayCtr))
 
-                Case T_ADDRESS_HOLDINGREG.CTR6OFFSETIN
+                Case T_ADDRESS_HOLDINGREG.MB_CTR6_SETPOINT_ADJUSTMENT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlController6.ReadValueFromCtrl(Me.uctlController6.nudOffsetIn))
 
                 ' Both menu registers are read from text boxes on the special-button panel rather
                 ' than numeric fields. Whatever ReadValueFromCtrl returns for them is narrowed
                 ' with CUShort like every other register.
-                Case T_ADDRESS_HOLDINGREG.MENULIGHT
+                Case T_ADDRESS_HOLDINGREG.MB_MENU_LIGHT_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlSpecButton1.ReadValueFromCtrl(Me.uctlSpecButton1.txtMenuLight))
-                Case T_ADDRESS_HOLDINGREG.MENUUNIVERSALE
+                Case T_ADDRESS_HOLDINGREG.MB_MENU_UNIVERSAL_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlSpecButton1.ReadValueFromCtrl(Me.uctlSpecButton1.txtMenuUniversal))
 
                 ' The eco symbol and the top bitmap are holding registers here, while the other
                 ' display symbols are plain coils in ReadCoils.
-                Case T_ADDRESS_HOLDINGREG.SYMBECO
+                Case T_ADDRESS_HOLDINGREG.MB_SHOW_ECO_SYMBOL_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbSymbEco))
-                Case T_ADDRESS_HOLDINGREG.TOPBMP
+                Case T_ADDRESS_HOLDINGREG.MB_SHOW_BMP_TOP_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbTopBMP))
-                Case T_ADDRESS_HOLDINGREG.OPERATION_MODEIR
+                Case T_ADDRESS_HOLDINGREG.MB_OPERATION_MODE_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.cbOperationModeIR))
             End Select
         Next
@@ -489,28 +478,28 @@ Partial Public Class ModBusDevDesc
         Dim addr As T_ADDRESS_Coils
         For addr = startAddress To startAddress + numRegisters - 1
             Select Case addr
-                Case T_ADDRESS_Coils.ENBSYMBERR
+                Case T_ADDRESS_Coils.MB_SYMB_FAILURE_IC
                     coilsVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbSymbFailure)
-                Case T_ADDRESS_Coils.ENBSYMBHEAT
+                Case T_ADDRESS_Coils.MB_SYMB_HEAT_IC
                     coilsVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbSymbHeat)
-                Case T_ADDRESS_Coils.ENBSYMBCOOL
+                Case T_ADDRESS_Coils.MB_SYMB_COOL_IC
                     coilsVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbSymbCool)
-                Case T_ADDRESS_Coils.ENBSYMBWINDOW
+                Case T_ADDRESS_Coils.MB_SYMB_WINDOW_IC
                     coilsVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbSymbWindow)
-                Case T_ADDRESS_Coils.ENBSYMBDEWPOINT
+                Case T_ADDRESS_Coils.MB_SYMB_DEWPOINT
                     coilsVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbSymbDewPoint)
                 ' The four lock coils come from four different panels: buttons, occupancy, fan
                 ' coil and common. Changing where a lock is edited means changing the matching
                 ' Case here.
-                Case T_ADDRESS_Coils.LOCKBUTTONS
+                Case T_ADDRESS_Coils.MB_LOCK_BUTTONS_IC
                     coilsVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbLockButtons)
-                Case T_ADDRESS_Coils.LOCKOCCUP
+                Case T_ADDRESS_Coils.MB_LOCK_OCCUPANCY_IC
                     coilsVal(addr - startAddress) = Me.uctlOccupancy1.ReadValueFromCtrl(Me.uctlOccupancy1.cbLockOccup)
-                Case T_ADDRESS_Coils.LOCKFANCOIL
+                Case T_ADDRESS_Coils.MB_LOCK_FAN_COIL_IC
                     coilsVal(addr - startAddress) = Me.uctlFanCoil1.ReadValueFromCtrl(Me.uctlFanCoil1.cbLockFanIn)
-                Case T_ADDRESS_Coils.LOCKSETPOINT
+                Case T_ADDRESS_Coils.MB_LOCK_SETPOINT_IC
                     coilsVal(addr - startAddress) = Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.cbLockSetpoint)
-                Case T_ADDRESS_Coils.SETBACKLIGHT
+                Case T_ADDRESS_Coils.MB_SET_BG_LIGHT_STANDARD
                     coilsVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbSetBgLight)
             End Select
         Next

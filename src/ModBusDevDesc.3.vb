@@ -28,7 +28,7 @@ Partial Public Class ModBusDevDesc
         ' read.
         If poll = True Then
 
-            Me.g_cntrlTmPoll.flgPoll = True
+            g_cntrlTmPoll.flgPoll = True
             Me.sio_readEOGate_RX_Regs(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
 
             If Me.sio_readHoldingRegs(CType(uctlModBusParam1.nudDevAddress.Value, Integer)) = 1 Then
@@ -37,7 +37,7 @@ Partial Public Class ModBusDevDesc
                 frmMain.btRead1.Enabled = False
             End If
         Else
-            Me.g_cntrlTmPoll.flgPoll = False
+            g_cntrlTmPoll.flgPoll = False
             Me.sio_readEOGate_RX_Regs(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
 
             ' A result of 1 leaves Read and Monitor disabled; any other result enables them.
@@ -65,14 +65,14 @@ Partial Public Class ModBusDevDesc
         ' Clearing the flags, counters and block position here means the next StartReadDevice
         ' begins with no pending CRC retry and a fresh block count, instead of resuming a
         ' half-read block.
-        Me.g_crcErrorFlag = False 'evtl. 23.07.2015
-        Me.g_cntrlTmPoll.errorCntr = 0 'evtl. 23.07.2015
-        Me.g_cntrlTmPoll.repeated = 0 ' 28.05.2014
-        Me.g_cntrlTmPoll.flgPoll = False 'evtl. 23.07.2015
-        Me.g_lastReq.cntCharsToRead = 0 'evtl. 14.05.2015
-        Me.g_lastReq.nextAddrToRead = 0 'evtl. 14.05.2015
+        g_crcErrorFlag = False 'evtl. 23.07.2015
+        g_cntrlTmPoll.errorCntr = 0 'evtl. 23.07.2015
+        g_cntrlTmPoll.repeated = 0 ' 28.05.2014
+        g_cntrlTmPoll.flgPoll = False 'evtl. 23.07.2015
+        g_lastReq.cntCharsToRead = 0 'evtl. 14.05.2015
+        g_lastReq.nextAddrToRead = 0 'evtl. 14.05.2015
         ' No case in PollDevice matches REQ_IDLE, so a tick that still arrives sends nothing.
-        Me.g_lastReq.sendState = Me.T_STATE.REQ_IDLE
+        g_lastReq.sendState = T_STATE.REQ_IDLE
 
         uctlModBusParam1.cbOpenComPort.Enabled = True
         Me.EnableAllControls()
@@ -126,11 +126,11 @@ Partial Public Class ModBusDevDesc
         frmMain.cbMonitor.Checked = False 'evtl. 09.03.2016
         frmMain.ProgressBar1.Value = 0 'evtl. 09.03.2016
 
-        Me.g_crcErrorFlag = False 'evtl. 01.08.2015
-        Me.g_cntrlTmWriteValues.errorCntr = 0 'evtl. 23.07.2015
-        Me.g_cntrlTmWriteValues.repeated = 0 ' 28.05.2014
+        g_crcErrorFlag = False 'evtl. 01.08.2015
+        g_cntrlTmWriteValues.errorCntr = 0 'evtl. 23.07.2015
+        g_cntrlTmWriteValues.repeated = 0 ' 28.05.2014
         ' No case in WriteValues matches REQ_IDLE, so a late tick sends nothing.
-        Me.g_lastReq.sendState = Me.T_STATE.REQ_IDLE
+        g_lastReq.sendState = T_STATE.REQ_IDLE
 
         frmMain.btRead1.Enabled = True
 
@@ -196,88 +196,88 @@ Partial Public Class ModBusDevDesc
         ' runs config regs, message regs, holding regs, EOGate RX regs, input regs, config coils,
         ' coils and then stops. Polling cycles through holding regs, EOGate RX regs, input regs
         ' and coils until stopped.
-        If Me.g_crcErrorFlag = False Then    'Kein CRC Fehler aufgetreten
+        If g_crcErrorFlag = False Then    'Kein CRC Fehler aufgetreten
 
-            Select Case Me.g_lastReq.sendState
-                Case Me.T_STATE.REQ_READ_CONFIG_REGS
+            Select Case g_lastReq.sendState
+                Case T_STATE.REQ_READ_CONFIG_REGS
                     If g_lastReq.cntCharsToRead = 0 Then
                         'Configregister sollen gelesen werden
                         Me.sio_readMessageRegs(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToRead
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToRead
                     Else
                         'ConfigParam. sollen gelesen werden
                         Me.sio_readConfigurationParam(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToRead
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToRead
                     End If
 
-                Case Me.T_STATE.REQ_READ_MSG_REGS
+                Case T_STATE.REQ_READ_MSG_REGS
                     'Meldungsregister sollen gelesen werden
                     'oder ConfigParam. sollen gelesen werden
                     If g_lastReq.cntCharsToRead = 0 Then
                         Me.sio_readHoldingRegs(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToRead
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToRead
                     Else
                         Me.sio_readMessageRegs(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToRead
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToRead
                     End If
 
-                Case Me.T_STATE.REQ_READ_HOLDING_REGS
+                Case T_STATE.REQ_READ_HOLDING_REGS
                     'HoldingRegister sollen gelesen werden
                     If g_lastReq.cntCharsToRead = 0 Then
                         Me.sio_readEOGate_RX_Regs(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToRead
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToRead
                     Else
                         Me.sio_readHoldingRegs(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToRead
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToRead
                     End If
 
-                Case Me.T_STATE.REQ_READ_EOGATE_RX_REGS
+                Case T_STATE.REQ_READ_EOGATE_RX_REGS
                     'EOGate_RX_Regs sollen gelesen werden
                     If g_lastReq.cntCharsToRead = 0 Then
                         Me.sio_readInputRegister(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToRead
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToRead
                     Else
                         Me.sio_readEOGate_RX_Regs(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToRead
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToRead
                     End If
 
-                Case Me.T_STATE.REQ_READ_INPUT_REGS
+                Case T_STATE.REQ_READ_INPUT_REGS
                     'InputRegs sollen gelesen werden. Als Ziel kommen die CoilRegister in Frage.
-                    If (0 = Me.g_lastReq.cntCharsToRead) Then
-                        If Me.g_cntrlTmPoll.flgPoll = True Then
+                    If (0 = g_lastReq.cntCharsToRead) Then
+                        If g_cntrlTmPoll.flgPoll = True Then
                             Me.sio_readCoils(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                            frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToRead
+                            frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToRead
                         Else
                             Me.sio_readConfigCoils(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                            frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToRead
+                            frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToRead
                         End If
                     Else
                         'Es wurde bereits ein Daten-Block gelesen. Jetzt soll der nächste gelesen werden
                         Me.sio_readInputRegister(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToRead
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToRead
                     End If
 
-                Case Me.T_STATE.REQ_READ_CONFIG_COILS
+                Case T_STATE.REQ_READ_CONFIG_COILS
                     'Configcoils sollen gelesen werden
                     Me.sio_readCoils(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
 
-                Case Me.T_STATE.REQ_READ_COILS
+                Case T_STATE.REQ_READ_COILS
                     'Coils sollen gelesen werden
                     If g_lastReq.cntCharsToRead = 0 Then
-                        If Me.g_cntrlTmPoll.flgPoll = True Then
+                        If g_cntrlTmPoll.flgPoll = True Then
                             Me.sio_readHoldingRegs(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                            frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToRead
+                            frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToRead
                         Else
                             Me.StopReadDevice()
                         End If
                     Else
                         'Es wurde bereits ein Data-Block gelesen. Jetzt soll der nächste gelesen werden
                         Me.sio_readCoils(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToRead
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToRead
                     End If
             End Select
 
-            Me.g_cntrlTmPoll.repeated = 0
+            g_cntrlTmPoll.repeated = 0
 
         Else      ' Fehler bei Request
 
@@ -285,31 +285,31 @@ Partial Public Class ModBusDevDesc
             ' CRC error. The same request is therefore resent up to six times (repeated 0 to 5),
             ' and the seventh CRC error in a row shows the message and stops reading. errorCntr is
             ' a running total that only StopReadDevice clears.
-            If Me.g_cntrlTmPoll.repeated <= 5 Then
+            If g_cntrlTmPoll.repeated <= 5 Then
 
-                Select Case Me.g_lastReq.sendState
-                    Case Me.T_STATE.REQ_READ_CONFIG_REGS
+                Select Case g_lastReq.sendState
+                    Case T_STATE.REQ_READ_CONFIG_REGS
                         Me.sio_readConfigurationParam(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                    Case Me.T_STATE.REQ_READ_HOLDING_REGS
+                    Case T_STATE.REQ_READ_HOLDING_REGS
                         Me.sio_readHoldingRegs(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                    Case Me.T_STATE.REQ_READ_EOGATE_RX_REGS
+                    Case T_STATE.REQ_READ_EOGATE_RX_REGS
                         Me.sio_readEOGate_RX_Regs(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                    Case Me.T_STATE.REQ_READ_INPUT_REGS
+                    Case T_STATE.REQ_READ_INPUT_REGS
                         Me.sio_readInputRegister(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                    Case Me.T_STATE.REQ_READ_CONFIG_COILS
+                    Case T_STATE.REQ_READ_CONFIG_COILS
                         Me.sio_readConfigCoils(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                    Case Me.T_STATE.REQ_READ_COILS
+                    Case T_STATE.REQ_READ_COILS
                         Me.sio_readCoils(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
                 End Select
 
-                Me.g_cntrlTmPoll.repeated = Me.g_cntrlTmPoll.repeated + 1
+                g_cntrlTmPoll.repeated = g_cntrlTmPoll.repeated + 1
                 ' Clearing the flag after the resend lets the next tick advance normally, unless
                 ' the response to the resend flags a CRC error again.
-                Me.g_crcErrorFlag = False
-                Me.g_cntrlTmPoll.errorCntr = Me.g_cntrlTmPoll.errorCntr + 1
+                g_crcErrorFlag = False
+                g_cntrlTmPoll.errorCntr = g_cntrlTmPoll.errorCntr + 1
 
             Else
-                If Me.g_crcErrorFlag = True Then
+                If g_crcErrorFlag = True Then
                     MsgBox("TM_PollDevice; CRC")
                     Me.StopReadDevice()
                 End If
@@ -330,38 +330,38 @@ Partial Public Class ModBusDevDesc
         frmMain.ProgressBar1.Value = (frmMain.ProgressBar1.Value + 5) Mod 100
         ' Wenn kein Fehler bei der Abarbeitung einer Message anliegt,
         ' dann gehen wir bei der Abarbeitung Byte-weise nach vorne
-        If (Me.g_crcErrorFlag = False) Then
+        If (g_crcErrorFlag = False) Then
 
             'Es ist kein CRC Fehler aufgetreten, daher kann der nächste Teil der Message gesendet werden
-            Select Case Me.g_lastReq.sendState
+            Select Case g_lastReq.sendState
                 ' Config writes run config regs, message regs and config coils, then read the
                 ' device back. Type 1 writes run holding regs, EOGate RX regs and coils, then read
                 ' back.
-                Case Me.T_STATE.REQ_WRITE_CONFIG_REGS
+                Case T_STATE.REQ_WRITE_CONFIG_REGS
                     'Config-Register sollen gesendet werden.
                     '... Meldungs-Register sollen gesendet werden.
-                    If (0 = Me.g_lastReq.cntCharsToWrite) Then
+                    If (0 = g_lastReq.cntCharsToWrite) Then
                         Me.sio_writeMessages(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToWrite
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToWrite
                     Else
                         'Es wurde bereits ein Daten-Block gesendet.
                         Me.sio_writeConfigurationRegs(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToWrite
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToWrite
                     End If
 
-                Case Me.T_STATE.REQ_WRITE_MSG_REGS
-                    If (0 = Me.g_lastReq.cntCharsToWrite) Then
+                Case T_STATE.REQ_WRITE_MSG_REGS
+                    If (0 = g_lastReq.cntCharsToWrite) Then
                         Me.sio_writeConfigCoils(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToWrite
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToWrite
                     Else
                         'Es wurde bereits ein Daten-Block gesendet.
                         'Es wurde ein Meldungsregisterblock gesendet.
                         Me.sio_writeMessages(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToWrite
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToWrite
                     End If
 
-                Case Me.T_STATE.REQ_WRITE_CONFIG_COILS
-                    If (0 = Me.g_lastReq.cntCharsToWrite) Then
+                Case T_STATE.REQ_WRITE_CONFIG_COILS
+                    If (0 = g_lastReq.cntCharsToWrite) Then
 
                         ' StopWriteValues resets sendState to REQ_IDLE and re-enables the
                         ' controls, so it must run before StartReadDevice, which disables them
@@ -372,32 +372,32 @@ Partial Public Class ModBusDevDesc
                         Me.StartReadDevice(False, 2000)
                     Else
                         Me.sio_writeConfigCoils(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToWrite
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToWrite
                     End If
 
-                Case Me.T_STATE.REQ_WRITE_HOLDING_REGS
-                    If (0 = Me.g_lastReq.cntCharsToWrite) Then
+                Case T_STATE.REQ_WRITE_HOLDING_REGS
+                    If (0 = g_lastReq.cntCharsToWrite) Then
                         Me.sio_writeEOGATERX(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToWrite
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToWrite
                     Else
                         ' Es wurde bereits ein Holding-Register gesendet. Jetzt soll der nächste gesendet werden...
                         Me.sio_writeHoldingRegs(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToWrite
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToWrite
                     End If
 
-                Case Me.T_STATE.REQ_WRITE_EOGATE_RX_REGS
-                    If (0 = Me.g_lastReq.cntCharsToWrite) Then
+                Case T_STATE.REQ_WRITE_EOGATE_RX_REGS
+                    If (0 = g_lastReq.cntCharsToWrite) Then
                         Me.sio_writeCoils(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToWrite
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToWrite
                     Else
                         'Es wurde bereits ein EOGATE_RX_Regs-Block gesendet.
                         'Es wurde ein EOGATE_RX_Regs gesendet. Jetzt soll der nächster gesendet werden...
                         Me.sio_writeEOGATERX(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToWrite
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToWrite
                     End If
 
-                Case Me.T_STATE.REQ_WRITE_COILS
-                    If (0 = Me.g_lastReq.cntCharsToWrite) Then
+                Case T_STATE.REQ_WRITE_COILS
+                    If (0 = g_lastReq.cntCharsToWrite) Then
                         'Die Abarbeitung ist beendet.
                         'Es wurde ein Data-Block gesendet.
                         Me.StopWriteValues()
@@ -408,42 +408,42 @@ Partial Public Class ModBusDevDesc
                     Else
                         'Es wurde bereits ein Daten-Block gesendet. Jetzt soll der nächste gesendet werden...
                         Me.sio_writeCoils(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                        frmMain.txtNextAddressDebug.Text = Me.g_lastReq.nextAddrToWrite
+                        frmMain.txtNextAddressDebug.Text = g_lastReq.nextAddrToWrite
                     End If
 
             End Select
 
-            Me.g_cntrlTmWriteValues.repeated = 0    ' 28.05.2014
+            g_cntrlTmWriteValues.repeated = 0    ' 28.05.2014
 
         Else
 
             ' Same limit as in PollDevice: the current write block is resent up to six times, and
             ' the seventh consecutive CRC error aborts the write and shows the message.
-            If Me.g_cntrlTmWriteValues.repeated <= 5 Then
+            If g_cntrlTmWriteValues.repeated <= 5 Then
 
                 ' Es ist ein Fehler bei der Verarbeitung der Message aufgetreten, weil der Slave
                 ' einen CRC Fehler gemeldet hat. Der verursachte CRC Fehler durch zu schnell aufeinander
                 ' folgende Sendeoperationen wird darauf hin zurück gesetzt und es wird versucht den gleichen Befehl
                 ' noch einmal abzusetzen.
-                Select Case Me.g_lastReq.sendState
-                    Case Me.T_STATE.REQ_WRITE_CONFIG_REGS
+                Select Case g_lastReq.sendState
+                    Case T_STATE.REQ_WRITE_CONFIG_REGS
                         Me.sio_writeConfigurationRegs(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                    Case Me.T_STATE.REQ_WRITE_EOGATE_RX_REGS
+                    Case T_STATE.REQ_WRITE_EOGATE_RX_REGS
                         Me.sio_writeEOGATERX(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                    Case Me.T_STATE.REQ_WRITE_HOLDING_REGS
+                    Case T_STATE.REQ_WRITE_HOLDING_REGS
                         Me.sio_writeHoldingRegs(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                    Case Me.T_STATE.REQ_WRITE_CONFIG_COILS
+                    Case T_STATE.REQ_WRITE_CONFIG_COILS
                         Me.sio_writeConfigCoils(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
-                    Case Me.T_STATE.REQ_WRITE_COILS
+                    Case T_STATE.REQ_WRITE_COILS
                         Me.sio_writeCoils(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
                 End Select
 
-                Me.g_cntrlTmWriteValues.repeated = Me.g_cntrlTmWriteValues.repeated + 1 ' 23.4.
-                Me.g_crcErrorFlag = False
-                Me.g_cntrlTmWriteValues.errorCntr = Me.g_cntrlTmWriteValues.errorCntr + 1 'evtl. 23.07.2015
+                g_cntrlTmWriteValues.repeated = g_cntrlTmWriteValues.repeated + 1 ' 23.4.
+                g_crcErrorFlag = False
+                g_cntrlTmWriteValues.errorCntr = g_cntrlTmWriteValues.errorCntr + 1 'evtl. 23.07.2015
 
             Else
-                If Me.g_crcErrorFlag = True Then
+                If g_crcErrorFlag = True Then
                     'Hier sollte der Sendeblock im Fehlerfall genauer untersucht werden
                     MsgBox("TM_WriteValues; CRC")
                     Me.StopWriteValues()

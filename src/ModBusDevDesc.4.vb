@@ -450,8 +450,8 @@ Partial Public Class ModBusDevDesc
             End If
             subTreeNode.Name = "EOGatewayTXChannel10"
 
-            'treeview darf nicht auf editieren gestellt sein
-            frmMain.tvTopics.SelectedNode.Name = "Common"
+            ' Selects the top-level node named "Common", so the Common page is shown first.
+            frmMain.tvTopics.SelectedNode = frmMain.tvTopics.Nodes("Common")
             ' Gives the tree view input focus so the user can move through topics with the
             ' keyboard straight away.
             frmMain.tvTopics.Select()

@@ -409,23 +409,23 @@ Partial Public Class ModBusDevDesc
     Public Function AnalyzeResponse(ByVal startAddress As Integer, ByVal numRegisters As Integer, ByVal mode As Integer, ByRef rcvBuf() As UShort) As Boolean
         ' A mode that matches no case is dropped: no handler runs and no page changes.
         Select Case mode
-            ' mode is an Integer compared with Modbus.BlockType members, so the caller must pass
+            ' mode is an Integer compared with T_REGISTER_ENUM members, so the caller must pass
             ' the enum's numeric value.
-            Case Modbus.BlockType.CONFIGREG
+            Case T_REGISTER_ENUM.CONFIGREGS
                 ' startAddress, numRegisters and rcvBuf go to the handler unchanged. Nothing here
                 ' checks that rcvBuf holds numRegisters values.
                 AnalyzeConfiguration(startAddress, numRegisters, rcvBuf)
-            Case Modbus.BlockType.MESSAGESREG
+            Case T_REGISTER_ENUM.MESSAGES
                 AnalyzeMessages(startAddress, numRegisters, rcvBuf)
-            Case Modbus.BlockType.HOLDINGREG
+            Case T_REGISTER_ENUM.HOLDINGREGS
                 AnalyzeHolding(startAddress, numRegisters, rcvBuf)
-            Case Modbus.BlockType.INPUTREG
+            Case T_REGISTER_ENUM.INPUTREGS
                 AnalyzeInputReg(startAddress, numRegisters, rcvBuf)
-            Case Modbus.BlockType.CONFIGCOILS
+            Case T_REGISTER_ENUM.CONFIGCOILS
                 AnalyzeConfigCoils(startAddress, numRegisters, rcvBuf)
-            Case Modbus.BlockType.CoilS
+            Case T_REGISTER_ENUM.COILS
                 AnalyzeCoils(startAddress, numRegisters, rcvBuf)
-            Case Modbus.BlockType.EOGATE_RX
+            Case T_REGISTER_ENUM.EOGATERXREGS
                 AnalyzeEOGATE_RX_Reg(startAddress, numRegisters, rcvBuf)
         End Select
         Return True

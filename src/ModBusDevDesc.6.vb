@@ -54,8 +54,8 @@ Partial Class ModBusDevDesc
     Public Sub AnalyzeConfigCoils(ByVal startAddress As T_ADDRESS_CONFIGCOILS, ByVal numRegisters As Integer, ByRef rcvBuf As UShort())
         ' Coils arrive one per array element. Element cnt - startAddress holds the state of coil
         ' cnt, so the caller must unpack the coil bits into separate elements before this call.
-        ' Example: a read of 5 coils starting at CNF_SHOW_TEMP uses rcvBuf(0) to rcvBuf(4), and
-        ' rcvBuf(0) is CNF_SHOW_TEMP.
+        ' Example: a read of 5 coils starting at MB_SHOW_TEMP_CC uses rcvBuf(0) to rcvBuf(4), and
+        ' rcvBuf(0) is MB_SHOW_TEMP_CC.
         For cnt As Integer = startAddress To startAddress + numRegisters - 1
             ' Addresses with no Case are skipped, so one read may span gaps in the coil map.
             ' Select Case runs only the first Case whose value matches. If two enum members ever
@@ -63,152 +63,152 @@ Partial Class ModBusDevDesc
             Select Case cnt
                 '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                 ''''' TAB Common
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_TEMP
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_TEMP_CC
                     Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbShowTemp, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_HUMID
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_HUMI_CC
                     Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbShowHumid, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_TEMP_RESOLUTION
+                Case T_ADDRESS_CONFIGCOILS.MB_TEMPERATURE_RESOLUTION_CC
                     Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbTempResolution, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_HUMID_RESOL
+                Case T_ADDRESS_CONFIGCOILS.MB_HUMIDITY_RESOLUTION_CC
                     Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbHumidResolution, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_ENABLE_DEVICE
+                Case T_ADDRESS_CONFIGCOILS.MB_BUTTON_ENABLE_DEV_CC
                     Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbEnableDevice, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_ENABLE_UNIT_OF_TEMPERATURE
+                Case T_ADDRESS_CONFIGCOILS.MB_TEMPERATURE_UNIT_CC
                     Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbUnitTemperature, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB FAN-COIL
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_STAGE_FANCOIL
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_FAN_STAGE_RESET_CC
                     Me.uctlFanCoil1.WriteValueToCtrl(Me.uctlFanCoil1.cbShowFan, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB OCCUPANCY
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_OCCUPANCY
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_OCCUPANCY_RESET_CC
                     Me.uctlOccupancy1.WriteValueToCtrl(Me.uctlOccupancy1.cbShowOccup, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB LCD
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_LINE_A
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_LINE_A_CC
                     Me.uctlLCD1.WriteValueToCtrl(Me.uctlLCD1.cbShowLineA, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_LINE_B
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_LINE_B_CC
                     Me.uctlLCD1.WriteValueToCtrl(Me.uctlLCD1.cbShowLineB, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_LINE_C
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_LINE_C_CC
                     Me.uctlLCD1.WriteValueToCtrl(Me.uctlLCD1.cbShowLineC, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_LINE_D
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_LINE_D_CC
                     Me.uctlLCD1.WriteValueToCtrl(Me.uctlLCD1.cbShowLineD, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_LINE_E
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_LINE_E_CC
                     Me.uctlLCD1.WriteValueToCtrl(Me.uctlLCD1.cbShowLineE, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_STAGE_AUTO
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_AUTO_FAN_STAGE_CC
                     ' This coil fills the fan-coil tab although it sits among the LCD line coils.
                     ' Cases match by value, not by position in the list, so where a Case sits only
                     ' matters if enum values collide.
                     Me.uctlFanCoil1.WriteValueToCtrl(Me.uctlFanCoil1.cbShowStageAuto, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB EXTERN VALUES 1
-                Case T_ADDRESS_CONFIGCOILS.CNF_RES_BVALUE1
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_EXT_VALUE1_CC
                     Me.uctlExtValue1.WriteValueToCtrl(Me.uctlExtValue1.cbResolution, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_ENABLE_DIS_BVAL1
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EXT_VALUE1_CC
                     Me.uctlExtValue1.WriteValueToCtrl(Me.uctlExtValue1.cbShowDisplay, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB EXTERN VALUES 2
-                Case T_ADDRESS_CONFIGCOILS.CNF_RES_BVALUE2
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_EXT_VALUE2_CC
                     Me.uctlExtValue2.WriteValueToCtrl(Me.uctlExtValue2.cbResolution, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_ENABLE_DIS_BVAL2
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EXT_VALUE2_CC
                     Me.uctlExtValue2.WriteValueToCtrl(Me.uctlExtValue2.cbShowDisplay, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB EXTERN VALUES 3
-                Case T_ADDRESS_CONFIGCOILS.CNF_RES_BVALUE3
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_EXT_VALUE3_CC
                     Me.uctlExtValue3.WriteValueToCtrl(Me.uctlExtValue3.cbResolution, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_ENABLE_DIS_BVAL3
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EXT_VALUE3_CC
                     Me.uctlExtValue3.WriteValueToCtrl(Me.uctlExtValue3.cbShowDisplay, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB EXTERN VALUES 4
-                Case T_ADDRESS_CONFIGCOILS.CNF_RES_BVALUE4
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_EXT_VALUE4_CC
                     Me.uctlExtValue4.WriteValueToCtrl(Me.uctlExtValue4.cbResolution, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_ENABLE_DIS_BVAL_4
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EXT_VALUE4_CC
                     Me.uctlExtValue4.WriteValueToCtrl(Me.uctlExtValue4.cbShowDisplay, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB EXTERN VALUES 5
-                Case T_ADDRESS_CONFIGCOILS.CNF_RES_BVALUE5
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_EXT_VALUE5_CC
                     Me.uctlExtValue5.WriteValueToCtrl(Me.uctlExtValue5.cbResolution, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_ENABLE_DIS_BVAL5
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EXT_VALUE5_CC
                     Me.uctlExtValue5.WriteValueToCtrl(Me.uctlExtValue5.cbShowDisplay, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB EXTERN VALUES 6
-                Case T_ADDRESS_CONFIGCOILS.CNF_RES_BVALUE6
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_EXT_VALUE6_CC
                     Me.uctlExtValue6.WriteValueToCtrl(Me.uctlExtValue6.cbResolution, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_ENABLE_DIS_BVAL6
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EXT_VALUE6_CC
                     Me.uctlExtValue6.WriteValueToCtrl(Me.uctlExtValue6.cbShowDisplay, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINTS
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 1
-                Case T_ADDRESS_CONFIGCOILS.CNF_RES_SETPOINT1
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_SETP1_CC
                     ' Each setpoint tab gets four coils: resolution, modify, effective display and
                     ' offset display. The six blocks differ only in the enum suffix and the target
                     ' control. Keep them in step when one changes.
                     Me.uctlSetpoint1.WriteValueToCtrl(Me.uctlSetpoint1.cbResolutionStp, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_MODIF_UP_SETP1
+                Case T_ADDRESS_CONFIGCOILS.MB_MODIFY_SETP1_CC
                     Me.uctlSetpoint1.WriteValueToCtrl(Me.uctlSetpoint1.cbModify, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_EFFEC_SETP1
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EFF_SETP1_CC
                     Me.uctlSetpoint1.WriteValueToCtrl(Me.uctlSetpoint1.cbShowEffective, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_OFSET_SETP1
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_OFFS_SETP1_CC
                     Me.uctlSetpoint1.WriteValueToCtrl(Me.uctlSetpoint1.cbShowOffset, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 2
-                Case T_ADDRESS_CONFIGCOILS.CNF_RES_SETPOINT2
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_SETP2_CC
                     Me.uctlSetpoint2.WriteValueToCtrl(Me.uctlSetpoint2.cbResolutionStp, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_MODIF_UP_SETP2
+                Case T_ADDRESS_CONFIGCOILS.MB_MODIFY_SETP2_CC
                     Me.uctlSetpoint2.WriteValueToCtrl(Me.uctlSetpoint2.cbModify, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_EFFEC_SETP2
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EFF_SETP2_CC
                     Me.uctlSetpoint2.WriteValueToCtrl(Me.uctlSetpoint2.cbShowEffective, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_OFSET_SETP2
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_OFFS_SETP2_CC
                     Me.uctlSetpoint2.WriteValueToCtrl(Me.uctlSetpoint2.cbShowOffset, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 3
-                Case T_ADDRESS_CONFIGCOILS.CNF_RES_SETPOINT3
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_SETP3_CC
                     Me.uctlSetpoint3.WriteValueToCtrl(Me.uctlSetpoint3.cbResolutionStp, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_MODIF_UP_SETP3
+                Case T_ADDRESS_CONFIGCOILS.MB_MODIFY_SETP3_CC
                     Me.uctlSetpoint3.WriteValueToCtrl(Me.uctlSetpoint3.cbModify, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_EFFEC_SETP3
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EFF_SETP3_CC
                     Me.uctlSetpoint3.WriteValueToCtrl(Me.uctlSetpoint3.cbShowEffective, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_OFSET_SETP3
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_OFFS_SETP3_CC
                     Me.uctlSetpoint3.WriteValueToCtrl(Me.uctlSetpoint3.cbShowOffset, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 4
-                Case T_ADDRESS_CONFIGCOILS.CNF_RES_SETPOINT4
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_SETP4_CC
                     Me.uctlSetpoint4.WriteValueToCtrl(Me.uctlSetpoint4.cbResolutionStp, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_MODIF_UP_SETP4
+                Case T_ADDRESS_CONFIGCOILS.MB_MODIFY_SETP4_CC
                     Me.uctlSetpoint4.WriteValueToCtrl(Me.uctlSetpoint4.cbModify, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_EFFEC_SETP4
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EFF_SETP4_CC
                     Me.uctlSetpoint4.WriteValueToCtrl(Me.uctlSetpoint4.cbShowEffective, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_OFSET_SETP4
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_OFFS_SETP4_CC
                     Me.uctlSetpoint4.WriteValueToCtrl(Me.uctlSetpoint4.cbShowOffset, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 5
-                Case T_ADDRESS_CONFIGCOILS.CNF_RES_SETPOINT5
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_SETP5_CC
                     Me.uctlSetpoint5.WriteValueToCtrl(Me.uctlSetpoint5.cbResolutionStp, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_MODIF_UP_SETP5
+                Case T_ADDRESS_CONFIGCOILS.MB_MODIFY_SETP5_CC
                     Me.uctlSetpoint5.WriteValueToCtrl(Me.uctlSetpoint5.cbModify, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_EFFEC_SETP5
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EFF_SETP5_CC
                     Me.uctlSetpoint5.WriteValueToCtrl(Me.uctlSetpoint5.cbShowEffective, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_OFSET_SETP5
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_OFFS_SETP5_CC
                     Me.uctlSetpoint5.WriteValueToCtrl(Me.uctlSetpoint5.cbShowOffset, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 6
-                Case T_ADDRESS_CONFIGCOILS.CNF_RES_SETPOINT6
+                Case T_ADDRESS_CONFIGCOILS.MB_RESOLUTION_SETP6_CC
                     Me.uctlSetpoint6.WriteValueToCtrl(Me.uctlSetpoint6.cbResolutionStp, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_MODIF_UP_SETP6
+                Case T_ADDRESS_CONFIGCOILS.MB_MODIFY_SETP6_CC
                     Me.uctlSetpoint6.WriteValueToCtrl(Me.uctlSetpoint6.cbModify, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_EFFEC_SETP6
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_EFF_SETP6_CC
                     Me.uctlSetpoint6.WriteValueToCtrl(Me.uctlSetpoint6.cbShowEffective, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_OFSET_SETP6
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_OFFS_SETP6_CC
                     Me.uctlSetpoint6.WriteValueToCtrl(Me.uctlSetpoint6.cbShowOffset, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB COMMON
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_IND_MEAS
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_INDEX_CC
                     ' These two coils go to the common tab even though they are listed after the
                     ' setpoints. The order of Cases has no effect on which control receives a
                     ' value.
                     Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbShowIndex, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_CONFIGCOILS.CNF_SHOW_IND_MEAS0
+                Case T_ADDRESS_CONFIGCOILS.MB_SHOW_INDEX0_CC
                     Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbShowIndex0, rcvBuf(cnt - startAddress))
             End Select
         Next
@@ -226,235 +226,232 @@ Partial Class ModBusDevDesc
             Select Case cnt
                 '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                 ''''' TAB Common
-                Case T_ADDRESS_HOLDINGREG.CNF_SECOND
+                Case T_ADDRESS_HOLDINGREG.MB_SECONDS_IR
                     ' The clock is written one register per field, each value passed through as
                     ' received. This method does no range check and does not check that day, month
                     ' and year agree.
                     Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.nudSecond, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_MINUTE
+                Case T_ADDRESS_HOLDINGREG.MB_MINUTES_IR
                     Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.nudMinute, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_HOUR
+                Case T_ADDRESS_HOLDINGREG.MB_HOURS_IR
                     Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.nudHour, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_DAY
+                Case T_ADDRESS_HOLDINGREG.MB_DAYS_IR
                     Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.nudDay, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_MONTH
+                Case T_ADDRESS_HOLDINGREG.MB_MONTHS_IR
                     Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.nudMonth, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_YEAR
+                Case T_ADDRESS_HOLDINGREG.MB_YEARS_IR
                     Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.nudYear, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_STAGE_FANCOIL_IN
+                Case T_ADDRESS_HOLDINGREG.MB_FAN_COIL_STAGE_IR
                     ' The fan-coil stage input and the occupancy inputs sit in the common part of
                     ' the holding map, not in a block of their own. They are filled by whichever
                     ' read covers those addresses.
                     Me.uctlFanCoil1.WriteValueToCtrl(Me.uctlFanCoil1.cbStageIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_OCCUPL_AUTO
+                Case T_ADDRESS_HOLDINGREG.MB_OCCUPANCY_IR
                     Me.uctlOccupancy1.WriteValueToCtrl(Me.uctlOccupancy1.cbOccupIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_TRIG_LOWER_DEL
+                Case T_ADDRESS_HOLDINGREG.MB_OCCUPANCY_DELAY_IR
                     Me.uctlOccupancy1.WriteValueToCtrl(Me.uctlOccupancy1.nudTriggerLoweringDelay, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_SHOW_SMS_LCD
+                Case T_ADDRESS_HOLDINGREG.MB_MESSAGE_NR_IR
                     ' The messages control's WriteValueToCtrl takes a position argument. 0 is
                     ' passed here because this flag is a single holding register, not part of a
                     ' seven-register text block from AnalyzeMessages.
                     Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.cbShowMessage, rcvBuf(cnt - startAddress), 0)
-                Case T_ADDRESS_HOLDINGREG.CNF_EXT_TEMP
+                Case T_ADDRESS_HOLDINGREG.MB_EXT_TEMPERATURE_IR
                     Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.nudExtTemp, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_EXT_HUMID
+                Case T_ADDRESS_HOLDINGREG.MB_EXT_HUMIDITY_IR
                     Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.nudExtHumid, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_BVALUE_INSTALLER_MENU
-                    ' CNF_BVALUE_INSTALLER_MENU feeds txtMenuLight and CNF_SPEC_VALUE_INST_MENU
-                    ' feeds txtMenuUniversal. The enum names and control names do not correspond
-                    ' word for word, so keep this pairing when renaming either side.
+                Case T_ADDRESS_HOLDINGREG.MB_MENU_LIGHT_IR
                     Me.uctlSpecButton1.WriteValueToCtrl(Me.uctlSpecButton1.txtMenuLight, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_SPEC_VALUE_INST_MENU
+                Case T_ADDRESS_HOLDINGREG.MB_MENU_UNIVERSAL_IR
                     Me.uctlSpecButton1.WriteValueToCtrl(Me.uctlSpecButton1.txtMenuUniversal, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB EXTERN VALUES 1
-                Case T_ADDRESS_HOLDINGREG.CNF_BVALUE1_IN
+                Case T_ADDRESS_HOLDINGREG.MB_VALUE1_IR
                     ' Each external value tab gets its input register here. Its resolution and
                     ' display flags come from the coil handler.
                     Me.uctlExtValue1.WriteValueToCtrl(Me.uctlExtValue1.nudBExtValIn, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB EXTERN VALUES 2
-                Case T_ADDRESS_HOLDINGREG.CNF_BVALUE2_IN
+                Case T_ADDRESS_HOLDINGREG.MB_VALUE2_IR
                     Me.uctlExtValue2.WriteValueToCtrl(Me.uctlExtValue2.nudBExtValIn, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB EXTERN VALUES 3
-                Case T_ADDRESS_HOLDINGREG.CNF_BVALUE3_IN
+                Case T_ADDRESS_HOLDINGREG.MB_VALUE3_IR
                     Me.uctlExtValue3.WriteValueToCtrl(Me.uctlExtValue3.nudBExtValIn, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB EXTERN VALUES 4
-                Case T_ADDRESS_HOLDINGREG.CNF_BVALUE4_IN
+                Case T_ADDRESS_HOLDINGREG.MB_VALUE4_IR
                     Me.uctlExtValue4.WriteValueToCtrl(Me.uctlExtValue4.nudBExtValIn, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB EXTERN VALUES 5
-                Case T_ADDRESS_HOLDINGREG.CNF_BVALUE5_IN
+                Case T_ADDRESS_HOLDINGREG.MB_VALUE5_IR
                     Me.uctlExtValue5.WriteValueToCtrl(Me.uctlExtValue5.nudBExtValIn, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB EXTERN VALUES 6
-                Case T_ADDRESS_HOLDINGREG.CNF_BVALUE6_IN
+                Case T_ADDRESS_HOLDINGREG.MB_VALUE6_IR
                     Me.uctlExtValue6.WriteValueToCtrl(Me.uctlExtValue6.nudBExtValIn, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINTS
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 1
-                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETPOINT1_in
+                Case T_ADDRESS_HOLDINGREG.MB_SETP1_OS_IR
                     ' Each setpoint tab takes an offset register and a base register here. The
                     ' resolution and display flags for the same tab come from AnalyzeConfigCoils,
                     ' so a tab is complete only after both reads have been analyzed.
                     Me.uctlSetpoint1.WriteValueToCtrl(Me.uctlSetpoint1.nudOffsetInput, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETPOINT1_in
+                Case T_ADDRESS_HOLDINGREG.MB_BASE1_SETP_IR
                     Me.uctlSetpoint1.WriteValueToCtrl(Me.uctlSetpoint1.nudBaseInput, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 2
-                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETPOINT2_in
+                Case T_ADDRESS_HOLDINGREG.MB_SETP2_OS_IR
                     Me.uctlSetpoint2.WriteValueToCtrl(Me.uctlSetpoint2.nudOffsetInput, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETPOINT2_in
+                Case T_ADDRESS_HOLDINGREG.MB_BASE2_SETP_IR
                     Me.uctlSetpoint2.WriteValueToCtrl(Me.uctlSetpoint2.nudBaseInput, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 3
-                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETPOINT3_in
+                Case T_ADDRESS_HOLDINGREG.MB_SETP3_OS_IR
                     Me.uctlSetpoint3.WriteValueToCtrl(Me.uctlSetpoint3.nudOffsetInput, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETPOINT3_in
+                Case T_ADDRESS_HOLDINGREG.MB_BASE3_SETP_IR
                     Me.uctlSetpoint3.WriteValueToCtrl(Me.uctlSetpoint3.nudBaseInput, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 4
-                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETPOINT4_in
+                Case T_ADDRESS_HOLDINGREG.MB_SETP4_OS_IR
                     Me.uctlSetpoint4.WriteValueToCtrl(Me.uctlSetpoint4.nudOffsetInput, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETPOINT4_in
+                Case T_ADDRESS_HOLDINGREG.MB_BASE4_SETP_IR
                     Me.uctlSetpoint4.WriteValueToCtrl(Me.uctlSetpoint4.nudBaseInput, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 5
-                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETPOINT5_in
+                Case T_ADDRESS_HOLDINGREG.MB_SETP5_OS_IR
                     Me.uctlSetpoint5.WriteValueToCtrl(Me.uctlSetpoint5.nudOffsetInput, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETPOINT5_in
+                Case T_ADDRESS_HOLDINGREG.MB_BASE5_SETP_IR
                     Me.uctlSetpoint5.WriteValueToCtrl(Me.uctlSetpoint5.nudBaseInput, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 6
-                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETPOINT6_in
+                Case T_ADDRESS_HOLDINGREG.MB_SETP6_OS_IR
                     Me.uctlSetpoint6.WriteValueToCtrl(Me.uctlSetpoint6.nudOffsetInput, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETPOINT6_in
+                Case T_ADDRESS_HOLDINGREG.MB_BASE6_SETP_IR
                     Me.uctlSetpoint6.WriteValueToCtrl(Me.uctlSetpoint6.nudBaseInput, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 7
-                Case T_ADDRESS_HOLDINGREG.CNF_VALUE_CTR_VALUE1
+                Case T_ADDRESS_HOLDINGREG.MB_CTR1_VALUE_IR
                     ' The blocks headed TAB SETPOINT 7 to 12 fill uctlController1 to
                     ' uctlController6, eight registers each. Setpoint tabs 1 to 6 are the
                     ' uctlSetpoint controls above. When adding a register to one controller block,
                     ' add it to all six with the matching suffix.
                     Me.uctlController1.WriteValueToCtrl(Me.uctlController1.nudValue, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_OCCUP_CONTR_1
+                Case T_ADDRESS_HOLDINGREG.MB_CTR1_OCCUPANCY_IR
                     Me.uctlController1.WriteValueToCtrl(Me.uctlController1.cbOccupInCtr, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_HOLD_OFF_CTR_1
+                Case T_ADDRESS_HOLDINGREG.MB_CTR1_HOLD_OFF_IR
                     Me.uctlController1.WriteValueToCtrl(Me.uctlController1.cbHoldOffIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_MODE_SETP1_CTR
+                Case T_ADDRESS_HOLDINGREG.MB_CTR1_MODE_IR
                     Me.uctlController1.WriteValueToCtrl(Me.uctlController1.cbModeIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETP_1_CONT
+                Case T_ADDRESS_HOLDINGREG.MB_CTR1_BASE_SETPOINT_IR
                     Me.uctlController1.WriteValueToCtrl(Me.uctlController1.nudBaseIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_DEWPOINT1_CTR_1
+                Case T_ADDRESS_HOLDINGREG.MB_CTR1_DEW_POINT_IR
                     Me.uctlController1.WriteValueToCtrl(Me.uctlController1.cbDewpointIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_TRIG_LOW_DEL_CTR_1
+                Case T_ADDRESS_HOLDINGREG.MB_CTR1_TRIGGER_LOWERING_DELAY_IR
                     Me.uctlController1.WriteValueToCtrl(Me.uctlController1.nudTriggerLoweringDelayCtr, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETP_1_CONT
+                Case T_ADDRESS_HOLDINGREG.MB_CTR1_SETPOINT_ADJUSTMENT_IR
                     Me.uctlController1.WriteValueToCtrl(Me.uctlController1.nudOffsetIn, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 8
-                Case T_ADDRESS_HOLDINGREG.CNF_VALUE_CTR_VALUE2
+                Case T_ADDRESS_HOLDINGREG.MB_CTR2_VALUE_IR
                     Me.uctlController2.WriteValueToCtrl(Me.uctlController2.nudValue, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_OCCUP_CONTR_2
+                Case T_ADDRESS_HOLDINGREG.MB_CTR2_OCCUPANCY_IR
                     Me.uctlController2.WriteValueToCtrl(Me.uctlController2.cbOccupInCtr, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_HOLD_OFF_CTR_2
+                Case T_ADDRESS_HOLDINGREG.MB_CTR2_HOLD_OFF_IR
                     Me.uctlController2.WriteValueToCtrl(Me.uctlController2.cbHoldOffIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_MODE_SETP2_CTR
+                Case T_ADDRESS_HOLDINGREG.MB_CTR2_MODE_IR
                     Me.uctlController2.WriteValueToCtrl(Me.uctlController2.cbModeIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETP_2_CONT
+                Case T_ADDRESS_HOLDINGREG.MB_CTR2_BASE_SETPOINT_IR
                     Me.uctlController2.WriteValueToCtrl(Me.uctlController2.nudBaseIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_DEWPOINT1_CTR_2
+                Case T_ADDRESS_HOLDINGREG.MB_CTR2_DEW_POINT_IR
                     Me.uctlController2.WriteValueToCtrl(Me.uctlController2.cbDewpointIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_TRIG_LOW_DEL_CTR_2
+                Case T_ADDRESS_HOLDINGREG.MB_CTR2_TRIGGER_LOWERING_DELAY_IR
                     Me.uctlController2.WriteValueToCtrl(Me.uctlController2.nudTriggerLoweringDelayCtr, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETP_2_CONT
+                Case T_ADDRESS_HOLDINGREG.MB_CTR2_SETPOINT_ADJUSTMENT_IR
                     Me.uctlController2.WriteValueToCtrl(Me.uctlController2.nudOffsetIn, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 9
-                Case T_ADDRESS_HOLDINGREG.CNF_VALUE_CTR_VALUE3
+                Case T_ADDRESS_HOLDINGREG.MB_CTR3_VALUE_IR
                     Me.uctlController3.WriteValueToCtrl(Me.uctlController3.nudValue, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_OCCUP_CONTR_3
+                Case T_ADDRESS_HOLDINGREG.MB_CTR3_OCCUPANCY_IR
                     Me.uctlController3.WriteValueToCtrl(Me.uctlController3.cbOccupInCtr, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_HOLD_OFF_CTR_3
+                Case T_ADDRESS_HOLDINGREG.MB_CTR3_HOLD_OFF_IR
                     Me.uctlController3.WriteValueToCtrl(Me.uctlController3.cbHoldOffIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_MODE_SETP3_CTR
+                Case T_ADDRESS_HOLDINGREG.MB_CTR3_MODE_IR
                     Me.uctlController3.WriteValueToCtrl(Me.uctlController3.cbModeIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETP_3_CONT
+                Case T_ADDRESS_HOLDINGREG.MB_CTR3_BASE_SETPOINT_IR
                     Me.uctlController3.WriteValueToCtrl(Me.uctlController3.nudBaseIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_DEWPOINT1_CTR_3
+                Case T_ADDRESS_HOLDINGREG.MB_CTR3_DEW_POINT_IR
                     Me.uctlController3.WriteValueToCtrl(Me.uctlController3.cbDewpointIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_TRIG_LOW_DEL_CTR_3
+                Case T_ADDRESS_HOLDINGREG.MB_CTR3_TRIGGER_LOWERING_DELAY_IR
                     Me.uctlController3.WriteValueToCtrl(Me.uctlController3.nudTriggerLoweringDelayCtr, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETP_3_CONT
+                Case T_ADDRESS_HOLDINGREG.MB_CTR3_SETPOINT_ADJUSTMENT_IR
                     Me.uctlController3.WriteValueToCtrl(Me.uctlController3.nudOffsetIn, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 10
-                Case T_ADDRESS_HOLDINGREG.CNF_VALUE_CTR_VALUE4
+                Case T_ADDRESS_HOLDINGREG.MB_CTR4_VALUE_IR
                     Me.uctlController4.WriteValueToCtrl(Me.uctlController4.nudValue, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_OCCUP_CONTR_4
+                Case T_ADDRESS_HOLDINGREG.MB_CTR4_OCCUPANCY_IR
                     Me.uctlController4.WriteValueToCtrl(Me.uctlController4.cbOccupInCtr, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_HOLD_OFF_CTR_4
+                Case T_ADDRESS_HOLDINGREG.MB_CTR4_HOLD_OFF_IR
                     Me.uctlController4.WriteValueToCtrl(Me.uctlController4.cbHoldOffIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_MODE_SETP4_CTR
+                Case T_ADDRESS_HOLDINGREG.MB_CTR4_MODE_IR
                     Me.uctlController4.WriteValueToCtrl(Me.uctlController4.cbModeIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETP_4_CONT
+                Case T_ADDRESS_HOLDINGREG.MB_CTR4_BASE_SETPOINT_IR
                     Me.uctlController4.WriteValueToCtrl(Me.uctlController4.nudBaseIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_DEWPOINT1_CTR_4
+                Case T_ADDRESS_HOLDINGREG.MB_CTR4_DEW_POINT_IR
                     Me.uctlController4.WriteValueToCtrl(Me.uctlController4.cbDewpointIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_TRIG_LOW_DEL_CTR_4
+                Case T_ADDRESS_HOLDINGREG.MB_CTR4_TRIGGER_LOWERING_DELAY_IR
                     Me.uctlController4.WriteValueToCtrl(Me.uctlController4.nudTriggerLoweringDelayCtr, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETP_4_CONT
+                Case T_ADDRESS_HOLDINGREG.MB_CTR4_SETPOINT_ADJUSTMENT_IR
                     Me.uctlController4.WriteValueToCtrl(Me.uctlController4.nudOffsetIn, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 11
-                Case T_ADDRESS_HOLDINGREG.CNF_VALUE_CTR_VALUE5
+                Case T_ADDRESS_HOLDINGREG.MB_CTR5_VALUE_IR
                     Me.uctlController5.WriteValueToCtrl(Me.uctlController5.nudValue, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_OCCUP_CONTR_5
+                Case T_ADDRESS_HOLDINGREG.MB_CTR5_OCCUPANCY_IR
                     Me.uctlController5.WriteValueToCtrl(Me.uctlController5.cbOccupInCtr, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_HOLD_OFF_CTR_5
+                Case T_ADDRESS_HOLDINGREG.MB_CTR5_HOLD_OFF_IR
                     Me.uctlController5.WriteValueToCtrl(Me.uctlController5.cbHoldOffIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_MODE_SETP5_CTR
+                Case T_ADDRESS_HOLDINGREG.MB_CTR5_MODE_IR
                     Me.uctlController5.WriteValueToCtrl(Me.uctlController5.cbModeIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETP_5_CONT
+                Case T_ADDRESS_HOLDINGREG.MB_CTR5_BASE_SETPOINT_IR
                     Me.uctlController5.WriteValueToCtrl(Me.uctlController5.nudBaseIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_DEWPOINT1_CTR_5
+                Case T_ADDRESS_HOLDINGREG.MB_CTR5_DEW_POINT_IR
                     Me.uctlController5.WriteValueToCtrl(Me.uctlController5.cbDewpointIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_TRIG_LOW_DEL_CTR_5
+                Case T_ADDRESS_HOLDINGREG.MB_CTR5_TRIGGER_LOWERING_DELAY_IR
                     Me.uctlController5.WriteValueToCtrl(Me.uctlController5.nudTriggerLoweringDelayCtr, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETP_5_CONT
+                Case T_ADDRESS_HOLDINGREG.MB_CTR5_SETPOINT_ADJUSTMENT_IR
                     Me.uctlController5.WriteValueToCtrl(Me.uctlController5.nudOffsetIn, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' TAB SETPOINT 12
-                Case T_ADDRESS_HOLDINGREG.CNF_VALUE_CTR_VALUE6
+                Case T_ADDRESS_HOLDINGREG.MB_CTR6_VALUE_IR
                     Me.uctlController6.WriteValueToCtrl(Me.uctlController6.nudValue, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_OCCUP_CONTR_6
+                Case T_ADDRESS_HOLDINGREG.MB_CTR6_OCCUPANCY_IR
                     Me.uctlController6.WriteValueToCtrl(Me.uctlController6.cbOccupInCtr, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_HOLD_OFF_CTR_6
+                Case T_ADDRESS_HOLDINGREG.MB_CTR6_HOLD_OFF_IR
                     Me.uctlController6.WriteValueToCtrl(Me.uctlController6.cbHoldOffIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_MODE_SETP6_CTR
+                Case T_ADDRESS_HOLDINGREG.MB_CTR6_MODE_IR
                     Me.uctlController6.WriteValueToCtrl(Me.uctlController6.cbModeIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_BASE_SETP_6_CONT
+                Case T_ADDRESS_HOLDINGREG.MB_CTR6_BASE_SETPOINT_IR
                     Me.uctlController6.WriteValueToCtrl(Me.uctlController6.nudBaseIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_DEWPOINT1_CTR_6
+                Case T_ADDRESS_HOLDINGREG.MB_CTR6_DEW_POINT_IR
                     Me.uctlController6.WriteValueToCtrl(Me.uctlController6.cbDewpointIn, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_TRIG_LOW_DEL_CTR_6
+                Case T_ADDRESS_HOLDINGREG.MB_CTR6_TRIGGER_LOWERING_DELAY_IR
                     Me.uctlController6.WriteValueToCtrl(Me.uctlController6.nudTriggerLoweringDelayCtr, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_OFFSET_SETP_6_CONT
+                Case T_ADDRESS_HOLDINGREG.MB_CTR6_SETPOINT_ADJUSTMENT_IR
                     Me.uctlController6.WriteValueToCtrl(Me.uctlController6.nudOffsetIn, rcvBuf(cnt - startAddress))
                     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
                     ''''' LCD
-                Case T_ADDRESS_HOLDINGREG.CNF_SYMB_ECO
+                Case T_ADDRESS_HOLDINGREG.MB_SHOW_ECO_SYMBOL_IR
                     ' The eco symbol and top bitmap for the LCD tab come from holding registers.
                     ' The line visibility flags for the same tab come from coils.
                     Me.uctlLCD1.WriteValueToCtrl(Me.uctlLCD1.cbSymbEco, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_TOP_BMP
+                Case T_ADDRESS_HOLDINGREG.MB_SHOW_BMP_TOP_IR
                     Me.uctlLCD1.WriteValueToCtrl(Me.uctlLCD1.cbTopBMP, rcvBuf(cnt - startAddress))
-                Case T_ADDRESS_HOLDINGREG.CNF_SHOW_STAGE_OUT
-                Case T_ADDRESS_HOLDINGREG.CNF_OPERATION_MODE_IR
+                Case T_ADDRESS_HOLDINGREG.HOLDING_END ' stage out has no holding register of its own; HOLDING_END (1113) is never read
+                Case T_ADDRESS_HOLDINGREG.MB_OPERATION_MODE_IR
                     Me.uctlCommon1.WriteValueToCtrl(Me.uctlCommon1.cbOperationModeIR, rcvBuf(cnt - startAddress))
             End Select
         Next

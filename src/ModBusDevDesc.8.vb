@@ -506,14 +506,14 @@ Partial Public Class ModBusDevDesc
                 ' RX channels start here. Each takes 13 registers, and channel n starts at 1283 +
                 ' 13 × (n - 1). RX1 is 1283 to 1295 and RX20 is 1530 to 1542. Registers 1281 and
                 ' 1282 lie between the learn register and RX1 and are not read. Within RX1, ORG is
-                ' offset 0, TYPE offset 1, FUNC offset 2, DB3 to DB0 offsets 3 to 6, ID3 to ID0
+                ' offset 0, FUNC offset 1, TYPE offset 2, DB3 to DB0 offsets 3 to 6, ID3 to ID0
                 ' offsets 7 to 10, and the response channel offset 12.
                 Case 1283
                     uctlEOGateRX1.WriteValueToCtrl(Of TextBox)(uctlEOGateRX1.tbORG, rcvBuf(addr - startAddress))
                 Case 1284
-                    uctlEOGateRX1.WriteValueToCtrl(Of TextBox)(uctlEOGateRX1.tbTYPE, rcvBuf(addr - startAddress))
-                Case 1285
                     uctlEOGateRX1.WriteValueToCtrl(Of TextBox)(uctlEOGateRX1.tbFUNC, rcvBuf(addr - startAddress))
+                Case 1285
+                    uctlEOGateRX1.WriteValueToCtrl(Of TextBox)(uctlEOGateRX1.tbTYPE, rcvBuf(addr - startAddress))
                 ' DB3 to DB0 take rising addresses, so the field with the highest suffix sits at
                 ' the lowest address. ID3 to ID0 from 1290 follow the same pattern.
                 Case 1286

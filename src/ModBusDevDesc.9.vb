@@ -37,13 +37,17 @@ Partial Public Class ModBusDevDesc
     Public Const END_HOLDREG As Integer = 1113
 
     'CONTROL MESSAGES
+    ''' <summary>
+    ''' Eight messages follow back to back, seven registers each. Message k starts at
+    ''' START_MESSAGES + 7 * (k - 1), which matches the bounds tested in ReadMessages.
+    ''' </summary>
     Public Const START_MESSAGES = 512
     ''' <summary>
     ''' This gives 56 message registers, read or written as 16, 16, 16 and then 8.
     ''' </summary>
     Public Const END_MESSAGES As Integer = 512 + 56
 
-    'Control coils
+    'Control coils: 0 to &H33, sent as blocks of 16, 16, 16 and 4
     Public Const END_CFGCOILS As Integer = 52
     'Start DigitalInputs
     Public Const START_COILS As Integer = 256
@@ -110,9 +114,9 @@ Partial Public Class ModBusDevDesc
             g_lastReq.sendState = T_STATE.REQ_READ_CONFIG_REGS
         End If
 
-        ' The block size is measured against END_CONFIGREG in both firmware cases. Each request
-        ' carries at most 16 registers. Example: 496 registers are read in 31 blocks of 16.
-        bytesTotRead = END_CONFIGREG - g_lastReq.nextAddrToRead
+        ' Each request carries at most 16 registers of what is left. Example: 496 registers are
+        ' read in 31 blocks of 16.
+        bytesTotRead = g_lastReq.cntCharsToRead
 
         If (bytesTotRead > 16) Then
             bytesTotRead = 16
@@ -128,12 +132,13 @@ Partial Public Class ModBusDevDesc
             rcvBuf = master.ReadHoldingRegisters(slaveId, g_lastReq.nextAddrToRead, bytesTotRead)
 
             'Response
-            frmMain.g_ModBusDevDesc.AnalyzeResponse(g_lastReq.nextAddrToRead, bytesTotRead, eREGTYPE.REG_TYPE_HOLDING_CONFIG, rcvBuf)
+            frmMain.g_ModBusDevDesc.AnalyzeResponse(g_lastReq.nextAddrToRead, bytesTotRead, T_REGISTER_ENUM.CONFIGREGS, rcvBuf)
             ' The address advances only after AnalyzeResponse returns. If the request throws, the
             ' same block is read again on the next call.
             g_lastReq.nextAddrToRead = g_lastReq.nextAddrToRead + bytesTotRead
 
-            g_lastReq.cntCharsToRead = END_CONFIGREG - g_lastReq.nextAddrToRead
+            ' The firmware build is register 0, so from the first block on the end follows it.
+            g_lastReq.cntCharsToRead = If(uctlCommon1.ReadValueFromCtrl(uctlCommon1.tbFirmware) >= 6935, END_CONFIGREG, END_CONFIGREG_A) - g_lastReq.nextAddrToRead
 
             frmMain.Tm_PollDevice.Start()
             frmMain.Tm_PollDevice.Enabled = True
@@ -174,7 +179,7 @@ Partial Public Class ModBusDevDesc
             rcvBuf = master.ReadHoldingRegisters(slaveId, g_lastReq.nextAddrToRead, bytesTotRead)
 
             'Response
-            frmMain.g_ModBusDevDesc.AnalyzeResponse(g_lastReq.nextAddrToRead, bytesTotRead, eREGTYPE.REG_TYPE_MESSAGES, rcvBuf)
+            frmMain.g_ModBusDevDesc.AnalyzeResponse(g_lastReq.nextAddrToRead, bytesTotRead, T_REGISTER_ENUM.MESSAGES, rcvBuf)
             g_lastReq.nextAddrToRead = g_lastReq.nextAddrToRead + bytesTotRead
 
             g_lastReq.cntCharsToRead = ModBusDevDesc.END_MESSAGES - g_lastReq.nextAddrToRead
@@ -222,7 +227,7 @@ Partial Public Class ModBusDevDesc
             rcvBuf = master.ReadHoldingRegisters(slaveId, g_lastReq.nextAddrToRead, bytesTotRead)
 
             'Response
-            frmMain.g_ModBusDevDesc.AnalyzeResponse(g_lastReq.nextAddrToRead, bytesTotRead, eREGTYPE.REG_TYPE_EOGATE_RX, rcvBuf)
+            frmMain.g_ModBusDevDesc.AnalyzeResponse(g_lastReq.nextAddrToRead, bytesTotRead, T_REGISTER_ENUM.EOGATERXREGS, rcvBuf)
             g_lastReq.nextAddrToRead = g_lastReq.nextAddrToRead + bytesTotRead
 
             ' Once a block ends past 1542 but before 1792, reading jumps to 1792, so the addresses
@@ -286,7 +291,7 @@ Partial Public Class ModBusDevDesc
             rcvBuf = master.ReadHoldingRegisters(slaveId, g_lastReq.nextAddrToRead, bytesTotRead)
 
             'Response
-            frmMain.g_ModBusDevDesc.AnalyzeResponse(g_lastReq.nextAddrToRead, bytesTotRead, eREGTYPE.REG_TYPE_HOLDING, rcvBuf)
+            frmMain.g_ModBusDevDesc.AnalyzeResponse(g_lastReq.nextAddrToRead, bytesTotRead, T_REGISTER_ENUM.HOLDINGREGS, rcvBuf)
             g_lastReq.nextAddrToRead = g_lastReq.nextAddrToRead + bytesTotRead
 
             g_lastReq.cntCharsToRead = ModBusDevDesc.END_HOLDREG - g_lastReq.nextAddrToRead
@@ -340,7 +345,7 @@ Partial Public Class ModBusDevDesc
             rcvBuf = master.ReadInputRegisters(slaveId, g_lastReq.nextAddrToRead, bytesTotRead)
 
             'Response
-            frmMain.g_ModBusDevDesc.AnalyzeResponse(g_lastReq.nextAddrToRead, bytesTotRead, eREGTYPE.REG_TYPE_INPUT, rcvBuf)
+            frmMain.g_ModBusDevDesc.AnalyzeResponse(g_lastReq.nextAddrToRead, bytesTotRead, T_REGISTER_ENUM.INPUTREGS, rcvBuf)
             g_lastReq.nextAddrToRead = g_lastReq.nextAddrToRead + bytesTotRead
 
             g_lastReq.cntCharsToRead = ModBusDevDesc.END_INPUTREG - g_lastReq.nextAddrToRead
@@ -400,7 +405,7 @@ Partial Public Class ModBusDevDesc
                 End If
             Next
 
-            frmMain.g_ModBusDevDesc.AnalyzeResponse(g_lastReq.nextAddrToRead, bytesTotRead, eREGTYPE.REG_TYPE_CONFIG_COILS, rcvValsCoil)
+            frmMain.g_ModBusDevDesc.AnalyzeResponse(g_lastReq.nextAddrToRead, bytesTotRead, T_REGISTER_ENUM.CONFIGCOILS, rcvValsCoil)
             g_lastReq.nextAddrToRead = g_lastReq.nextAddrToRead + bytesTotRead
 
             g_lastReq.cntCharsToRead = ModBusDevDesc.END_CFGCOILS - g_lastReq.nextAddrToRead
@@ -458,7 +463,7 @@ Partial Public Class ModBusDevDesc
                 End If
             Next
 
-            frmMain.g_ModBusDevDesc.AnalyzeResponse(g_lastReq.nextAddrToRead, bytesTotRead, eREGTYPE.REG_TYPE_COIL, rcvValsCoil)
+            frmMain.g_ModBusDevDesc.AnalyzeResponse(g_lastReq.nextAddrToRead, bytesTotRead, T_REGISTER_ENUM.COILS, rcvValsCoil)
             g_lastReq.nextAddrToRead = g_lastReq.nextAddrToRead + bytesTotRead
 
             g_lastReq.cntCharsToRead = ModBusDevDesc.END_COILS - g_lastReq.nextAddrToRead
@@ -502,7 +507,7 @@ Partial Public Class ModBusDevDesc
             g_lastReq.sendState = T_STATE.REQ_WRITE_CONFIG_REGS
         End If
 
-        bytesTotWrite = ModBusDevDesc.END_CONFIGREG - g_lastReq.nextAddrToWrite
+        bytesTotWrite = g_lastReq.cntCharsToWrite
 
         If (bytesTotWrite > 16) Then
             bytesTotWrite = 16
@@ -523,7 +528,7 @@ Partial Public Class ModBusDevDesc
             master.WriteMultipleRegisters(slaveId, g_lastReq.nextAddrToWrite, sendBuff)
 
             g_lastReq.nextAddrToWrite = g_lastReq.nextAddrToWrite + bytesTotWrite
-            g_lastReq.cntCharsToWrite = ModBusDevDesc.END_CONFIGREG - g_lastReq.nextAddrToWrite
+            g_lastReq.cntCharsToWrite = g_lastReq.cntCharsToWrite - bytesTotWrite
 
             frmMain.Tm_WriteValues.Start()
             frmMain.Tm_WriteValues.Enabled = True

@@ -11,6 +11,10 @@ Public Class frmMain
     Friend ReadOnly Property btWriteValues As Button
     Friend ReadOnly Property ProgressBar1 As ProgressBar
 
+    ' The running device description; ModBusDevDesc calls back into itself through g_ModBusDevDesc.
+    Public g_ModBusDevDesc As ModBusDevDesc
+    Private devDesc As IDevDesc
+
     Public Sub New()
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
@@ -26,7 +30,49 @@ Public Class frmMain
         InitMBVariables()
         utfComStatus(0) = "Schnittstelle geöffnet"
         utfComStatus(1) = "Schnittstelle geschlossen"
+        If g_device = T_DEVICE.ENOCEAN Then
+            devDesc = New EnOceanDevDesc()
+        Else
+            g_ModBusDevDesc = New ModBusDevDesc()
+            devDesc = g_ModBusDevDesc
+        End If
+        devDesc.AddUserControls()
+        devDesc.AssembleTreeView(g_intLanguageLCID)
+        If g_ModBusDevDesc Is Nothing Then
+            ' The SR family has no device link.
+            pnlCommon.Visible = False
+        Else
+            g_ModBusDevDesc.InitComPort()
+            Try
+                pnlCommon.Controls.OfType(Of uctlModBusParam)().First().InitModbusParameters()
+            Catch
+                ' No port found: InitComPort has said so already.
+            End Try
+        End If
         HideButtons()
+        tvTopics.SelectedNode = tvTopics.Nodes(0)
+    End Sub
+
+    Private Sub tvTopics_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvTopics.AfterSelect
+        devDesc.SelectTopic(tvTopics)
+    End Sub
+
+    Private Sub Tm_PollDevice_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tm_PollDevice.Tick
+        g_ModBusDevDesc.PollDevice()
+    End Sub
+
+    Private Sub Tm_WriteValues_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tm_WriteValues.Tick
+        g_ModBusDevDesc.WriteValues()
+    End Sub
+
+    Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Tm_PollDevice.Stop()
+        Tm_WriteValues.Stop()
+        SerialPort1.Close()
+    End Sub
+
+    Public Sub StopReadDevice()
+        g_ModBusDevDesc.StopReadDevice()
     End Sub
 
     Public Sub HandleParamButton(ByVal b As Boolean)
@@ -38,6 +84,7 @@ Public Class frmMain
     End Sub
 
     Public Sub ShowButtons()
+        master = Modbus.Device.ModbusSerialMaster.CreateRtu(SerialPort1)
         SetButtonsVisible(True)
     End Sub
 

@@ -18,26 +18,26 @@ Public Class uctlCommon
     End Property
 
     ''' <summary>
-    ''' Loads one register word into the given control and always returns True. The clock fields
-    ''' take the word unchanged, nudExtTemp takes signed tenths, and every other number field takes
-    ''' unsigned tenths; each is clamped to the field's range. Labels show signed tenths, and the
-    ''' firmware box shows the build number unchanged.
+    ''' Loads one register word into the given control and always returns True. A number field
+    ''' without decimals (clock, location, pass code...) takes the word unchanged; one with a decimal
+    ''' place takes tenths, signed when its Minimum is below zero (offsets, external temperature).
+    ''' Each is clamped to the field's range. Labels show signed tenths; the text boxes (firmware
+    ''' build, device type, parameter version) show the word as a number.
     ''' </summary>
     Public Function WriteValueToCtrl(ByVal ctrl As Control, ByVal value As UInt16) As Boolean
         Select Case TypeName(ctrl)
             Case "NumericUpDown"
                 Dim nud As NumericUpDown = CType(ctrl, NumericUpDown)
                 Dim v As Decimal
-                Select Case ctrl.Name
-                    Case "nudSecond", "nudMinute", "nudHour", "nudDay", "nudMonth", "nudYear"
-                        v = value
-                    Case "nudExtTemp"
-                        ' 65526 is -1.0.
-                        v = Wandeln.ConvertUShortToShort(value) / 10
-                    Case Else
-                        ' 455 is 45.5.
-                        v = value / 10
-                End Select
+                If nud.DecimalPlaces = 0 Then
+                    v = value
+                ElseIf nud.Minimum < 0 Then
+                    ' 65526 is -1.0.
+                    v = Wandeln.ConvertUShortToShort(value) / 10
+                Else
+                    ' 455 is 45.5.
+                    v = value / 10
+                End If
                 If v > nud.Maximum Then v = nud.Maximum
                 If v < nud.Minimum Then v = nud.Minimum
                 nud.Value = v
@@ -47,7 +47,6 @@ Public Class uctlCommon
                 ctrl.Text = Wandeln.ConvertUShortToShort(value) / 10
 
             Case "TextBox"
-                ' tbFirmware, the firmware build, e.g. 6935.
                 ctrl.Text = value
 
             Case "ComboBox"
@@ -65,27 +64,23 @@ Public Class uctlCommon
 
     ''' <summary>
     ''' Reads one control back as a register word, in the encoding WriteValueToCtrl expects. A combo
-    ''' box gives its SelectedIndex (-1 with no selection). tbFirmware gives the build number, or 0
-    ''' when it is empty or not a number, so the firmware checks then take the short register ranges.
+    ''' box gives its SelectedIndex (-1 with no selection). A text box gives its number, or 0 when it is
+    ''' empty or not a number; so an empty tbFirmware makes the firmware checks take the short
+    ''' register ranges.
     ''' </summary>
     Public Function ReadValueFromCtrl(ByVal ctrl As Control) As Integer
         Select Case TypeName(ctrl)
             Case "NumericUpDown"
                 Dim nud As NumericUpDown = CType(ctrl, NumericUpDown)
-                Select Case ctrl.Name
-                    Case "nudSecond", "nudMinute", "nudHour", "nudDay", "nudMonth", "nudYear"
-                        Return CInt(nud.Value)
-                    Case "nudExtTemp"
-                        ' -1.0 gives 65526.
-                        Return Wandeln.ConvertShortToUShort(CShort(nud.Value * 10))
-                    Case Else
-                        Return CInt(nud.Value * 10)
-                End Select
+                If nud.DecimalPlaces = 0 Then Return CInt(nud.Value)
+                ' -1.0 gives 65526.
+                If nud.Minimum < 0 Then Return Wandeln.ConvertShortToUShort(CShort(nud.Value * 10))
+                Return CInt(nud.Value * 10)
 
             Case "TextBox"
-                Dim build As Integer = 0
-                Integer.TryParse(ctrl.Text, build)
-                Return build
+                Dim number As Integer = 0
+                Integer.TryParse(ctrl.Text, number)
+                Return number
 
             Case "ComboBox"
                 Return CType(ctrl, ComboBox).SelectedIndex

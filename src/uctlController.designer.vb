@@ -258,12 +258,12 @@ Partial Class uctlController
         Me.tlp.RowCount = 7
         Me.tlp.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 40.0!))
         Me.tlp.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 35.0!))
-        Me.tlp.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 312.0!))
+        Me.tlp.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 356.0!))
         Me.tlp.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 35.0!))
-        Me.tlp.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 120.0!))
+        Me.tlp.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 140.0!))
         Me.tlp.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 35.0!))
-        Me.tlp.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 125.0!))
-        Me.tlp.Size = New System.Drawing.Size(654, 708)
+        Me.tlp.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 140.0!))
+        Me.tlp.Size = New System.Drawing.Size(654, 787)
         '
         'pnlHeader
         '
@@ -334,7 +334,7 @@ Partial Class uctlController
         Me.tcCtrl.Location = New System.Drawing.Point(0, 0)
         Me.tcCtrl.Name = "tcCtrl"
         Me.tcCtrl.SelectedIndex = 0
-        Me.tcCtrl.Size = New System.Drawing.Size(648, 306)
+        Me.tcCtrl.Size = New System.Drawing.Size(648, 350)
         '
         'TabPage1
         '
@@ -377,7 +377,7 @@ Partial Class uctlController
         Me.TabPage1.Location = New System.Drawing.Point(4, 22)
         Me.TabPage1.Name = "TabPage1"
         Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage1.Size = New System.Drawing.Size(640, 280)
+        Me.TabPage1.Size = New System.Drawing.Size(640, 324)
         Me.TabPage1.TabIndex = 0
         Me.TabPage1.Text = "Allgemein"
         Me.TabPage1.UseVisualStyleBackColor = True
@@ -567,7 +567,7 @@ Partial Class uctlController
         Me.nudBaseSetpointReset.DecimalPlaces = 1
         Me.nudBaseSetpointReset.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.nudBaseSetpointReset.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.nudBaseSetpointReset.Location = New System.Drawing.Point(480, 12)
+        Me.nudBaseSetpointReset.Location = New System.Drawing.Point(450, 12)
         Me.nudBaseSetpointReset.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.nudBaseSetpointReset.Name = "nudBaseSetpointReset"
         Me.nudBaseSetpointReset.Size = New System.Drawing.Size(65, 21)
@@ -577,7 +577,7 @@ Partial Class uctlController
         '
         Me.lblBaseSetpointReset.AutoSize = True
         Me.lblBaseSetpointReset.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblBaseSetpointReset.Location = New System.Drawing.Point(320, 15)
+        Me.lblBaseSetpointReset.Location = New System.Drawing.Point(310, 15)
         Me.lblBaseSetpointReset.Name = "lblBaseSetpointReset"
         Me.lblBaseSetpointReset.Size = New System.Drawing.Size(190, 13)
         Me.lblBaseSetpointReset.Text = "Grundsollwert nach Reset"
@@ -587,7 +587,7 @@ Partial Class uctlController
         Me.nudLoweringStandby.DecimalPlaces = 1
         Me.nudLoweringStandby.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.nudLoweringStandby.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.nudLoweringStandby.Location = New System.Drawing.Point(480, 39)
+        Me.nudLoweringStandby.Location = New System.Drawing.Point(450, 39)
         Me.nudLoweringStandby.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.nudLoweringStandby.Name = "nudLoweringStandby"
         Me.nudLoweringStandby.Size = New System.Drawing.Size(65, 21)
@@ -597,7 +597,7 @@ Partial Class uctlController
         '
         Me.lblLoweringStandby.AutoSize = True
         Me.lblLoweringStandby.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLoweringStandby.Location = New System.Drawing.Point(320, 42)
+        Me.lblLoweringStandby.Location = New System.Drawing.Point(310, 42)
         Me.lblLoweringStandby.Name = "lblLoweringStandby"
         Me.lblLoweringStandby.Size = New System.Drawing.Size(190, 13)
         Me.lblLoweringStandby.Text = "Absenkung Standby"
@@ -607,7 +607,7 @@ Partial Class uctlController
         Me.nudLoweringUnoccup.DecimalPlaces = 1
         Me.nudLoweringUnoccup.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.nudLoweringUnoccup.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.nudLoweringUnoccup.Location = New System.Drawing.Point(480, 66)
+        Me.nudLoweringUnoccup.Location = New System.Drawing.Point(450, 66)
         Me.nudLoweringUnoccup.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.nudLoweringUnoccup.Name = "nudLoweringUnoccup"
         Me.nudLoweringUnoccup.Size = New System.Drawing.Size(65, 21)
@@ -617,7 +617,7 @@ Partial Class uctlController
         '
         Me.lblLoweringUnoccup.AutoSize = True
         Me.lblLoweringUnoccup.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLoweringUnoccup.Location = New System.Drawing.Point(320, 69)
+        Me.lblLoweringUnoccup.Location = New System.Drawing.Point(310, 69)
         Me.lblLoweringUnoccup.Name = "lblLoweringUnoccup"
         Me.lblLoweringUnoccup.Size = New System.Drawing.Size(190, 13)
         Me.lblLoweringUnoccup.Text = "Absenkung Abwesenheit"
@@ -627,7 +627,7 @@ Partial Class uctlController
         Me.nudDeadBand.DecimalPlaces = 1
         Me.nudDeadBand.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.nudDeadBand.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.nudDeadBand.Location = New System.Drawing.Point(480, 93)
+        Me.nudDeadBand.Location = New System.Drawing.Point(450, 93)
         Me.nudDeadBand.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.nudDeadBand.Name = "nudDeadBand"
         Me.nudDeadBand.Size = New System.Drawing.Size(65, 21)
@@ -637,7 +637,7 @@ Partial Class uctlController
         '
         Me.lblDeadBand.AutoSize = True
         Me.lblDeadBand.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblDeadBand.Location = New System.Drawing.Point(320, 96)
+        Me.lblDeadBand.Location = New System.Drawing.Point(310, 96)
         Me.lblDeadBand.Name = "lblDeadBand"
         Me.lblDeadBand.Size = New System.Drawing.Size(190, 13)
         Me.lblDeadBand.Text = "Totzone"
@@ -647,7 +647,7 @@ Partial Class uctlController
         Me.nudAntiFreeze.DecimalPlaces = 1
         Me.nudAntiFreeze.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.nudAntiFreeze.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.nudAntiFreeze.Location = New System.Drawing.Point(480, 120)
+        Me.nudAntiFreeze.Location = New System.Drawing.Point(450, 120)
         Me.nudAntiFreeze.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.nudAntiFreeze.Name = "nudAntiFreeze"
         Me.nudAntiFreeze.Size = New System.Drawing.Size(65, 21)
@@ -657,7 +657,7 @@ Partial Class uctlController
         '
         Me.lblAntiFreeze.AutoSize = True
         Me.lblAntiFreeze.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblAntiFreeze.Location = New System.Drawing.Point(320, 123)
+        Me.lblAntiFreeze.Location = New System.Drawing.Point(310, 123)
         Me.lblAntiFreeze.Name = "lblAntiFreeze"
         Me.lblAntiFreeze.Size = New System.Drawing.Size(190, 13)
         Me.lblAntiFreeze.Text = "Frostschutz"
@@ -665,7 +665,7 @@ Partial Class uctlController
         'nudPWMCycle
         '
         Me.nudPWMCycle.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.nudPWMCycle.Location = New System.Drawing.Point(480, 147)
+        Me.nudPWMCycle.Location = New System.Drawing.Point(450, 147)
         Me.nudPWMCycle.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.nudPWMCycle.Name = "nudPWMCycle"
         Me.nudPWMCycle.Size = New System.Drawing.Size(65, 21)
@@ -675,7 +675,7 @@ Partial Class uctlController
         '
         Me.lblPWMCycle.AutoSize = True
         Me.lblPWMCycle.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblPWMCycle.Location = New System.Drawing.Point(320, 150)
+        Me.lblPWMCycle.Location = New System.Drawing.Point(310, 150)
         Me.lblPWMCycle.Name = "lblPWMCycle"
         Me.lblPWMCycle.Size = New System.Drawing.Size(190, 13)
         Me.lblPWMCycle.Text = "PWM-Zykluszeit"
@@ -683,7 +683,7 @@ Partial Class uctlController
         'nudMinOnTime
         '
         Me.nudMinOnTime.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.nudMinOnTime.Location = New System.Drawing.Point(480, 174)
+        Me.nudMinOnTime.Location = New System.Drawing.Point(450, 174)
         Me.nudMinOnTime.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.nudMinOnTime.Name = "nudMinOnTime"
         Me.nudMinOnTime.Size = New System.Drawing.Size(65, 21)
@@ -693,7 +693,7 @@ Partial Class uctlController
         '
         Me.lblMinOnTime.AutoSize = True
         Me.lblMinOnTime.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblMinOnTime.Location = New System.Drawing.Point(320, 177)
+        Me.lblMinOnTime.Location = New System.Drawing.Point(310, 177)
         Me.lblMinOnTime.Name = "lblMinOnTime"
         Me.lblMinOnTime.Size = New System.Drawing.Size(190, 13)
         Me.lblMinOnTime.Text = "Mindesteinschaltzeit"
@@ -701,7 +701,7 @@ Partial Class uctlController
         'nudLoweringDelay
         '
         Me.nudLoweringDelay.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.nudLoweringDelay.Location = New System.Drawing.Point(480, 201)
+        Me.nudLoweringDelay.Location = New System.Drawing.Point(450, 201)
         Me.nudLoweringDelay.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.nudLoweringDelay.Name = "nudLoweringDelay"
         Me.nudLoweringDelay.Size = New System.Drawing.Size(65, 21)
@@ -711,7 +711,7 @@ Partial Class uctlController
         '
         Me.lblLoweringDelay.AutoSize = True
         Me.lblLoweringDelay.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLoweringDelay.Location = New System.Drawing.Point(320, 204)
+        Me.lblLoweringDelay.Location = New System.Drawing.Point(310, 204)
         Me.lblLoweringDelay.Name = "lblLoweringDelay"
         Me.lblLoweringDelay.Size = New System.Drawing.Size(190, 13)
         Me.lblLoweringDelay.Text = "Verzögerung Absenkung"
@@ -736,7 +736,7 @@ Partial Class uctlController
         Me.TabPage2.Location = New System.Drawing.Point(4, 22)
         Me.TabPage2.Name = "TabPage2"
         Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage2.Size = New System.Drawing.Size(640, 280)
+        Me.TabPage2.Size = New System.Drawing.Size(640, 324)
         Me.TabPage2.TabIndex = 1
         Me.TabPage2.Text = "Heizen"
         Me.TabPage2.UseVisualStyleBackColor = True
@@ -833,7 +833,7 @@ Partial Class uctlController
         Me.nudFanStage1Heat.DecimalPlaces = 1
         Me.nudFanStage1Heat.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.nudFanStage1Heat.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.nudFanStage1Heat.Location = New System.Drawing.Point(480, 39)
+        Me.nudFanStage1Heat.Location = New System.Drawing.Point(450, 39)
         Me.nudFanStage1Heat.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.nudFanStage1Heat.Name = "nudFanStage1Heat"
         Me.nudFanStage1Heat.Size = New System.Drawing.Size(65, 21)
@@ -843,7 +843,7 @@ Partial Class uctlController
         '
         Me.lblFanStage1Heat.AutoSize = True
         Me.lblFanStage1Heat.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblFanStage1Heat.Location = New System.Drawing.Point(320, 42)
+        Me.lblFanStage1Heat.Location = New System.Drawing.Point(310, 42)
         Me.lblFanStage1Heat.Name = "lblFanStage1Heat"
         Me.lblFanStage1Heat.Size = New System.Drawing.Size(190, 13)
         Me.lblFanStage1Heat.Text = "Stufe 1"
@@ -853,7 +853,7 @@ Partial Class uctlController
         Me.nudFanStage2Heat.DecimalPlaces = 1
         Me.nudFanStage2Heat.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.nudFanStage2Heat.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.nudFanStage2Heat.Location = New System.Drawing.Point(480, 66)
+        Me.nudFanStage2Heat.Location = New System.Drawing.Point(450, 66)
         Me.nudFanStage2Heat.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.nudFanStage2Heat.Name = "nudFanStage2Heat"
         Me.nudFanStage2Heat.Size = New System.Drawing.Size(65, 21)
@@ -863,7 +863,7 @@ Partial Class uctlController
         '
         Me.lblFanStage2Heat.AutoSize = True
         Me.lblFanStage2Heat.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblFanStage2Heat.Location = New System.Drawing.Point(320, 69)
+        Me.lblFanStage2Heat.Location = New System.Drawing.Point(310, 69)
         Me.lblFanStage2Heat.Name = "lblFanStage2Heat"
         Me.lblFanStage2Heat.Size = New System.Drawing.Size(190, 13)
         Me.lblFanStage2Heat.Text = "Stufe 2"
@@ -873,7 +873,7 @@ Partial Class uctlController
         Me.nudFanStage3Heat.DecimalPlaces = 1
         Me.nudFanStage3Heat.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.nudFanStage3Heat.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.nudFanStage3Heat.Location = New System.Drawing.Point(480, 93)
+        Me.nudFanStage3Heat.Location = New System.Drawing.Point(450, 93)
         Me.nudFanStage3Heat.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.nudFanStage3Heat.Name = "nudFanStage3Heat"
         Me.nudFanStage3Heat.Size = New System.Drawing.Size(65, 21)
@@ -883,7 +883,7 @@ Partial Class uctlController
         '
         Me.lblFanStage3Heat.AutoSize = True
         Me.lblFanStage3Heat.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblFanStage3Heat.Location = New System.Drawing.Point(320, 96)
+        Me.lblFanStage3Heat.Location = New System.Drawing.Point(310, 96)
         Me.lblFanStage3Heat.Name = "lblFanStage3Heat"
         Me.lblFanStage3Heat.Size = New System.Drawing.Size(190, 13)
         Me.lblFanStage3Heat.Text = "Stufe 3"
@@ -908,7 +908,7 @@ Partial Class uctlController
         Me.TabPage3.Location = New System.Drawing.Point(4, 22)
         Me.TabPage3.Name = "TabPage3"
         Me.TabPage3.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage3.Size = New System.Drawing.Size(640, 280)
+        Me.TabPage3.Size = New System.Drawing.Size(640, 324)
         Me.TabPage3.TabIndex = 2
         Me.TabPage3.Text = "Kühlen"
         Me.TabPage3.UseVisualStyleBackColor = True
@@ -1005,7 +1005,7 @@ Partial Class uctlController
         Me.nudFanStage1Cool.DecimalPlaces = 1
         Me.nudFanStage1Cool.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.nudFanStage1Cool.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.nudFanStage1Cool.Location = New System.Drawing.Point(480, 39)
+        Me.nudFanStage1Cool.Location = New System.Drawing.Point(450, 39)
         Me.nudFanStage1Cool.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.nudFanStage1Cool.Name = "nudFanStage1Cool"
         Me.nudFanStage1Cool.Size = New System.Drawing.Size(65, 21)
@@ -1015,7 +1015,7 @@ Partial Class uctlController
         '
         Me.lblFanStage1Cool.AutoSize = True
         Me.lblFanStage1Cool.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblFanStage1Cool.Location = New System.Drawing.Point(320, 42)
+        Me.lblFanStage1Cool.Location = New System.Drawing.Point(310, 42)
         Me.lblFanStage1Cool.Name = "lblFanStage1Cool"
         Me.lblFanStage1Cool.Size = New System.Drawing.Size(190, 13)
         Me.lblFanStage1Cool.Text = "Stufe 1"
@@ -1025,7 +1025,7 @@ Partial Class uctlController
         Me.nudFanStage2Cool.DecimalPlaces = 1
         Me.nudFanStage2Cool.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.nudFanStage2Cool.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.nudFanStage2Cool.Location = New System.Drawing.Point(480, 66)
+        Me.nudFanStage2Cool.Location = New System.Drawing.Point(450, 66)
         Me.nudFanStage2Cool.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.nudFanStage2Cool.Name = "nudFanStage2Cool"
         Me.nudFanStage2Cool.Size = New System.Drawing.Size(65, 21)
@@ -1035,7 +1035,7 @@ Partial Class uctlController
         '
         Me.lblFanStage2Cool.AutoSize = True
         Me.lblFanStage2Cool.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblFanStage2Cool.Location = New System.Drawing.Point(320, 69)
+        Me.lblFanStage2Cool.Location = New System.Drawing.Point(310, 69)
         Me.lblFanStage2Cool.Name = "lblFanStage2Cool"
         Me.lblFanStage2Cool.Size = New System.Drawing.Size(190, 13)
         Me.lblFanStage2Cool.Text = "Stufe 2"
@@ -1045,7 +1045,7 @@ Partial Class uctlController
         Me.nudFanStage3Cool.DecimalPlaces = 1
         Me.nudFanStage3Cool.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.nudFanStage3Cool.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.nudFanStage3Cool.Location = New System.Drawing.Point(480, 93)
+        Me.nudFanStage3Cool.Location = New System.Drawing.Point(450, 93)
         Me.nudFanStage3Cool.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.nudFanStage3Cool.Name = "nudFanStage3Cool"
         Me.nudFanStage3Cool.Size = New System.Drawing.Size(65, 21)
@@ -1055,7 +1055,7 @@ Partial Class uctlController
         '
         Me.lblFanStage3Cool.AutoSize = True
         Me.lblFanStage3Cool.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblFanStage3Cool.Location = New System.Drawing.Point(320, 96)
+        Me.lblFanStage3Cool.Location = New System.Drawing.Point(310, 96)
         Me.lblFanStage3Cool.Name = "lblFanStage3Cool"
         Me.lblFanStage3Cool.Size = New System.Drawing.Size(190, 13)
         Me.lblFanStage3Cool.Text = "Stufe 3"
@@ -1189,15 +1189,15 @@ Partial Class uctlController
         Me.cbModeIn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbModeIn.FormattingEnabled = True
         Me.cbModeIn.Items.AddRange(New Object() {"Aus", "Heizen", "Kühlen", "Auto"})
-        Me.cbModeIn.Location = New System.Drawing.Point(480, 12)
+        Me.cbModeIn.Location = New System.Drawing.Point(450, 12)
         Me.cbModeIn.Name = "cbModeIn"
-        Me.cbModeIn.Size = New System.Drawing.Size(133, 21)
+        Me.cbModeIn.Size = New System.Drawing.Size(100, 21)
         '
         'lblModeIn
         '
         Me.lblModeIn.AutoSize = True
         Me.lblModeIn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblModeIn.Location = New System.Drawing.Point(320, 15)
+        Me.lblModeIn.Location = New System.Drawing.Point(310, 15)
         Me.lblModeIn.Name = "lblModeIn"
         Me.lblModeIn.Size = New System.Drawing.Size(190, 13)
         Me.lblModeIn.Text = "Betriebsart"
@@ -1207,15 +1207,15 @@ Partial Class uctlController
         Me.cbOccupInCtr.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbOccupInCtr.FormattingEnabled = True
         Me.cbOccupInCtr.Items.AddRange(New Object() {"Abwesend", "Anwesend"})
-        Me.cbOccupInCtr.Location = New System.Drawing.Point(480, 39)
+        Me.cbOccupInCtr.Location = New System.Drawing.Point(450, 39)
         Me.cbOccupInCtr.Name = "cbOccupInCtr"
-        Me.cbOccupInCtr.Size = New System.Drawing.Size(133, 21)
+        Me.cbOccupInCtr.Size = New System.Drawing.Size(100, 21)
         '
         'lblOccupInCtr
         '
         Me.lblOccupInCtr.AutoSize = True
         Me.lblOccupInCtr.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblOccupInCtr.Location = New System.Drawing.Point(320, 42)
+        Me.lblOccupInCtr.Location = New System.Drawing.Point(310, 42)
         Me.lblOccupInCtr.Name = "lblOccupInCtr"
         Me.lblOccupInCtr.Size = New System.Drawing.Size(190, 13)
         Me.lblOccupInCtr.Text = "Präsenz"
@@ -1225,15 +1225,15 @@ Partial Class uctlController
         Me.cbHoldOffIn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbHoldOffIn.FormattingEnabled = True
         Me.cbHoldOffIn.Items.AddRange(New Object() {"Aus", "Ein"})
-        Me.cbHoldOffIn.Location = New System.Drawing.Point(480, 66)
+        Me.cbHoldOffIn.Location = New System.Drawing.Point(450, 66)
         Me.cbHoldOffIn.Name = "cbHoldOffIn"
-        Me.cbHoldOffIn.Size = New System.Drawing.Size(133, 21)
+        Me.cbHoldOffIn.Size = New System.Drawing.Size(100, 21)
         '
         'lblHoldOff
         '
         Me.lblHoldOff.AutoSize = True
         Me.lblHoldOff.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblHoldOff.Location = New System.Drawing.Point(320, 69)
+        Me.lblHoldOff.Location = New System.Drawing.Point(310, 69)
         Me.lblHoldOff.Name = "lblHoldOff"
         Me.lblHoldOff.Size = New System.Drawing.Size(190, 13)
         Me.lblHoldOff.Text = "Sperrkontakt"
@@ -1243,15 +1243,15 @@ Partial Class uctlController
         Me.cbDewpointIn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbDewpointIn.FormattingEnabled = True
         Me.cbDewpointIn.Items.AddRange(New Object() {"Aus", "Ein"})
-        Me.cbDewpointIn.Location = New System.Drawing.Point(480, 93)
+        Me.cbDewpointIn.Location = New System.Drawing.Point(450, 93)
         Me.cbDewpointIn.Name = "cbDewpointIn"
-        Me.cbDewpointIn.Size = New System.Drawing.Size(133, 21)
+        Me.cbDewpointIn.Size = New System.Drawing.Size(100, 21)
         '
         'lblDewpointIn
         '
         Me.lblDewpointIn.AutoSize = True
         Me.lblDewpointIn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblDewpointIn.Location = New System.Drawing.Point(320, 96)
+        Me.lblDewpointIn.Location = New System.Drawing.Point(310, 96)
         Me.lblDewpointIn.Name = "lblDewpointIn"
         Me.lblDewpointIn.Size = New System.Drawing.Size(190, 13)
         Me.lblDewpointIn.Text = "Taupunkt"
@@ -1367,7 +1367,7 @@ Partial Class uctlController
         'lblModeOutValue
         '
         Me.lblModeOutValue.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblModeOutValue.Location = New System.Drawing.Point(480, 15)
+        Me.lblModeOutValue.Location = New System.Drawing.Point(450, 15)
         Me.lblModeOutValue.Name = "lblModeOutValue"
         Me.lblModeOutValue.Size = New System.Drawing.Size(133, 13)
         '
@@ -1375,7 +1375,7 @@ Partial Class uctlController
         '
         Me.lblModeOut.AutoSize = True
         Me.lblModeOut.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblModeOut.Location = New System.Drawing.Point(320, 15)
+        Me.lblModeOut.Location = New System.Drawing.Point(310, 15)
         Me.lblModeOut.Name = "lblModeOut"
         Me.lblModeOut.Size = New System.Drawing.Size(190, 13)
         Me.lblModeOut.Text = "Betriebsart"
@@ -1383,7 +1383,7 @@ Partial Class uctlController
         'lblFanOutValue
         '
         Me.lblFanOutValue.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblFanOutValue.Location = New System.Drawing.Point(480, 42)
+        Me.lblFanOutValue.Location = New System.Drawing.Point(450, 42)
         Me.lblFanOutValue.Name = "lblFanOutValue"
         Me.lblFanOutValue.Size = New System.Drawing.Size(133, 13)
         '
@@ -1391,7 +1391,7 @@ Partial Class uctlController
         '
         Me.lblFanOut.AutoSize = True
         Me.lblFanOut.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblFanOut.Location = New System.Drawing.Point(320, 42)
+        Me.lblFanOut.Location = New System.Drawing.Point(310, 42)
         Me.lblFanOut.Name = "lblFanOut"
         Me.lblFanOut.Size = New System.Drawing.Size(190, 13)
         Me.lblFanOut.Text = "Lüfterstufe"
@@ -1399,7 +1399,7 @@ Partial Class uctlController
         'lblEffSetpointOutVal
         '
         Me.lblEffSetpointOutVal.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblEffSetpointOutVal.Location = New System.Drawing.Point(480, 69)
+        Me.lblEffSetpointOutVal.Location = New System.Drawing.Point(450, 69)
         Me.lblEffSetpointOutVal.Name = "lblEffSetpointOutVal"
         Me.lblEffSetpointOutVal.Size = New System.Drawing.Size(133, 13)
         '
@@ -1407,7 +1407,7 @@ Partial Class uctlController
         '
         Me.lblEffSetpointOut.AutoSize = True
         Me.lblEffSetpointOut.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblEffSetpointOut.Location = New System.Drawing.Point(320, 69)
+        Me.lblEffSetpointOut.Location = New System.Drawing.Point(310, 69)
         Me.lblEffSetpointOut.Name = "lblEffSetpointOut"
         Me.lblEffSetpointOut.Size = New System.Drawing.Size(190, 13)
         Me.lblEffSetpointOut.Text = "Effektiver Sollwert"
@@ -1440,7 +1440,7 @@ Partial Class uctlController
         Me.BackColor = System.Drawing.Color.White
         Me.Controls.Add(Me.tlp)
         Me.Name = "uctlController"
-        Me.Size = New System.Drawing.Size(654, 708)
+        Me.Size = New System.Drawing.Size(654, 787)
         Me.tlp.ResumeLayout(False)
         Me.pnlHeader.ResumeLayout(False)
         Me.pnlHeader.PerformLayout()

@@ -4,18 +4,37 @@
 Public Class uctlInputs
 
     ''' <summary>
-    ''' Shows one input-state register in its label: 0 is "Aus", anything else "Ein". Always
-    ''' returns True; other controls are left unchanged.
+    ''' Loads one register word into the given control and always returns True. A state label shows
+    ''' 0 as "Aus" and anything else as "Ein"; a combo box takes the word as its index.
     ''' </summary>
     Public Function WriteValueToCtrl(ByVal ctrl As Control, ByVal value As UInt16) As Boolean
-        If TypeName(ctrl) = "Label" Then
-            If value = 0 Then
-                ctrl.Text = "Aus"
-            Else
-                ctrl.Text = "Ein"
-            End If
-        End If
+        Select Case TypeName(ctrl)
+            Case "Label"
+                If value = 0 Then
+                    ctrl.Text = "Aus"
+                Else
+                    ctrl.Text = "Ein"
+                End If
+
+            Case "ComboBox"
+                Dim cb As ComboBox = CType(ctrl, ComboBox)
+                ' A word past the item list selects item 0 and shows a message box.
+                If value >= cb.Items.Count Then
+                    cb.SelectedIndex = 0
+                    MsgBox("ComboBox Inputs IN")
+                Else
+                    cb.SelectedIndex = value
+                End If
+        End Select
         Return True
+    End Function
+
+    ''' <summary>
+    ''' Returns a combo box's SelectedIndex (-1 with no selection), and 0 for any other control.
+    ''' </summary>
+    Public Function ReadValueFromCtrl(ByVal ctrl As Control) As Integer
+        If TypeName(ctrl) = "ComboBox" Then Return CType(ctrl, ComboBox).SelectedIndex
+        Return 0
     End Function
 
     Public Sub DisableControls()

@@ -304,7 +304,7 @@ Partial Class uctlSetpoint
         Me.nudBase.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.nudBase.Location = New System.Drawing.Point(211, 66)
         Me.nudBase.Maximum = New Decimal(New Integer() {9999, 0, 0, 65536})
-        Me.nudBase.Minimum = New Decimal(New Integer() {9999, 0, 0, -2147418112})
+        Me.nudBase.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.nudBase.Name = "nudBase"
         Me.nudBase.Size = New System.Drawing.Size(133, 21)
         Me.nudBase.TabIndex = 6

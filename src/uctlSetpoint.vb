@@ -7,8 +7,9 @@ Public Class uctlSetpoint
     ''' <summary>
     ''' Loads one register word into the given control and always returns True. The offset input
     ''' takes tenths with a bias of 32768, as uctlController.nudOffsetIn does (32778 is 1.0, 32748
-    ''' is -2.0); the base input takes unsigned tenths. Both are clamped to the field's range. The
-    ''' output labels show signed tenths.
+    ''' is -2.0); the other number fields take unsigned tenths. Each is clamped to the field's
+    ''' range. The output labels show signed tenths. The unit and title boxes take one character
+    ''' code each, 0 leaving the box empty.
     ''' </summary>
     Public Function WriteValueToCtrl(ByVal ctrl As Control, ByVal value As UInt16) As Boolean
         Select Case TypeName(ctrl)
@@ -27,6 +28,13 @@ Public Class uctlSetpoint
             Case "Label"
                 ctrl.Text = Wandeln.ConvertUShortToShort(value) / 10
 
+            Case "TextBox"
+                If value = 0 Then
+                    ctrl.Text = ""
+                Else
+                    ctrl.Text = Chr(value)
+                End If
+
             Case "ComboBox"
                 Dim cb As ComboBox = CType(ctrl, ComboBox)
                 ' A word past the item list selects item 0 and shows a message box.
@@ -42,7 +50,8 @@ Public Class uctlSetpoint
 
     ''' <summary>
     ''' Reads one control back as a register word, in the encoding WriteValueToCtrl expects. A combo
-    ''' box gives its SelectedIndex (-1 with no selection).
+    ''' box gives its SelectedIndex (-1 with no selection); an empty unit or title box gives 32, a
+    ''' space.
     ''' </summary>
     Public Function ReadValueFromCtrl(ByVal ctrl As Control) As Integer
         Select Case TypeName(ctrl)
@@ -52,6 +61,9 @@ Public Class uctlSetpoint
                     Return CInt(nud.Value * 10 + 32768)
                 End If
                 Return CInt(nud.Value * 10)
+
+            Case "TextBox"
+                Return Asc(ctrl.Text.PadRight(1))
 
             Case "ComboBox"
                 Return CType(ctrl, ComboBox).SelectedIndex

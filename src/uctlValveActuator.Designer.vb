@@ -213,36 +213,36 @@ Partial Class uctlValveActuator
         '
         Me.lblVASetPoint.AutoSize = True
         Me.lblVASetPoint.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblVASetPoint.Location = New System.Drawing.Point(80, 15)
+        Me.lblVASetPoint.Location = New System.Drawing.Point(75, 15)
         Me.lblVASetPoint.Name = "lblVASetPoint"
-        Me.lblVASetPoint.Size = New System.Drawing.Size(120, 13)
+        Me.lblVASetPoint.Size = New System.Drawing.Size(105, 13)
         Me.lblVASetPoint.Text = "Sollwert"
         '
         'lblVATemp
         '
         Me.lblVATemp.AutoSize = True
         Me.lblVATemp.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblVATemp.Location = New System.Drawing.Point(210, 15)
+        Me.lblVATemp.Location = New System.Drawing.Point(190, 15)
         Me.lblVATemp.Name = "lblVATemp"
-        Me.lblVATemp.Size = New System.Drawing.Size(120, 13)
+        Me.lblVATemp.Size = New System.Drawing.Size(105, 13)
         Me.lblVATemp.Text = "Temperatur"
         '
         'lblVAWindow
         '
         Me.lblVAWindow.AutoSize = True
         Me.lblVAWindow.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblVAWindow.Location = New System.Drawing.Point(340, 15)
+        Me.lblVAWindow.Location = New System.Drawing.Point(305, 15)
         Me.lblVAWindow.Name = "lblVAWindow"
-        Me.lblVAWindow.Size = New System.Drawing.Size(120, 13)
+        Me.lblVAWindow.Size = New System.Drawing.Size(105, 13)
         Me.lblVAWindow.Text = "Fenster"
         '
         'lblVAMode
         '
         Me.lblVAMode.AutoSize = True
         Me.lblVAMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblVAMode.Location = New System.Drawing.Point(470, 15)
+        Me.lblVAMode.Location = New System.Drawing.Point(420, 15)
         Me.lblVAMode.Name = "lblVAMode"
-        Me.lblVAMode.Size = New System.Drawing.Size(120, 13)
+        Me.lblVAMode.Size = New System.Drawing.Size(105, 13)
         Me.lblVAMode.Text = "Betriebsart"
         '
         'cbVASetPointSelection1
@@ -250,36 +250,36 @@ Partial Class uctlValveActuator
         Me.cbVASetPointSelection1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVASetPointSelection1.FormattingEnabled = True
         Me.cbVASetPointSelection1.Items.AddRange(New Object() {"-/-", "Sollwert 1", "Sollwert 2", "Sollwert 3", "Sollwert 4", "Sollwert 5", "Sollwert 6"})
-        Me.cbVASetPointSelection1.Location = New System.Drawing.Point(80, 39)
+        Me.cbVASetPointSelection1.Location = New System.Drawing.Point(75, 39)
         Me.cbVASetPointSelection1.Name = "cbVASetPointSelection1"
-        Me.cbVASetPointSelection1.Size = New System.Drawing.Size(120, 21)
+        Me.cbVASetPointSelection1.Size = New System.Drawing.Size(105, 21)
         '
         'cbVATempSelection1
         '
         Me.cbVATempSelection1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVATempSelection1.FormattingEnabled = True
         Me.cbVATempSelection1.Items.AddRange(New Object() {"-/-", "Raumtemperatur", "Externer Wert 1", "Externer Wert 2", "Externer Wert 3", "Externer Wert 4", "Externer Wert 5", "Externer Wert 6"})
-        Me.cbVATempSelection1.Location = New System.Drawing.Point(210, 39)
+        Me.cbVATempSelection1.Location = New System.Drawing.Point(190, 39)
         Me.cbVATempSelection1.Name = "cbVATempSelection1"
-        Me.cbVATempSelection1.Size = New System.Drawing.Size(120, 21)
+        Me.cbVATempSelection1.Size = New System.Drawing.Size(105, 21)
         '
         'cbVAWindowSelection1
         '
         Me.cbVAWindowSelection1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVAWindowSelection1.FormattingEnabled = True
         Me.cbVAWindowSelection1.Items.AddRange(New Object() {"-/-", "Eingang 1", "Eingang 2", "Eingang 3", "Eingang 4"})
-        Me.cbVAWindowSelection1.Location = New System.Drawing.Point(340, 39)
+        Me.cbVAWindowSelection1.Location = New System.Drawing.Point(305, 39)
         Me.cbVAWindowSelection1.Name = "cbVAWindowSelection1"
-        Me.cbVAWindowSelection1.Size = New System.Drawing.Size(120, 21)
+        Me.cbVAWindowSelection1.Size = New System.Drawing.Size(105, 21)
         '
         'cbVAModeSelection1
         '
         Me.cbVAModeSelection1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVAModeSelection1.FormattingEnabled = True
         Me.cbVAModeSelection1.Items.AddRange(New Object() {"-/-", "Heizen", "Kühlen", "Heizen und Kühlen"})
-        Me.cbVAModeSelection1.Location = New System.Drawing.Point(470, 39)
+        Me.cbVAModeSelection1.Location = New System.Drawing.Point(420, 39)
         Me.cbVAModeSelection1.Name = "cbVAModeSelection1"
-        Me.cbVAModeSelection1.Size = New System.Drawing.Size(120, 21)
+        Me.cbVAModeSelection1.Size = New System.Drawing.Size(105, 21)
         '
         'lblVAChannel1
         '
@@ -295,36 +295,36 @@ Partial Class uctlValveActuator
         Me.cbVASetPointSelection2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVASetPointSelection2.FormattingEnabled = True
         Me.cbVASetPointSelection2.Items.AddRange(New Object() {"-/-", "Sollwert 1", "Sollwert 2", "Sollwert 3", "Sollwert 4", "Sollwert 5", "Sollwert 6"})
-        Me.cbVASetPointSelection2.Location = New System.Drawing.Point(80, 66)
+        Me.cbVASetPointSelection2.Location = New System.Drawing.Point(75, 66)
         Me.cbVASetPointSelection2.Name = "cbVASetPointSelection2"
-        Me.cbVASetPointSelection2.Size = New System.Drawing.Size(120, 21)
+        Me.cbVASetPointSelection2.Size = New System.Drawing.Size(105, 21)
         '
         'cbVATempSelection2
         '
         Me.cbVATempSelection2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVATempSelection2.FormattingEnabled = True
         Me.cbVATempSelection2.Items.AddRange(New Object() {"-/-", "Raumtemperatur", "Externer Wert 1", "Externer Wert 2", "Externer Wert 3", "Externer Wert 4", "Externer Wert 5", "Externer Wert 6"})
-        Me.cbVATempSelection2.Location = New System.Drawing.Point(210, 66)
+        Me.cbVATempSelection2.Location = New System.Drawing.Point(190, 66)
         Me.cbVATempSelection2.Name = "cbVATempSelection2"
-        Me.cbVATempSelection2.Size = New System.Drawing.Size(120, 21)
+        Me.cbVATempSelection2.Size = New System.Drawing.Size(105, 21)
         '
         'cbVAWindowSelection2
         '
         Me.cbVAWindowSelection2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVAWindowSelection2.FormattingEnabled = True
         Me.cbVAWindowSelection2.Items.AddRange(New Object() {"-/-", "Eingang 1", "Eingang 2", "Eingang 3", "Eingang 4"})
-        Me.cbVAWindowSelection2.Location = New System.Drawing.Point(340, 66)
+        Me.cbVAWindowSelection2.Location = New System.Drawing.Point(305, 66)
         Me.cbVAWindowSelection2.Name = "cbVAWindowSelection2"
-        Me.cbVAWindowSelection2.Size = New System.Drawing.Size(120, 21)
+        Me.cbVAWindowSelection2.Size = New System.Drawing.Size(105, 21)
         '
         'cbVAModeSelection2
         '
         Me.cbVAModeSelection2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVAModeSelection2.FormattingEnabled = True
         Me.cbVAModeSelection2.Items.AddRange(New Object() {"-/-", "Heizen", "Kühlen", "Heizen und Kühlen"})
-        Me.cbVAModeSelection2.Location = New System.Drawing.Point(470, 66)
+        Me.cbVAModeSelection2.Location = New System.Drawing.Point(420, 66)
         Me.cbVAModeSelection2.Name = "cbVAModeSelection2"
-        Me.cbVAModeSelection2.Size = New System.Drawing.Size(120, 21)
+        Me.cbVAModeSelection2.Size = New System.Drawing.Size(105, 21)
         '
         'lblVAChannel2
         '
@@ -340,36 +340,36 @@ Partial Class uctlValveActuator
         Me.cbVASetPointSelection3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVASetPointSelection3.FormattingEnabled = True
         Me.cbVASetPointSelection3.Items.AddRange(New Object() {"-/-", "Sollwert 1", "Sollwert 2", "Sollwert 3", "Sollwert 4", "Sollwert 5", "Sollwert 6"})
-        Me.cbVASetPointSelection3.Location = New System.Drawing.Point(80, 93)
+        Me.cbVASetPointSelection3.Location = New System.Drawing.Point(75, 93)
         Me.cbVASetPointSelection3.Name = "cbVASetPointSelection3"
-        Me.cbVASetPointSelection3.Size = New System.Drawing.Size(120, 21)
+        Me.cbVASetPointSelection3.Size = New System.Drawing.Size(105, 21)
         '
         'cbVATempSelection3
         '
         Me.cbVATempSelection3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVATempSelection3.FormattingEnabled = True
         Me.cbVATempSelection3.Items.AddRange(New Object() {"-/-", "Raumtemperatur", "Externer Wert 1", "Externer Wert 2", "Externer Wert 3", "Externer Wert 4", "Externer Wert 5", "Externer Wert 6"})
-        Me.cbVATempSelection3.Location = New System.Drawing.Point(210, 93)
+        Me.cbVATempSelection3.Location = New System.Drawing.Point(190, 93)
         Me.cbVATempSelection3.Name = "cbVATempSelection3"
-        Me.cbVATempSelection3.Size = New System.Drawing.Size(120, 21)
+        Me.cbVATempSelection3.Size = New System.Drawing.Size(105, 21)
         '
         'cbVAWindowSelection3
         '
         Me.cbVAWindowSelection3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVAWindowSelection3.FormattingEnabled = True
         Me.cbVAWindowSelection3.Items.AddRange(New Object() {"-/-", "Eingang 1", "Eingang 2", "Eingang 3", "Eingang 4"})
-        Me.cbVAWindowSelection3.Location = New System.Drawing.Point(340, 93)
+        Me.cbVAWindowSelection3.Location = New System.Drawing.Point(305, 93)
         Me.cbVAWindowSelection3.Name = "cbVAWindowSelection3"
-        Me.cbVAWindowSelection3.Size = New System.Drawing.Size(120, 21)
+        Me.cbVAWindowSelection3.Size = New System.Drawing.Size(105, 21)
         '
         'cbVAModeSelection3
         '
         Me.cbVAModeSelection3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVAModeSelection3.FormattingEnabled = True
         Me.cbVAModeSelection3.Items.AddRange(New Object() {"-/-", "Heizen", "Kühlen", "Heizen und Kühlen"})
-        Me.cbVAModeSelection3.Location = New System.Drawing.Point(470, 93)
+        Me.cbVAModeSelection3.Location = New System.Drawing.Point(420, 93)
         Me.cbVAModeSelection3.Name = "cbVAModeSelection3"
-        Me.cbVAModeSelection3.Size = New System.Drawing.Size(120, 21)
+        Me.cbVAModeSelection3.Size = New System.Drawing.Size(105, 21)
         '
         'lblVAChannel3
         '
@@ -385,36 +385,36 @@ Partial Class uctlValveActuator
         Me.cbVASetPointSelection4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVASetPointSelection4.FormattingEnabled = True
         Me.cbVASetPointSelection4.Items.AddRange(New Object() {"-/-", "Sollwert 1", "Sollwert 2", "Sollwert 3", "Sollwert 4", "Sollwert 5", "Sollwert 6"})
-        Me.cbVASetPointSelection4.Location = New System.Drawing.Point(80, 120)
+        Me.cbVASetPointSelection4.Location = New System.Drawing.Point(75, 120)
         Me.cbVASetPointSelection4.Name = "cbVASetPointSelection4"
-        Me.cbVASetPointSelection4.Size = New System.Drawing.Size(120, 21)
+        Me.cbVASetPointSelection4.Size = New System.Drawing.Size(105, 21)
         '
         'cbVATempSelection4
         '
         Me.cbVATempSelection4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVATempSelection4.FormattingEnabled = True
         Me.cbVATempSelection4.Items.AddRange(New Object() {"-/-", "Raumtemperatur", "Externer Wert 1", "Externer Wert 2", "Externer Wert 3", "Externer Wert 4", "Externer Wert 5", "Externer Wert 6"})
-        Me.cbVATempSelection4.Location = New System.Drawing.Point(210, 120)
+        Me.cbVATempSelection4.Location = New System.Drawing.Point(190, 120)
         Me.cbVATempSelection4.Name = "cbVATempSelection4"
-        Me.cbVATempSelection4.Size = New System.Drawing.Size(120, 21)
+        Me.cbVATempSelection4.Size = New System.Drawing.Size(105, 21)
         '
         'cbVAWindowSelection4
         '
         Me.cbVAWindowSelection4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVAWindowSelection4.FormattingEnabled = True
         Me.cbVAWindowSelection4.Items.AddRange(New Object() {"-/-", "Eingang 1", "Eingang 2", "Eingang 3", "Eingang 4"})
-        Me.cbVAWindowSelection4.Location = New System.Drawing.Point(340, 120)
+        Me.cbVAWindowSelection4.Location = New System.Drawing.Point(305, 120)
         Me.cbVAWindowSelection4.Name = "cbVAWindowSelection4"
-        Me.cbVAWindowSelection4.Size = New System.Drawing.Size(120, 21)
+        Me.cbVAWindowSelection4.Size = New System.Drawing.Size(105, 21)
         '
         'cbVAModeSelection4
         '
         Me.cbVAModeSelection4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVAModeSelection4.FormattingEnabled = True
         Me.cbVAModeSelection4.Items.AddRange(New Object() {"-/-", "Heizen", "Kühlen", "Heizen und Kühlen"})
-        Me.cbVAModeSelection4.Location = New System.Drawing.Point(470, 120)
+        Me.cbVAModeSelection4.Location = New System.Drawing.Point(420, 120)
         Me.cbVAModeSelection4.Name = "cbVAModeSelection4"
-        Me.cbVAModeSelection4.Size = New System.Drawing.Size(120, 21)
+        Me.cbVAModeSelection4.Size = New System.Drawing.Size(105, 21)
         '
         'lblVAChannel4
         '
@@ -430,36 +430,36 @@ Partial Class uctlValveActuator
         Me.cbVASetPointSelection5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVASetPointSelection5.FormattingEnabled = True
         Me.cbVASetPointSelection5.Items.AddRange(New Object() {"-/-", "Sollwert 1", "Sollwert 2", "Sollwert 3", "Sollwert 4", "Sollwert 5", "Sollwert 6"})
-        Me.cbVASetPointSelection5.Location = New System.Drawing.Point(80, 147)
+        Me.cbVASetPointSelection5.Location = New System.Drawing.Point(75, 147)
         Me.cbVASetPointSelection5.Name = "cbVASetPointSelection5"
-        Me.cbVASetPointSelection5.Size = New System.Drawing.Size(120, 21)
+        Me.cbVASetPointSelection5.Size = New System.Drawing.Size(105, 21)
         '
         'cbVATempSelection5
         '
         Me.cbVATempSelection5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVATempSelection5.FormattingEnabled = True
         Me.cbVATempSelection5.Items.AddRange(New Object() {"-/-", "Raumtemperatur", "Externer Wert 1", "Externer Wert 2", "Externer Wert 3", "Externer Wert 4", "Externer Wert 5", "Externer Wert 6"})
-        Me.cbVATempSelection5.Location = New System.Drawing.Point(210, 147)
+        Me.cbVATempSelection5.Location = New System.Drawing.Point(190, 147)
         Me.cbVATempSelection5.Name = "cbVATempSelection5"
-        Me.cbVATempSelection5.Size = New System.Drawing.Size(120, 21)
+        Me.cbVATempSelection5.Size = New System.Drawing.Size(105, 21)
         '
         'cbVAWindowSelection5
         '
         Me.cbVAWindowSelection5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVAWindowSelection5.FormattingEnabled = True
         Me.cbVAWindowSelection5.Items.AddRange(New Object() {"-/-", "Eingang 1", "Eingang 2", "Eingang 3", "Eingang 4"})
-        Me.cbVAWindowSelection5.Location = New System.Drawing.Point(340, 147)
+        Me.cbVAWindowSelection5.Location = New System.Drawing.Point(305, 147)
         Me.cbVAWindowSelection5.Name = "cbVAWindowSelection5"
-        Me.cbVAWindowSelection5.Size = New System.Drawing.Size(120, 21)
+        Me.cbVAWindowSelection5.Size = New System.Drawing.Size(105, 21)
         '
         'cbVAModeSelection5
         '
         Me.cbVAModeSelection5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVAModeSelection5.FormattingEnabled = True
         Me.cbVAModeSelection5.Items.AddRange(New Object() {"-/-", "Heizen", "Kühlen", "Heizen und Kühlen"})
-        Me.cbVAModeSelection5.Location = New System.Drawing.Point(470, 147)
+        Me.cbVAModeSelection5.Location = New System.Drawing.Point(420, 147)
         Me.cbVAModeSelection5.Name = "cbVAModeSelection5"
-        Me.cbVAModeSelection5.Size = New System.Drawing.Size(120, 21)
+        Me.cbVAModeSelection5.Size = New System.Drawing.Size(105, 21)
         '
         'lblVAChannel5
         '
@@ -475,36 +475,36 @@ Partial Class uctlValveActuator
         Me.cbVASetPointSelection6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVASetPointSelection6.FormattingEnabled = True
         Me.cbVASetPointSelection6.Items.AddRange(New Object() {"-/-", "Sollwert 1", "Sollwert 2", "Sollwert 3", "Sollwert 4", "Sollwert 5", "Sollwert 6"})
-        Me.cbVASetPointSelection6.Location = New System.Drawing.Point(80, 174)
+        Me.cbVASetPointSelection6.Location = New System.Drawing.Point(75, 174)
         Me.cbVASetPointSelection6.Name = "cbVASetPointSelection6"
-        Me.cbVASetPointSelection6.Size = New System.Drawing.Size(120, 21)
+        Me.cbVASetPointSelection6.Size = New System.Drawing.Size(105, 21)
         '
         'cbVATempSelection6
         '
         Me.cbVATempSelection6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVATempSelection6.FormattingEnabled = True
         Me.cbVATempSelection6.Items.AddRange(New Object() {"-/-", "Raumtemperatur", "Externer Wert 1", "Externer Wert 2", "Externer Wert 3", "Externer Wert 4", "Externer Wert 5", "Externer Wert 6"})
-        Me.cbVATempSelection6.Location = New System.Drawing.Point(210, 174)
+        Me.cbVATempSelection6.Location = New System.Drawing.Point(190, 174)
         Me.cbVATempSelection6.Name = "cbVATempSelection6"
-        Me.cbVATempSelection6.Size = New System.Drawing.Size(120, 21)
+        Me.cbVATempSelection6.Size = New System.Drawing.Size(105, 21)
         '
         'cbVAWindowSelection6
         '
         Me.cbVAWindowSelection6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVAWindowSelection6.FormattingEnabled = True
         Me.cbVAWindowSelection6.Items.AddRange(New Object() {"-/-", "Eingang 1", "Eingang 2", "Eingang 3", "Eingang 4"})
-        Me.cbVAWindowSelection6.Location = New System.Drawing.Point(340, 174)
+        Me.cbVAWindowSelection6.Location = New System.Drawing.Point(305, 174)
         Me.cbVAWindowSelection6.Name = "cbVAWindowSelection6"
-        Me.cbVAWindowSelection6.Size = New System.Drawing.Size(120, 21)
+        Me.cbVAWindowSelection6.Size = New System.Drawing.Size(105, 21)
         '
         'cbVAModeSelection6
         '
         Me.cbVAModeSelection6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVAModeSelection6.FormattingEnabled = True
         Me.cbVAModeSelection6.Items.AddRange(New Object() {"-/-", "Heizen", "Kühlen", "Heizen und Kühlen"})
-        Me.cbVAModeSelection6.Location = New System.Drawing.Point(470, 174)
+        Me.cbVAModeSelection6.Location = New System.Drawing.Point(420, 174)
         Me.cbVAModeSelection6.Name = "cbVAModeSelection6"
-        Me.cbVAModeSelection6.Size = New System.Drawing.Size(120, 21)
+        Me.cbVAModeSelection6.Size = New System.Drawing.Size(105, 21)
         '
         'lblVAChannel6
         '
@@ -520,36 +520,36 @@ Partial Class uctlValveActuator
         Me.cbVASetPointSelection7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVASetPointSelection7.FormattingEnabled = True
         Me.cbVASetPointSelection7.Items.AddRange(New Object() {"-/-", "Sollwert 1", "Sollwert 2", "Sollwert 3", "Sollwert 4", "Sollwert 5", "Sollwert 6"})
-        Me.cbVASetPointSelection7.Location = New System.Drawing.Point(80, 201)
+        Me.cbVASetPointSelection7.Location = New System.Drawing.Point(75, 201)
         Me.cbVASetPointSelection7.Name = "cbVASetPointSelection7"
-        Me.cbVASetPointSelection7.Size = New System.Drawing.Size(120, 21)
+        Me.cbVASetPointSelection7.Size = New System.Drawing.Size(105, 21)
         '
         'cbVATempSelection7
         '
         Me.cbVATempSelection7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVATempSelection7.FormattingEnabled = True
         Me.cbVATempSelection7.Items.AddRange(New Object() {"-/-", "Raumtemperatur", "Externer Wert 1", "Externer Wert 2", "Externer Wert 3", "Externer Wert 4", "Externer Wert 5", "Externer Wert 6"})
-        Me.cbVATempSelection7.Location = New System.Drawing.Point(210, 201)
+        Me.cbVATempSelection7.Location = New System.Drawing.Point(190, 201)
         Me.cbVATempSelection7.Name = "cbVATempSelection7"
-        Me.cbVATempSelection7.Size = New System.Drawing.Size(120, 21)
+        Me.cbVATempSelection7.Size = New System.Drawing.Size(105, 21)
         '
         'cbVAWindowSelection7
         '
         Me.cbVAWindowSelection7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVAWindowSelection7.FormattingEnabled = True
         Me.cbVAWindowSelection7.Items.AddRange(New Object() {"-/-", "Eingang 1", "Eingang 2", "Eingang 3", "Eingang 4"})
-        Me.cbVAWindowSelection7.Location = New System.Drawing.Point(340, 201)
+        Me.cbVAWindowSelection7.Location = New System.Drawing.Point(305, 201)
         Me.cbVAWindowSelection7.Name = "cbVAWindowSelection7"
-        Me.cbVAWindowSelection7.Size = New System.Drawing.Size(120, 21)
+        Me.cbVAWindowSelection7.Size = New System.Drawing.Size(105, 21)
         '
         'cbVAModeSelection7
         '
         Me.cbVAModeSelection7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVAModeSelection7.FormattingEnabled = True
         Me.cbVAModeSelection7.Items.AddRange(New Object() {"-/-", "Heizen", "Kühlen", "Heizen und Kühlen"})
-        Me.cbVAModeSelection7.Location = New System.Drawing.Point(470, 201)
+        Me.cbVAModeSelection7.Location = New System.Drawing.Point(420, 201)
         Me.cbVAModeSelection7.Name = "cbVAModeSelection7"
-        Me.cbVAModeSelection7.Size = New System.Drawing.Size(120, 21)
+        Me.cbVAModeSelection7.Size = New System.Drawing.Size(105, 21)
         '
         'lblVAChannel7
         '
@@ -565,36 +565,36 @@ Partial Class uctlValveActuator
         Me.cbVASetPointSelection8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVASetPointSelection8.FormattingEnabled = True
         Me.cbVASetPointSelection8.Items.AddRange(New Object() {"-/-", "Sollwert 1", "Sollwert 2", "Sollwert 3", "Sollwert 4", "Sollwert 5", "Sollwert 6"})
-        Me.cbVASetPointSelection8.Location = New System.Drawing.Point(80, 228)
+        Me.cbVASetPointSelection8.Location = New System.Drawing.Point(75, 228)
         Me.cbVASetPointSelection8.Name = "cbVASetPointSelection8"
-        Me.cbVASetPointSelection8.Size = New System.Drawing.Size(120, 21)
+        Me.cbVASetPointSelection8.Size = New System.Drawing.Size(105, 21)
         '
         'cbVATempSelection8
         '
         Me.cbVATempSelection8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVATempSelection8.FormattingEnabled = True
         Me.cbVATempSelection8.Items.AddRange(New Object() {"-/-", "Raumtemperatur", "Externer Wert 1", "Externer Wert 2", "Externer Wert 3", "Externer Wert 4", "Externer Wert 5", "Externer Wert 6"})
-        Me.cbVATempSelection8.Location = New System.Drawing.Point(210, 228)
+        Me.cbVATempSelection8.Location = New System.Drawing.Point(190, 228)
         Me.cbVATempSelection8.Name = "cbVATempSelection8"
-        Me.cbVATempSelection8.Size = New System.Drawing.Size(120, 21)
+        Me.cbVATempSelection8.Size = New System.Drawing.Size(105, 21)
         '
         'cbVAWindowSelection8
         '
         Me.cbVAWindowSelection8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVAWindowSelection8.FormattingEnabled = True
         Me.cbVAWindowSelection8.Items.AddRange(New Object() {"-/-", "Eingang 1", "Eingang 2", "Eingang 3", "Eingang 4"})
-        Me.cbVAWindowSelection8.Location = New System.Drawing.Point(340, 228)
+        Me.cbVAWindowSelection8.Location = New System.Drawing.Point(305, 228)
         Me.cbVAWindowSelection8.Name = "cbVAWindowSelection8"
-        Me.cbVAWindowSelection8.Size = New System.Drawing.Size(120, 21)
+        Me.cbVAWindowSelection8.Size = New System.Drawing.Size(105, 21)
         '
         'cbVAModeSelection8
         '
         Me.cbVAModeSelection8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbVAModeSelection8.FormattingEnabled = True
         Me.cbVAModeSelection8.Items.AddRange(New Object() {"-/-", "Heizen", "Kühlen", "Heizen und Kühlen"})
-        Me.cbVAModeSelection8.Location = New System.Drawing.Point(470, 228)
+        Me.cbVAModeSelection8.Location = New System.Drawing.Point(420, 228)
         Me.cbVAModeSelection8.Name = "cbVAModeSelection8"
-        Me.cbVAModeSelection8.Size = New System.Drawing.Size(120, 21)
+        Me.cbVAModeSelection8.Size = New System.Drawing.Size(105, 21)
         '
         'lblVAChannel8
         '

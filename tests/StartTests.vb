@@ -14,6 +14,8 @@ Public Class StartTests
         Dim main = LorraBex.My.MyProject.Forms.frmMain
         main.Show()
         Assert.Same(main.SplitContainer1.Panel1, main.tvTopics.Parent)
+        Assert.Equal("Common", main.tvTopics.SelectedNode.Name)
+        Assert.True(main.SplitContainer1.Panel2.Controls.Count > 0)
         Assert.False(main.btRead1.Visible)
         main.Close()
     End Sub

@@ -1,0 +1,38 @@
+Public Class EnOceanTests
+
+    <Fact>
+    Public Sub SrStartBuildsTreeAndTopicShowsOnlyItsPanel()
+        Dim login As New LorraBex.frmLogin()
+        login.Show()
+        login.btEnglishSR.PerformClick()
+
+        Dim main = LorraBex.My.MyProject.Forms.frmMain
+        main.Show()
+        Assert.Equal("Sensor 20", main.tvTopics.Nodes("Sensors").Nodes("Sensor20").Text)
+        Assert.Single(main.pnlCommon.Controls.OfType(Of LorraBex.uctlEnOceanCommon)())
+
+        main.tvTopics.SelectedNode = main.tvTopics.Nodes("Setpoints").Nodes("Setpoint3")
+        Dim shown = main.SplitContainer1.Panel2.Controls.Cast(Of Control)().Where(Function(c) c.Visible)
+        Assert.Equal("3", DirectCast(Assert.Single(shown), LorraBex.uctlSetpoint).lblIndex.Text)
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TimeTableAndValveActuatorValuesGoThroughTheTemplate()
+        Dim dev As New LorraBex.EnOceanDevDesc()
+        Dim tt1 As New LorraBex.uctlTimeTable(), tt2 As New LorraBex.uctlTimeTable()
+        tt1.cbHours15.SelectedIndex = 7
+        tt1.chkbSunday15.Checked = True
+        dev.GetValueFromTimeTableControls(tt1)
+        dev.FillTimeTableControls(tt2)
+        Assert.Equal(7, tt2.cbHours15.SelectedIndex)
+        Assert.True(tt2.chkbSunday15.Checked)
+
+        Dim va1 As New LorraBex.uctlValveActuator(), va2 As New LorraBex.uctlValveActuator()
+        va1.cbVAModeSelection8.SelectedIndex = 1
+        dev.GetValueFromValveActuatorControls(va1)
+        dev.FillValveActuatorControls(va2)
+        Assert.Equal(1, va2.cbVAModeSelection8.SelectedIndex)
+    End Sub
+
+End Class
