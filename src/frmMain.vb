@@ -39,8 +39,8 @@ Public Class frmMain
         devDesc.AddUserControls()
         devDesc.AssembleTreeView(g_intLanguageLCID)
         If g_ModBusDevDesc Is Nothing Then
-            ' The SR family has no device link.
-            pnlCommon.Visible = False
+            ' The SR family has no device link, so no device buttons.
+            uctlModBusButtons1.Visible = False
         Else
             g_ModBusDevDesc.InitComPort()
             Try
