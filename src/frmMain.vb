@@ -51,6 +51,7 @@ Public Class frmMain
         End If
         HideButtons()
         tvTopics.SelectedNode = tvTopics.Nodes(0)
+        LoadLanguage()
     End Sub
 
     Private Sub tvTopics_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvTopics.AfterSelect
