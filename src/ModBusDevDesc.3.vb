@@ -259,7 +259,11 @@ Partial Public Class ModBusDevDesc
 
                 Case T_STATE.REQ_READ_CONFIG_COILS
                     'Configcoils sollen gelesen werden
-                    Me.sio_readCoils(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
+                    If g_lastReq.cntCharsToRead = 0 Then
+                        Me.sio_readCoils(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
+                    Else
+                        Me.sio_readConfigCoils(CType(uctlModBusParam1.nudDevAddress.Value, Integer))
+                    End If
 
                 Case T_STATE.REQ_READ_COILS
                     'Coils sollen gelesen werden

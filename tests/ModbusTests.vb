@@ -4,19 +4,6 @@ Imports Modbus.Device
 
 ' The Modbus RTU master the program uses, against the room controller stand-in over an in-memory line.
 Public Class ModbusTests
-    ' Each frame the master writes is answered at once; the reply waits to be read, and an empty
-    ' reply reads as end of stream (a silent device).
-    Private Class Wire
-        Inherits MemoryStream
-        Public Answer As Func(Of Byte(), Byte())
-        Public Overrides Sub Write(ByVal buffer As Byte(), ByVal offset As Integer, ByVal count As Integer)
-            Dim reply = Answer(buffer.Skip(offset).Take(count).ToArray())
-            SetLength(0)
-            MyBase.Write(reply, 0, reply.Length)
-            Position = 0
-        End Sub
-    End Class
-
     Private ReadOnly device As New RoomDevice.Slave(1)
     Private ReadOnly line As New Wire With {.Answer = AddressOf device.Answer}
     Private ReadOnly master As New ModbusSerialMaster(line)
