@@ -87,6 +87,40 @@ Partial Public Class ModBusDevDesc
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The three panel fillers LoadParameters calls, twins of the readers beside them.
+    ''' </summary>
+    Public Sub FillLCDControl(ByVal ctrl As uctlLCD)
+        Dim lcdParams As New LCD
+        lcdParams = m_ParameterTemplates.ParameterTemplate.LCD
+        Try
+            ctrl.cbBgColor.SelectedIndex = lcdParams.cpBgColor.Value
+            ctrl.nudCleanTime.Value = lcdParams.cpCleanTime.Value
+            ctrl.nudContrast.Value = lcdParams.cpContrast.Value
+            ctrl.nudDirectModeTime.Value = lcdParams.cpDirectModeTime.Value
+            ctrl.nudFontBgIdle.Value = lcdParams.cpFontBgIdle.Value
+            ctrl.nudFontBgStandard.Value = lcdParams.cpFontBgStandard.Value
+            ctrl.nudFontBgStandby.Value = lcdParams.cpFontBgStandby.Value
+            ctrl.nudIdleTime.Value = lcdParams.cpIdleTime.Value
+            ctrl.nudLcdBgIdle.Value = lcdParams.cpLcdBgIdle.Value
+            ctrl.nudLcdBgStandard.Value = lcdParams.cpLcdBgStandard.Value
+            ctrl.nudLcdBgStandby.Value = lcdParams.cpLcdBgStandby.Value
+            ctrl.nudMenuModeTime.Value = lcdParams.cpMenuModeTime.Value
+            ctrl.nudNrSubMenu.Value = lcdParams.cpNrSubMenu.Value
+            ctrl.nudStandbyTime.Value = lcdParams.cpStandbyTime.Value
+            ctrl.nudTimeSubMenu.Value = lcdParams.cpTimeSubMenu.Value
+            ctrl.nudUpdateDisplay.Value = lcdParams.cpUpdateDisplay.Value
+            ctrl.cbShowLineA.SelectedIndex = lcdParams.ccShowLineA.Value
+            ctrl.cbShowLineB.SelectedIndex = lcdParams.ccShowLineB.Value
+            ctrl.cbShowLineC.SelectedIndex = lcdParams.ccShowLineC.Value
+            ctrl.cbShowLineD.SelectedIndex = lcdParams.ccShowLineD.Value
+            ctrl.cbShowLineE.SelectedIndex = lcdParams.ccShowLineE.Value
+            ctrl.cbStandardScreen.SelectedIndex = lcdParams.cpStandardScreen.Value
+        Catch ex As Exception
+            MsgBox("Failure while updating LCD parameters")
+        End Try
+    End Sub
+
     Public Sub GetValueFromLCDControl(ByVal ctrl As uctlLCD)
         Dim lcdParams As New LCD
         lcdParams = m_ParameterTemplates.ParameterTemplate.LCD
@@ -118,6 +152,23 @@ Partial Public Class ModBusDevDesc
         End Try
     End Sub
 
+    Public Sub FillMessageControl(ByVal ctrl As uctlMessages)
+        Dim msgs As New Messages
+        msgs = m_ParameterTemplates.ParameterTemplate.Messages
+        Try
+            ctrl.tbMessage1.Text = msgs.cpMessage1.Value
+            ctrl.tbMessage2.Text = msgs.cpMessage2.Value
+            ctrl.tbMessage3.Text = msgs.cpMessage3.Value
+            ctrl.tbMessage4.Text = msgs.cpMessage4.Value
+            ctrl.tbMessage5.Text = msgs.cpMessage5.Value
+            ctrl.tbMessage6.Text = msgs.cpMessage6.Value
+            ctrl.tbMessage7.Text = msgs.cpMessage7.Value
+            ctrl.tbMessage8.Text = msgs.cpMessage8.Value
+        Catch ex As Exception
+            MsgBox("Failure while updating message parameters")
+        End Try
+    End Sub
+
     Public Sub GetValueFromMessageControl(ByVal ctrl As uctlMessages)
         Dim msgs As New Messages
         msgs = m_ParameterTemplates.ParameterTemplate.Messages
@@ -132,6 +183,20 @@ Partial Public Class ModBusDevDesc
             msgs.cpMessage8.Value = ctrl.tbMessage8.Text
         Catch ex As Exception
             MsgBox("Failure while updating message parameters")
+        End Try
+    End Sub
+
+    Public Sub FillOccupControl(ByVal ctrl As uctlOccupancy)
+        Dim occup As New Occupancy
+        occup = m_ParameterTemplates.ParameterTemplate.Occupancy
+        Try
+            ctrl.nudOccupBypass.Value = occup.cpOccupBypass.Value
+            ctrl.cbOccupReset.SelectedIndex = occup.cpOccupReset.Value
+            ctrl.cbShowOccup.SelectedIndex = occup.ccShowOccup.Value
+            ctrl.nudOccupLoweringValue.Value = occup.cpLoweringValue.Value
+            ctrl.cbUseSetpOffsAtUnoccupiedMode.SelectedIndex = occup.cpUseSetpOffsAtUnoccupiedMode.Value
+        Catch ex As Exception
+            MsgBox("Failure while updating occupancy parameters")
         End Try
     End Sub
 

@@ -43,7 +43,7 @@ Partial Public Class ModBusDevDesc
 
 
     ''' <summary>
-    ''' Copies every panel back into the template, then writes this object as XML to File. Only
+    ''' Copies every panel back into the template, then writes the template as XML to File. Only
     ''' failures in creating or writing the file return False. The setpoint and common readers below
     ''' catch their own errors and show a message box, so the save goes on after them.
     ''' </summary>
@@ -85,14 +85,13 @@ Partial Public Class ModBusDevDesc
         GetValueFromExternalControl(uctlExtValue6, 5)
 
 
-        ' XmlSerializer writes only public readable and writable members of ModBusDevDesc, so the
-        ' private panel fields never appear in the file.
-        xml = New XmlSerializer(GetType(ModBusDevDesc))
+        ' The template, not this object, goes into the file: it holds every panel's parameters.
+        xml = New XmlSerializer(GetType(MBParameterTemplates))
         Try
             ' False overwrites an existing file instead of appending to it.
             writeStream = New StreamWriter(File, False)
 
-            xml.Serialize(writeStream, Me)
+            xml.Serialize(writeStream, m_ParameterTemplates)
             writeStream.Flush()
             writeStream.Close()
         Catch ex As Exception
@@ -100,6 +99,54 @@ Partial Public Class ModBusDevDesc
             ' False, with no message.
             Return False
         End Try
+        Return True
+
+    End Function
+
+    ''' <summary>
+    ''' Reads a file written by SaveParameters into the template, then fills every panel from it.
+    ''' A file that cannot be read as a template returns False and leaves template and panels as
+    ''' they were.
+    ''' </summary>
+    Public Function LoadParameters(ByVal File As String) As Boolean
+        Dim xml As XmlSerializer = Nothing
+        Dim readStream As StreamReader = Nothing
+
+        xml = New XmlSerializer(GetType(MBParameterTemplates))
+        Try
+            readStream = New StreamReader(File)
+
+            m_ParameterTemplates = xml.Deserialize(readStream)
+            readStream.Close()
+        Catch ex As Exception
+            Return False
+        End Try
+
+        FillButtonControl(uctlButtons1)
+        FillCommonControl(uctlCommon1)
+        FillFanCoilControl(uctlFanCoil1)
+        FillInputsControl(uctlInputs1)
+        FillLCDControl(uctlLCD1)
+        FillMessageControl(uctlMessages1)
+        FillOccupControl(uctlOccupancy1)
+        FillControllerControl(uctlController1, 0)
+        FillControllerControl(uctlController2, 1)
+        FillControllerControl(uctlController3, 2)
+        FillControllerControl(uctlController4, 3)
+        FillControllerControl(uctlController5, 4)
+        FillControllerControl(uctlController6, 5)
+        FillSetpointControls(uctlSetpoint1, 0)
+        FillSetpointControls(uctlSetpoint2, 1)
+        FillSetpointControls(uctlSetpoint3, 2)
+        FillSetpointControls(uctlSetpoint4, 3)
+        FillSetpointControls(uctlSetpoint5, 4)
+        FillSetpointControls(uctlSetpoint6, 5)
+        FillExternalControl(uctlExtValue1, 0)
+        FillExternalControl(uctlExtValue2, 1)
+        FillExternalControl(uctlExtValue3, 2)
+        FillExternalControl(uctlExtValue4, 3)
+        FillExternalControl(uctlExtValue5, 4)
+        FillExternalControl(uctlExtValue6, 5)
         Return True
 
     End Function

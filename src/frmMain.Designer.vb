@@ -33,9 +33,16 @@ Partial Class frmMain
         Me.Tm_PollDevice = New System.Windows.Forms.Timer(Me.components)
         Me.Tm_WriteValues = New System.Windows.Forms.Timer(Me.components)
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.mnuFile = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuSaveParams = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuLoadParams = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.SplitContainer1.Panel1.SuspendLayout()
         Me.SplitContainer1.SuspendLayout()
         Me.pnlCommon.SuspendLayout()
+        Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'SplitContainer1
@@ -104,6 +111,39 @@ Partial Class frmMain
         Me.SerialPort1.BaudRate = 19200
         Me.SerialPort1.Parity = System.IO.Ports.Parity.Even
         '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFile})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(984, 24)
+        Me.MenuStrip1.TabIndex = 2
+        '
+        'mnuFile
+        '
+        Me.mnuFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuSaveParams, Me.mnuLoadParams})
+        Me.mnuFile.Name = "mnuFile"
+        Me.mnuFile.Text = "Datei"
+        '
+        'mnuSaveParams
+        '
+        Me.mnuSaveParams.Name = "mnuSaveParams"
+        Me.mnuSaveParams.Text = "Parameter speichern..."
+        '
+        'mnuLoadParams
+        '
+        Me.mnuLoadParams.Name = "mnuLoadParams"
+        Me.mnuLoadParams.Text = "Parameter laden..."
+        '
+        'SaveFileDialog1
+        '
+        Me.SaveFileDialog1.DefaultExt = "xml"
+        Me.SaveFileDialog1.Filter = "XML-Dateien (*.xml)|*.xml"
+        '
+        'OpenFileDialog1
+        '
+        Me.OpenFileDialog1.Filter = "XML-Dateien (*.xml)|*.xml"
+        '
         'frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -111,13 +151,18 @@ Partial Class frmMain
         Me.ClientSize = New System.Drawing.Size(984, 662)
         Me.Controls.Add(Me.SplitContainer1)
         Me.Controls.Add(Me.pnlCommon)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.MainMenuStrip = Me.MenuStrip1
         Me.Name = "frmMain"
         Me.Text = "LorraBex"
         Me.SplitContainer1.Panel1.ResumeLayout(False)
         Me.SplitContainer1.ResumeLayout(False)
         Me.pnlCommon.ResumeLayout(False)
         Me.pnlCommon.PerformLayout()
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
     Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
@@ -130,4 +175,10 @@ Partial Class frmMain
     Friend WithEvents Tm_PollDevice As System.Windows.Forms.Timer
     Friend WithEvents Tm_WriteValues As System.Windows.Forms.Timer
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents mnuFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSaveParams As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuLoadParams As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
 End Class

@@ -1,6 +1,6 @@
 ''' <summary>
-''' The main window: topic tree left, topic panels right, port settings and device buttons on top.
-''' The rest of the program talks to its default instance (frmMain.X).
+''' The main window: topic tree left, topic panels right, the file menu, port settings and device
+''' buttons on top. The rest of the program talks to its default instance (frmMain.X).
 ''' </summary>
 Public Class frmMain
 
@@ -39,8 +39,9 @@ Public Class frmMain
         devDesc.AddUserControls()
         devDesc.AssembleTreeView(g_intLanguageLCID)
         If g_ModBusDevDesc Is Nothing Then
-            ' The SR family has no device link, so no device buttons.
+            ' The SR family has no device link, so no device buttons and no parameter file.
             uctlModBusButtons1.Visible = False
+            MenuStrip1.Visible = False
         Else
             g_ModBusDevDesc.InitComPort()
             Try
@@ -70,6 +71,20 @@ Public Class frmMain
         Tm_PollDevice.Stop()
         Tm_WriteValues.Stop()
         SerialPort1.Close()
+    End Sub
+
+    Private Sub mnuSaveParams_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSaveParams.Click
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If Not g_ModBusDevDesc.SaveParameters(SaveFileDialog1.FileName) Then
+            MsgBox("Die Parameter konnten nicht gespeichert werden!")
+        End If
+    End Sub
+
+    Private Sub mnuLoadParams_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLoadParams.Click
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If Not g_ModBusDevDesc.LoadParameters(OpenFileDialog1.FileName) Then
+            MsgBox("Die Datei enthält keine Parameter!")
+        End If
     End Sub
 
     Public Sub StopReadDevice()
