@@ -1,5 +1,5 @@
 ''' <summary>
-''' Deutet ein 16-Bit-Registerwort als Zweierkomplement um (65535 &lt;-&gt; -1), ohne Überlauf.
+''' Reinterprets a 16-bit register word as two's complement (65535 &lt;-&gt; -1), without overflow.
 ''' </summary>
 Public Module Wandeln
 

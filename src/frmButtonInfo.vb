@@ -1,6 +1,6 @@
 ''' <summary>
-''' Zeigt, welche Tasten welche Funktionen tragen können (Schaltfläche "INFO: Zeige Tastenzuordnung"
-''' auf der Tasten-Seite).
+''' Shows which keys can carry which functions (the button "INFO: Zeige Tastenzuordnung" on the
+''' keys page).
 ''' </summary>
 Public Class frmButtonInfo
 

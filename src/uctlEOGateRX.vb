@@ -1,7 +1,7 @@
 ''' <summary>
-''' Ein Kanal des EnOcean-Gateways. Dieselbe Seite dient den 20 Empfangs- und den 10 Sendekanälen;
-''' lblRXTX ("RX"/"TX") unterscheidet sie und blendet die nur für eine Richtung belegten Felder ein.
-''' Jedes Feld ist ein Registerwort.
+''' One channel of the EnOcean gateway. The same page serves the 20 receive and the 10 send
+''' channels; lblRXTX ("RX"/"TX") tells them apart and shows the fields only one direction uses.
+''' Each field is one register word.
 ''' </summary>
 Public Class uctlEOGateRX
 
@@ -11,8 +11,8 @@ Public Class uctlEOGateRX
     End Sub
 
     ''' <summary>
-    ''' Schreibt ein Registerwort in ein Control: TextBox zeigt die Zahl, CheckBox ist bei jedem Wert
-    ''' ungleich 0 gesetzt, ComboBox setzt den Index (außerhalb der Liste Eintrag 0 und Meldung).
+    ''' Writes one register word into a control: a TextBox shows the number, a CheckBox is ticked for
+    ''' any value but 0, a ComboBox takes it as its index (past the list: item 0 and a message).
     ''' </summary>
     Public Function WriteValueToCtrl(Of T As Control)(ByVal ctrl As T, ByVal value As UInt16) As Boolean
         Select Case TypeName(ctrl)
@@ -34,9 +34,9 @@ Public Class uctlEOGateRX
     End Function
 
     ''' <summary>
-    ''' Liest ein Control als Registerwort. offset ist die Lage des Registers im Feld. Nur der
-    ''' Sendebereich ab DB0 umfasst mehrere Register: Offset 1 bis 4 auf tbDB0 sind die folgenden
-    ''' Register ID3 bis ID0. Eine gesetzte CheckBox ergibt 1.
+    ''' Reads a control as a register word. offset is the register's place in the field. Only the send
+    ''' range from DB0 spans several registers: offsets 1 to 4 on tbDB0 are the registers ID3 to ID0
+    ''' that follow. A ticked CheckBox gives 1.
     ''' </summary>
     Public Function ReadValueFromCtrl(ByVal ctrl As Control, ByVal offset As Integer) As UInt16
         If ctrl Is tbDB0 AndAlso offset > 0 Then
@@ -54,7 +54,7 @@ Public Class uctlEOGateRX
     End Function
 
     ''' <summary>
-    ''' Empfangskanäle zeigen FUNC, TYPE, Antwortkanal und Anlernen, Sendekanäle Status und Senden.
+    ''' Receive channels show FUNC, TYPE, response channel and learn; send channels status and send.
     ''' </summary>
     Private Sub lblRXTX_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblRXTX.TextChanged
         Dim rx As Boolean = (lblRXTX.Text = "RX")
@@ -63,8 +63,8 @@ Public Class uctlEOGateRX
     End Sub
 
     ''' <summary>
-    ''' Der Anlernkanal (Register 1280, base.EOGateSetLRNChannel) ist die Nummer des angehakten
-    ''' Empfangskanals; das Abhaken des eigenen Kanals setzt ihn auf 0 (keiner).
+    ''' The learn channel (register 1280, base.EOGateSetLRNChannel) is the number of the ticked receive
+    ''' channel; unticking this channel sets it back to 0 (none).
     ''' </summary>
     Private Sub chkbLearn_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkbLearn.CheckedChanged
         If chkbLearn.Checked Then

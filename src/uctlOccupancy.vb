@@ -1,14 +1,14 @@
 ''' <summary>
-''' Präsenz-Seite: Konfiguration (über die Vorlage), Eingangsregister 1031/1032, Sperr-Coil 262 und
-''' Ausgangsregister 792. Register werden einzeln über WriteValueToCtrl/ReadValueFromCtrl gelesen
-''' und geschrieben.
+''' Occupancy page: configuration (through the template), input registers 1031/1032, lock coil 262
+''' and output register 792. Registers are read and written one at a time through
+''' WriteValueToCtrl/ReadValueFromCtrl.
 ''' </summary>
 Public Class uctlOccupancy
 
     ''' <summary>
-    ''' Schreibt einen Registerwert in ein Control. NumericUpDown nimmt den Rohwert (Verzögerung ohne
-    ''' Zehntel), auf Minimum..Maximum begrenzt. ComboBox setzt den Index; ein Index außerhalb der
-    ''' Liste wählt Eintrag 0 und zeigt eine Meldung. Label zeigt den Rohwert.
+    ''' Writes a register word into a control. A NumericUpDown takes the raw value (the delay has no
+    ''' tenths), clamped to Minimum..Maximum. A ComboBox takes it as its index; an index past the list
+    ''' selects item 0 and shows a message. A Label shows the raw value.
     ''' </summary>
     Public Function WriteValueToCtrl(ByVal ctrl As Control, ByVal value As UInt16) As Boolean
         Select Case TypeName(ctrl)
@@ -36,8 +36,8 @@ Public Class uctlOccupancy
     End Function
 
     ''' <summary>
-    ''' Liest ein Control als Registerwert zurück: NumericUpDown den Wert, ComboBox den Index.
-    ''' Ohne Auswahl (-1) wirft die Umwandlung nach UInt16 eine OverflowException.
+    ''' Reads a control back as a register word: a NumericUpDown its value, a ComboBox its index.
+    ''' With no selection (-1) the conversion to UInt16 throws an OverflowException.
     ''' </summary>
     Public Function ReadValueFromCtrl(ByVal ctrl As Control) As UInt16
         Select Case TypeName(ctrl)

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Seite eines Funksensors mit den vier Werten aus EOSensor. Keine Fill-/GetValue-Routine bindet
-''' sie bisher an die Vorlage.
+''' Page of one radio sensor with the four values of EOSensor. No Fill/GetValue routine binds them
+''' to the template.
 ''' </summary>
 Public Class uctlSensor
 

@@ -1,7 +1,7 @@
 ''' <summary>
-''' Stellantrieb-Seite: je Kanal 1 bis 8 eine Auswahl für Sollwert, Temperatur, Fenster und
-''' Betriebsart sowie drei Alarme. Die Werte laufen über FillValveActuatorControls und
-''' GetValueFromValveActuatorControls (EnOceanDevDesc) als Listenindex.
+''' Valve actuator page: for each channel 1 to 8 a choice of setpoint, temperature, window and
+''' operating mode, and three alarms. The values go through FillValveActuatorControls and
+''' GetValueFromValveActuatorControls (EnOceanDevDesc) as list indexes.
 ''' </summary>
 Public Class uctlValveActuator
 

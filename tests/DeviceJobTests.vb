@@ -91,6 +91,9 @@ Public Class DeviceJobTests
         Panel(Of uctlCommon)().nudPassCode.Value = 1234
         Panel(Of uctlMessages)().tbMessage1.Text = "Hallo"
         Panel(Of uctlExtValues)(5).cbShowDisplay.SelectedIndex = 1
+        ' Below build 6935 the configuration registers read in block 0 end at 372.
+        Assert.Contains("3:356+16", requests)
+        Assert.DoesNotContain(requests, Function(r) r.StartsWith("3:372+"))
         requests.Clear()
         Run(AddressOf main.btWriteParams.PerformClick, AddressOf Idle)
         Assert.Equal(1234, CInt(device.Holding(T_ADDRESS_CONFIGREG.MB_PASS_CODE_CR)))
