@@ -92,7 +92,7 @@ Public Class DeviceJobTests
         Panel(Of uctlMessages)().tbMessage1.Text = "Hallo"
         Panel(Of uctlExtValues)(5).cbShowDisplay.SelectedIndex = 1
         ' Below build 6935 the configuration registers read in block 0 end at 372.
-        Assert.Contains("3:356+16", requests)
+        Assert.Contains("3:368+4", requests)
         Assert.DoesNotContain(requests, Function(r) r.StartsWith("3:372+"))
         requests.Clear()
         Run(AddressOf main.btWriteParams.PerformClick, AddressOf Idle)
