@@ -12,16 +12,20 @@ Public Class DeviceJobTests
 
     Private Sub Open(Optional ByVal firmware As UShort = 6935)
         device.Holding(T_ADDRESS_CONFIGREG.MB_FIRMWARE_CR) = firmware
-        Dim login As New frmLogin()
-        login.Show()
-        login.btGermanModbus.PerformClick()
-        main = LorraBex.My.MyProject.Forms.frmMain
-        main.Show()
+        Start()
         main.ShowButtons()
         master = New Modbus.Device.ModbusSerialMaster(New Wire With {.Answer = Function(f)
                                                                                   requests.Add(f(1) & ":" & (f(2) * 256 + f(3)) & "+" & (f(4) * 256 + f(5)))
                                                                                   Return device.Answer(f)
                                                                               End Function})
+    End Sub
+
+    Private Sub Start()
+        Dim login As New frmLogin()
+        login.Show()
+        login.btGermanModbus.PerformClick()
+        main = LorraBex.My.MyProject.Forms.frmMain
+        main.Show()
     End Sub
 
     Private Function Panel(Of T As Control)(Optional ByVal i As Integer = 0) As T
@@ -57,6 +61,34 @@ Public Class DeviceJobTests
                 Threading.Thread.Sleep(1)
             End While
         End Using
+    End Sub
+
+    ' Needs /dev/ttyUSB9 (a pseudo-terminal) and, under Mono, stubs/ptyshim.c preloaded.
+    <Fact>
+    Public Sub PortOpensAndClosesThroughThePortSettings()
+        Start()
+        Dim param = main.pnlCommon.Controls.OfType(Of uctlModBusParam)().First()
+        Dim settings As Control() = {param.cbChooseComPort, param.cbParity, param.cbBaudRate, param.cbMode, param.nudDevAddress}
+        param.cbChooseComPort.SelectedItem = "/dev/ttyUSB9"
+        master = Nothing
+        Run(Sub() param.cbOpenComPort.SelectedIndex = 1, Function() True)
+        Assert.Empty(shown)
+        Assert.Equal("Schnittstelle geöffnet", param.lblComStatus.Text)
+        Assert.True(main.SerialPort1.IsOpen AndAlso main.btRead1.Visible AndAlso main.btWriteValues.Visible)
+        Assert.All(settings, Sub(c) Assert.False(c.Enabled))
+        Assert.NotNull(master)
+        param.cbOpenComPort.SelectedIndex = 0
+        Assert.Equal("Schnittstelle geschlossen", param.lblComStatus.Text)
+        Assert.False(main.SerialPort1.IsOpen OrElse main.btRead1.Visible OrElse main.btWriteValues.Visible)
+        Assert.All(settings, Sub(c) Assert.True(c.Enabled))
+
+        param.cbChooseComPort.Items.Add("/dev/ttyUSB98")
+        param.cbChooseComPort.SelectedItem = "/dev/ttyUSB98"
+        Run(Sub() param.cbOpenComPort.SelectedIndex = 1, Function() True)
+        Assert.Equal({"Schnittstelle konnte nicht geöffnet werden!"}, shown)
+        Assert.Equal(0, param.cbOpenComPort.SelectedIndex)
+        Assert.False(main.SerialPort1.IsOpen OrElse main.btRead1.Visible)
+        main.Close()
     End Sub
 
     <Fact>
