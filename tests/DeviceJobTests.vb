@@ -2,7 +2,8 @@ Imports LorraBex
 Imports LorraBex.ModBusDevDesc
 
 ' The device jobs of the main window (Auslesen, Monitor, Parameter schreiben, Werte schreiben),
-' clicked as a user would, against the room controller stand-in over an in-memory line.
+' clicked as a user would, against the room controller stand-in over an in-memory line; the
+' port, and the key-assignment window of the Buttons panel.
 Public Class DeviceJobTests
 
     Private ReadOnly device As New RoomDevice.Slave(1)
@@ -88,6 +89,18 @@ Public Class DeviceJobTests
         Assert.Equal({"Schnittstelle konnte nicht geöffnet werden!"}, shown)
         Assert.Equal(0, param.cbOpenComPort.SelectedIndex)
         Assert.False(main.SerialPort1.IsOpen OrElse main.btRead1.Visible)
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ButtonsPanelShowsAndClosesTheKeyAssignment()
+        Start()
+        main.tvTopics.SelectedNode = main.tvTopics.Nodes("Buttons")
+        Panel(Of uctlButtons)().btShowButtonInfo.PerformClick()
+        Dim info = Application.OpenForms.OfType(Of frmButtonInfo)().Single()
+        Assert.StartsWith("Tastenzuordnung", info.tbInfo.Text)
+        info.btClose.PerformClick()
+        Assert.Empty(Application.OpenForms.OfType(Of frmButtonInfo)())
         main.Close()
     End Sub
 

@@ -20,20 +20,4 @@ Public Class StartTests
         main.Close()
     End Sub
 
-    <Fact>
-    Public Sub ButtonsPanelShowsAndClosesTheKeyAssignment()
-        Dim login As New LorraBex.frmLogin()
-        login.Show()
-        login.btGermanModbus.PerformClick()
-        Dim main = LorraBex.My.MyProject.Forms.frmMain
-        main.Show()
-        main.tvTopics.SelectedNode = main.tvTopics.Nodes("Buttons")
-        main.SplitContainer1.Panel2.Controls.OfType(Of LorraBex.uctlButtons)().First().btShowButtonInfo.PerformClick()
-        Dim info = Application.OpenForms.OfType(Of LorraBex.frmButtonInfo)().Single()
-        Assert.StartsWith("Tastenzuordnung", info.tbInfo.Text)
-        info.btClose.PerformClick()
-        Assert.Empty(Application.OpenForms.OfType(Of LorraBex.frmButtonInfo)())
-        main.Close()
-    End Sub
-
 End Class
