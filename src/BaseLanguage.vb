@@ -9,6 +9,8 @@ Module BaseLanguage
             rKey = My.Computer.Registry.LocalMachine.OpenSubKey(languageKey)
             GetLanguageLCID = CInt(rKey.GetValue(languageEntry, Nothing))
         Catch ex As Exception
+        Finally
+            If rKey IsNot Nothing Then rKey.Close()
         End Try
     End Function
 End Module
