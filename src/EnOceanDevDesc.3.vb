@@ -5,8 +5,8 @@ Partial Public Class EnOceanDevDesc
 
 #Region "Valve Actuator"
     ''' <summary>
-    ''' Loads the setpoint, temperature, window and mode selections for channels 1 to 8 into the
-    ''' valve actuator screen.
+    ''' Loads the setpoint, temperature, window and mode selections for channels 1 to 8 and the three
+    ''' alarm selections into the valve actuator screen.
     ''' </summary>
     Public Sub FillValveActuatorControls(ByVal ctrl As uctlValveActuator)
         Dim va As ValveActuators = New ValveActuators
@@ -52,6 +52,9 @@ Partial Public Class EnOceanDevDesc
             ctrl.cbVATempSelection8.SelectedIndex = va.cpVATempSelection8.Value
             ctrl.cbVAWindowSelection8.SelectedIndex = va.cpVAWindowSelection8.Value
             ctrl.cbVAModeSelection8.SelectedIndex = va.cpVAModeSelection8.Value
+            ctrl.cbVAAlarmBattery.SelectedIndex = va.cpVAAlarmBattery.Value
+            ctrl.cbVAAlarmError.SelectedIndex = va.cpVAAlarmError.Value
+            ctrl.cbVAAlarmCommunication.SelectedIndex = va.cpVAAlarmCommunication.Value
         Catch ex As Exception
             ' The exception is swallowed after this box, so the caller cannot tell that the load
             ' stopped partway.

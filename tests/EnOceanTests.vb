@@ -30,9 +30,11 @@ Public Class EnOceanTests
 
         Dim va1 As New LorraBex.uctlValveActuator(), va2 As New LorraBex.uctlValveActuator()
         va1.cbVAModeSelection8.SelectedIndex = 1
+        va1.cbVAAlarmBattery.SelectedIndex = 1
         dev.GetValueFromValveActuatorControls(va1)
         dev.FillValveActuatorControls(va2)
         Assert.Equal(1, va2.cbVAModeSelection8.SelectedIndex)
+        Assert.Equal(1, va2.cbVAAlarmBattery.SelectedIndex)
     End Sub
 
 End Class
