@@ -282,8 +282,9 @@ Imports System.ComponentModel
 
 				tempTabControl = CType(control, TabControl)
 
-				' Entry n of the ";" list becomes the text of TabPages(n-1). This key is read
-				' without a Contains check.
+				' Entry n of the ";" list becomes the text of TabPages(n-1). Without this key the
+				' page texts are left as they are.
+				If mclsStrings.Contains(prefix & control.Name & ".Text") Then
 				strComboBoxItemString = mclsStrings(prefix & control.Name & ".Text").Text()
 				numOfTabsOnControl = tempTabControl.TabPages.Count
 
@@ -292,12 +293,13 @@ Imports System.ComponentModel
 
 					strControlType = (mclsStringFunctions.GetString(strComboBoxItemString, intActualItemIdx, ";"))
 
-					If (strControlType <> Nothing) Then
+					If (strControlType <> Nothing) AndAlso intActualItemIdx <= numOfTabsOnControl Then
                         tempTabControl.TabPages(intActualItemIdx - 1).Text = strControlType
                     End If
 
                     intActualItemIdx = intActualItemIdx + 1
 				Loop Until strControlType = Nothing
+				End If
 
             Case "ContextMenuStrip", "MenuStrip", "ToolStrip", "StatusStrip"
 
@@ -544,9 +546,13 @@ Imports System.ComponentModel
                 workingObject = control
                 For i = 0 To workingObject.Items.Count - 1
                     ' Entries are joined with ";" and the trailing separator is cut below. For
-                    ' example, items A and B give "A;B". With no items, strItems stays Nothing and
-                    ' the entry is stored with Nothing.
-                    strItems = strItems + workingObject.Items(i) + ";"
+                    ' example, plain items A and B give "0|A;1|B". With no items, strItems stays
+                    ' Nothing and the entry is stored with Nothing.
+                    If TypeOf workingObject.Items(i) Is ComboBoxItem Then
+                        strItems = strItems & CStr(workingObject.Items(i).Value) & "|" & workingObject.Items(i).Text & ";"
+                    Else
+                        strItems = strItems & CStr(i) & "|" & workingObject.Items(i).ToString() & ";"
+                    End If
                 Next
                 If strItems <> Nothing Then strItems = Left(strItems, Len(strItems) - 1)
                 mclsStrings.Add(New StringResource(prefix & control.Name & ".Items", strItems, strItems))
@@ -668,8 +674,8 @@ Imports System.ComponentModel
                     If (strItems <> Nothing) Then
                         strItems = Left(strItems, Len(strItems) - 1)
                     End If
-                    ' The items are joined the same way as for ComboBox and ListBox, as plain
-                    ' texts separated by ";".
+                    ' The items are joined as plain texts separated by ";", without the "value|"
+                    ' part of the ComboBox and ListBox entries.
                     mclsStrings.Add(New StringResource(prefix & toolStripComboBox.Name & ".Items", strItems, strItems))
                     mclsStrings.Add(New StringResource(prefix & toolStripComboBox.Name & ".ToolTip", toolStripComboBox.ToolTipText, toolStripComboBox.ToolTipText))
 
