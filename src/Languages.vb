@@ -139,6 +139,7 @@ Public Class Languages
             objFileStream = New StreamReader(file)
             objLanguage = CType(objXmlSerializer.Deserialize(objFileStream), Language)
         Catch exc As Exception
+            If Not objFileStream Is Nothing Then objFileStream.Close()
             Return False
         End Try
         objFileStream.Close()
@@ -165,6 +166,7 @@ Public Class Languages
             objFileStream.Flush()
             objFileStream.Close()
         Catch exc As Exception
+            If Not objFileStream Is Nothing Then objFileStream.Close()
             Return (False)
         End Try
         Return (True)
