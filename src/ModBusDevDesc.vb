@@ -97,6 +97,12 @@ Partial Public Class ModBusDevDesc
         Catch ex As Exception
             ' Opening, serializing and writing failures all end here, and the caller gets only
             ' False, with no message.
+            If writeStream IsNot Nothing Then
+                Try
+                    writeStream.Close()
+                Catch
+                End Try
+            End If
             Return False
         End Try
         Return True
@@ -119,6 +125,7 @@ Partial Public Class ModBusDevDesc
             m_ParameterTemplates = xml.Deserialize(readStream)
             readStream.Close()
         Catch ex As Exception
+            If readStream IsNot Nothing Then readStream.Close()
             Return False
         End Try
 
