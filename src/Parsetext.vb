@@ -16,6 +16,7 @@ Module ParseText
             Dim s_Coding As String
             Dim strmreader As System.IO.StreamReader
             strmreader = My.Computer.FileSystem.OpenTextFileReader(s_AppPath & "\data\user.dat")
+            Try
             With strmreader
                 While .EndOfStream = False
                     s_TxtRead = .ReadLine
@@ -34,6 +35,9 @@ Module ParseText
                 g_b_UFind = False
                 .Close()
             End With
+            Finally
+                strmreader.Close()
+            End Try
         End If
     End Sub
 
