@@ -168,8 +168,8 @@ AfterSearch:
                 ' Str puts a leading space before positive numbers, so LTrim is needed to build
                 ' "%1" rather than "% 1".
                 index = InStr(startindex, strPlaceHolder, "%" & LTrim(Str(phcnt)))
-                ' If %n is absent, substitution also stops for all later arguments.
-                If (index = 0) Then Exit For 'exit loop if not found
+                ' If %n is absent, this argument is skipped and the next one is tried.
+                If (index = 0) Then Exit Do 'exit loop if not found
                 backindex = index
                 ' Counts the run of percent signs directly before the match.
                 Do While (backindex > 1)
