@@ -106,7 +106,11 @@ End Class
             Return objString
         End Get
         Set(ByVal value As StringResource)
-            Me.Dictionary(key) = value
+            If Me.Contains(key) Then
+                Me.SetItem(Me.IndexOf(MyBase.Item(key)), value)
+            Else
+                Me.Add(value)
+            End If
         End Set
     End Property
 
