@@ -153,9 +153,15 @@ Partial Public Class uctlController
                         ' throw.
                         Return CUShort(Asc(tb.Text))
                     Case Else
-                        ' Text that is not numeric throws InvalidCastException. A negative or too
-                        ' large value throws OverflowException.
-                        temp = CType(CDbl(tb.Text) * 10, UInt16)
+                        ' Text that is not numeric throws InvalidCastException. A negative value is
+                        ' returned in its signed 16-bit form, as the write path shows it. A value
+                        ' too small or too large for 16 bits throws OverflowException.
+                        Dim tenths As Double = CDbl(tb.Text) * 10
+                        If tenths < 0 Then
+                            temp = Wandeln.ConvertShortToUShort(CShort(tenths))
+                        Else
+                            temp = CType(tenths, UInt16)
+                        End If
                         Return temp
                 End Select
 
