@@ -15,9 +15,13 @@ Public Class uctlEnOceanCommon
                 Dim ctrlTemp As NumericUpDown
                 ctrlTemp = ctrl
                 Dim name As String = ctrlTemp.Name
-                ' Throws if value lies outside the designer range 1 to 255. Other control types
+                ' Returns False if value lies outside the designer range 1 to 255. Other control types
                 ' are ignored and still return True.
-                ctrlTemp.Value = CInt(value)
+                Try
+                    ctrlTemp.Value = CInt(value)
+                Catch ex As ArgumentOutOfRangeException
+                    Return False
+                End Try
         End Select
 
         ' No exeption. Value setet correct to control
