@@ -18,6 +18,8 @@ Public Class uctlExtValues
 
     Sub New()
         InitializeComponent()
+        nudBExtValIn.Maximum = Math.Min(nudBExtValIn.Maximum, Int16.MaxValue / 10D)
+        nudBExtValIn.Minimum = Math.Max(nudBExtValIn.Minimum, Int16.MinValue / 10D)
     End Sub
 
     ''' <summary>
@@ -255,8 +257,8 @@ Public Class uctlExtValues
 
                     Case "nudBExtValIn"
                         ' Value × 10 goes through Convert.ToInt16, which throws OverflowException
-                        ' outside -32768..32767. So only -3276.8 to 3276.7 of the control's ±9999
-                        ' range can be read back; for example, -12.5 becomes -125 before
+                        ' outside -32768..32767. So the constructor limits the control to -3276.8
+                        ' to 3276.7; for example, -12.5 becomes -125 before
                         ' Wandeln.ConvertShortToUShort.
                         Return Wandeln.ConvertShortToUShort(Convert.ToInt16(ctrlNumeric.Value * 10D))
 

@@ -160,7 +160,10 @@ Public Class DeviceJobTests
         Panel(Of uctlCommon)().nudHour.Value = 17
         Panel(Of uctlEOGateRX)().tbORG.Text = "246"
         Panel(Of uctlLCD)().cbSymbHeat.SelectedIndex = 1
+        Dim ext = Panel(Of uctlExtValues)()
+        ext.nudBExtValIn.Value = ext.nudBExtValIn.Maximum
         Run(AddressOf main.btWriteValues.PerformClick, AddressOf Idle)
+        Assert.Equal(32767, CInt(device.Holding(T_ADDRESS_HOLDINGREG.MB_VALUE1_IR)))
         Assert.Equal(17, CInt(device.Holding(T_ADDRESS_HOLDINGREG.MB_HOURS_IR)))
         Assert.Equal(246, CInt(device.Holding(MB_EOGATE_ORG_RX1)))
         Assert.True(device.Coils(T_ADDRESS_Coils.MB_SYMB_HEAT_IC))
