@@ -59,6 +59,7 @@ Public Class uctlModBusParam
 
             Else
                 MsgBox("Bitte eine gültige Adresse eingeben (1-127)")
+                cbOpenComPort.SelectedIndex = 0
                 Return 0
             End If
         End If

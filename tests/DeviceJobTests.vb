@@ -89,6 +89,15 @@ Public Class DeviceJobTests
         Assert.Equal({"Schnittstelle konnte nicht geöffnet werden!"}, shown)
         Assert.Equal(0, param.cbOpenComPort.SelectedIndex)
         Assert.False(main.SerialPort1.IsOpen OrElse main.btRead1.Visible)
+
+        ' Address 0 is refused, and the selector goes back to closed as well.
+        param.cbChooseComPort.SelectedItem = "/dev/ttyUSB9"
+        param.nudDevAddress.Value = 0
+        shown.Clear()
+        Run(Sub() param.cbOpenComPort.SelectedIndex = 1, Function() True)
+        Assert.Equal({"Bitte eine gültige Adresse eingeben (1-127)"}, shown)
+        Assert.Equal(0, param.cbOpenComPort.SelectedIndex)
+        Assert.False(main.SerialPort1.IsOpen)
         main.Close()
     End Sub
 
