@@ -2,8 +2,8 @@ Partial Public Class uctlTimeTable
     Inherits System.Windows.Forms.UserControl
 
     ''' <summary>
-    ''' Re-runs the action handlers for all fifteen entries while leaving every selected action as
-    ''' it was.
+    ''' Re-runs the action handlers for all fifteen entries while leaving every selected action, and
+    ''' its value as far as the action's range allows, as it was.
     ''' </summary>
     Public Sub RefreshElements()
         Dim CurIndex1 As Integer = cbAction1.SelectedIndex
@@ -23,6 +23,8 @@ Partial Public Class uctlTimeTable
         CurIndex13 = cbAction13.SelectedIndex
         CurIndex14 = cbAction14.SelectedIndex
         CurIndex15 = cbAction15.SelectedIndex
+        Dim ActionValues() As NumericUpDown = {nudActionIndex1, nudActionIndex2, nudActionIndex3, nudActionIndex4, nudActionIndex5, nudActionIndex6, nudActionIndex7, nudActionIndex8, nudActionIndex9, nudActionIndex10, nudActionIndex11, nudActionIndex12, nudActionIndex13, nudActionIndex14, nudActionIndex15}
+        Dim CurValues() As Decimal = {nudActionIndex1.Value, nudActionIndex2.Value, nudActionIndex3.Value, nudActionIndex4.Value, nudActionIndex5.Value, nudActionIndex6.Value, nudActionIndex7.Value, nudActionIndex8.Value, nudActionIndex9.Value, nudActionIndex10.Value, nudActionIndex11.Value, nudActionIndex12.Value, nudActionIndex13.Value, nudActionIndex14.Value, nudActionIndex15.Value}
 
         ' Each list is pushed to index 0 and then back so that SelectedIndexChanged fires on the
         ' restore and re-applies the visibility, step and range of the matching up-down. Assigning
@@ -61,6 +63,11 @@ Partial Public Class uctlTimeTable
         cbAction13.SelectedIndex = CurIndex13
         cbAction14.SelectedIndex = CurIndex14
         cbAction15.SelectedIndex = CurIndex15
+
+        ' The up-downs were clamped to 0 to 9 above; their values go back within the restored range.
+        For i As Integer = 0 To 14
+            ActionValues(i).Value = Math.Min(Math.Max(CurValues(i), ActionValues(i).Minimum), ActionValues(i).Maximum)
+        Next
     End Sub
 
     ''' <summary>

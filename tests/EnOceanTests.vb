@@ -27,6 +27,16 @@ Public Class EnOceanTests
         dev.FillTimeTableControls(tt2)
         Assert.Equal(7, tt2.cbHours15.SelectedIndex)
         Assert.True(tt2.chkbSunday15.Checked)
+        ' Opening the topic again keeps a setpoint action's value, within the setpoint's range.
+        tt2.SetPoint1MIN = 5
+        tt2.SetPoint1MAX = 30
+        tt2.cbAction1.SelectedIndex = 1
+        tt2.nudActionIndex1.Value = 21.5D
+        tt2.RefreshElements()
+        Assert.Equal(21.5D, tt2.nudActionIndex1.Value)
+        tt2.SetPoint1MAX = 20
+        tt2.RefreshElements()
+        Assert.Equal(20D, tt2.nudActionIndex1.Value)
 
         Dim va1 As New LorraBex.uctlValveActuator(), va2 As New LorraBex.uctlValveActuator()
         va1.cbVAModeSelection8.SelectedIndex = 1
