@@ -136,13 +136,11 @@ Imports System.ComponentModel
 		' LoadLanguageToForm ensures this by reading Strings first. On a new Language called
 		' directly, the field is Nothing and Contains throws.
 		Dim strControlType As String = Nothing
-		Dim i As Integer
         Dim workingControl As Control = Nothing
         Dim workingObject As Object = Nothing
         Dim strComboBoxItemString As String = Nothing
         Dim objComboBoxItem As ComboBoxItem = Nothing
         Dim intActualItemIdx As Integer = 0
-        Dim tempTabPage As TabPage = Nothing
 
 
         ' TypeName returns the exact runtime class name, so a class derived from Label, TextBox
@@ -515,8 +513,6 @@ Imports System.ComponentModel
     '************************************************************************************************
     Private Sub GenerateLanguageFromControls(ByRef control As Control, ByVal prefix As String, ByRef toolTipControl As ToolTip)
 
-        Dim strType As String = Nothing
-        Dim strMultiString As String = Nothing
         Dim strControlType As String = Nothing
         Dim i As Integer
         Dim workingControl As Control = Nothing
@@ -525,7 +521,6 @@ Imports System.ComponentModel
 
         strControlType = TypeName(control)
 
-        Dim tempTabPage As TabPage = Nothing
 
         'Jetzt den MultiString erstellen
         Select Case strControlType
@@ -706,7 +701,6 @@ Imports System.ComponentModel
 
         'Jetzt den MultiString erstellen
         i = 0
-        Dim textArray As UserTextField = New UserTextField(10)
 
         strMultiString = mclsStrings(prefix & control.Name & ".TextField").Text()
 

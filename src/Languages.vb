@@ -94,8 +94,6 @@ Public Class Languages
         Dim a_objFileInfos() As FileInfo
         Dim exc As Exception
         objFileInfo = Nothing
-        Dim success As Boolean
-        Dim strFilename As String
         LoadLanguages = False
 
         ' Clearing first means a failed or partial load leaves only what this call read.

@@ -28,7 +28,7 @@ Public Class StringFunctions
         ' *            GetString("This$is$a$test",1,"$") = "This"
         ' *            GetString("This is$a test",2,"$") = "a test"
         ' ************************************************************************************************
-        Dim i As Long, j As Long, k As Long
+        Dim i As Long, j As Long
         Dim tx_le As Long = 0
         If Position <= 0 Then
             Position = 1
@@ -82,7 +82,7 @@ Public Class StringFunctions
         ' *            GetStringFromBack("This is$a test",2,"$") = "This is"
         ' *            GetStringFromBack("This is$a test",1,"$") = "a test"
         ' ************************************************************************************************
-        Dim i As Long, j As Long, k As Long
+        Dim i As Long, k As Long
         Dim tx_le As Long = 0
         If Position <= 0 Then
             Position = 1

@@ -12,9 +12,7 @@ Partial Public Class uctlButtons
     ''' </summary>
     Public Function WriteValueToCtrl(ByVal ctrl As System.Windows.Forms.Control, ByVal value As UShort) As Boolean
         Dim Cname As String = Nothing
-        Dim Changed As Integer = 0
         Dim CBset As ComboBox
-        Dim sTmp As String = Nothing
 
         ' TypeName gives the runtime class name, so only plain ComboBox and TextBox instances
         ' match. A control derived from either class falls through both cases and is left
@@ -278,7 +276,6 @@ Partial Public Class uctlButtons
     Public Function ReadValueFromCtrl(ByVal ctrl As System.Windows.Forms.Control) As UShort
         Dim Cname As String = Nothing
         Dim item As String
-        Dim ret As UShort = 0
         Dim CBset As ComboBox
 
         item = Nothing

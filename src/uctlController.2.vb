@@ -18,9 +18,7 @@ Partial Public Class uctlController
     ''' </summary>
     Public Function WriteValueToCtrl(ByVal ctrl As Control, ByVal value As UInt16) As Boolean
         Dim ctrlName As String = Nothing
-        Dim temp As Integer = 0
 
-        Dim temporaer As String = Nothing
         ctrlName = TypeName(ctrl)
         Select Case ctrlName
             Case "NumericUpDown"
@@ -112,7 +110,6 @@ Partial Public Class uctlController
         Dim ctrlName As String = Nothing
         Dim temp As UInt16 = 0
 
-        Dim temporaer As String = Nothing
 
         ctrlName = TypeName(ctrl)
 

@@ -4,8 +4,6 @@ Public Class uctlEnOceanCommon
     Public Function WriteValueToCtrl(ByVal ctrl As Control, ByVal value As UInt16) As Boolean
 
         Dim strControlType As String = Nothing      ' Type of the control e.g. "bytHourStart"
-        Dim intIndex As Integer = 0                 ' Index if control is arrays
-        Dim strIndex As String = Nothing            ' String for intIndex
 
         ' Get Type of Control
         strControlType = TypeName(ctrl)
@@ -14,7 +12,6 @@ Public Class uctlEnOceanCommon
             Case "NumericUpDown"
                 Dim ctrlTemp As NumericUpDown
                 ctrlTemp = ctrl
-                Dim name As String = ctrlTemp.Name
                 ' Returns False if value lies outside the designer range 1 to 255. Other control types
                 ' are ignored and still return True.
                 Try
@@ -33,11 +30,6 @@ Public Class uctlEnOceanCommon
 
 
         Dim strControlType As String = Nothing      ' Type of the control e.g. "bytHourStart"
-        Dim intIndex As UInt16
-        Dim strIndex As String                      ' String for intIndex
-
-        intIndex = 0
-        strIndex = Nothing
 
         ' Get Type of Control
         strControlType = TypeName(ctrl)
@@ -46,7 +38,6 @@ Public Class uctlEnOceanCommon
             Case "NumericUpDown"
                 Dim ctrlTemp As NumericUpDown
                 ctrlTemp = ctrl
-                Dim name As String = ctrlTemp.Name
 
                 ' Scaled by 10, so 5 reads back as 50; the maximum 255 gives 2550, which fits in
                 ' UInt16.

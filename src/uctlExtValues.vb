@@ -56,9 +56,6 @@ Public Class uctlExtValues
     ''' </summary>
     Public Function WriteValueToCtrl(ByVal ctrl As Control, ByVal value As UInt16) As Boolean
 
-        Dim sControlNameAscii As String = Nothing
-        Dim iCounter As Integer = 0
-        Dim TagValue As String = Nothing
 
         ' TypeName gives the exact runtime class name, so a control derived from TextBox, ComboBox
         ' or NumericUpDown matches none of the cases and is skipped.
@@ -245,9 +242,7 @@ Public Class uctlExtValues
     ''' </summary>
     Public Function ReadValueFromCtrl(ByVal ctrl As Control) As Integer
 
-        Dim ErrTag As String = Nothing
         Dim value As UInt16 = 0
-        Dim TagName As String = Nothing
         Dim ctrlType As String = TypeName(ctrl)
 
         Select Case ctrlType

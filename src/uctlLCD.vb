@@ -52,8 +52,6 @@ Public Class uctlLCD
     ''' </remarks>
     Public Function WriteValueToCtrl(ByVal ctrl As Control, ByVal value As UInt16) As Boolean
         Dim ctlName As String = Nothing
-        Dim numIndex As Integer = 0
-        Dim msg As String = Nothing
 
         ctlName = TypeName(ctrl)
         Select Case ctlName
@@ -101,8 +99,6 @@ Public Class uctlLCD
     ''' </remarks>
     Public Function ReadValueFromCtrl(ByVal ctrl As Control) As UInt16
         Dim ctlName As String = Nothing
-        Dim numIndex As UInt16 = 0
-        Dim msg As String = Nothing
 
         ctlName = TypeName(ctrl)
         Select Case ctlName

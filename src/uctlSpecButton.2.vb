@@ -13,8 +13,6 @@ Partial Class uctlSpecButton
         ' ten status labels for the output registers. Only a TextBox is handled, and its Name, not
         ' its text, picks the register. The TextBox itself is not changed.
         Dim strTyp As String = Nothing
-        Dim iVal As Integer = 0
-        Dim strCtrlName As String = Nothing
 
         'Determine the type of the control we want to write
         strTyp = TypeName(ctrl)
@@ -22,7 +20,6 @@ Partial Class uctlSpecButton
         '====== TextBox ======
         Select Case strTyp
             Case "TextBox"
-                Dim textControl As TextBox = DirectCast(ctrl, TextBox)
 
                 Select Case ctrl.Name
                     '----- Light menu input register of module Controls -----
@@ -770,7 +767,6 @@ Partial Class uctlSpecButton
         '====== TextBox ======
         Select Case strTyp
             Case "TextBox"
-                Dim textControl As TextBox = DirectCast(ctrl, TextBox)
 
                 ' Only the two input registers can be read back. Output register names have labels
                 ' rather than CheckBoxes and match no case here.

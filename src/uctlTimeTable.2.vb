@@ -77,8 +77,6 @@ Partial Public Class uctlTimeTable
     ''' </summary>
     Public Function WriteValueToCtrl(ByVal ctrl As Control, ByVal value As UInt16) As Boolean
         Dim CtrlTypeName As String = Nothing
-        Dim ResultValue As Integer = 0
-        Dim StrHelp As String = Nothing
 
         CtrlTypeName = TypeName(ctrl)
 
@@ -132,7 +130,6 @@ Partial Public Class uctlTimeTable
     Public Function ReadValueFromCtrl(ByVal ctrl As Control) As UInt16
         Dim CtrlTypeName As String = Nothing
         Dim StrHelp As String
-        Dim ResultValue As UInt16 = 0
         StrHelp = Nothing
 
         CtrlTypeName = TypeName(ctrl)
