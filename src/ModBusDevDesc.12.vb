@@ -224,12 +224,12 @@ Partial Public Class ModBusDevDesc
                     holdingVal(addr - startAddress) = CUShort(Me.uctlFanCoil1.ReadValueFromCtrl(Me.uctlFanCoil1.cbStageIn))
 
                 Case T_ADDRESS_HOLDINGREG.MB_OCCUPANCY_IR
-                    holdingVal(addr - startAddress) = CUShort(Me.uctlOccupancy1.ReadValueFromCtrl(Me.uctlOccupancy1.cbOccupIn))
+                    holdingVal(addr - startAddress) = Me.uctlOccupancy1.ReadValueFromCtrl(Me.uctlOccupancy1.cbOccupIn)
 
                 ' This delay is the occupancy panel's lowering delay. Each controller has its own
                 ' MB_CTRn_TRIGGER_LOWERING_DELAY_IR from its own panel further down.
                 Case T_ADDRESS_HOLDINGREG.MB_OCCUPANCY_DELAY_IR
-                    holdingVal(addr - startAddress) = CUShort(Me.uctlOccupancy1.ReadValueFromCtrl(Me.uctlOccupancy1.nudTriggerLoweringDelay))
+                    holdingVal(addr - startAddress) = Me.uctlOccupancy1.ReadValueFromCtrl(Me.uctlOccupancy1.nudTriggerLoweringDelay)
 
                 ' The show-message flag uses the message panel's two-argument read with index 0.
                 ' That is the same overload ReadMessages calls with a register offset.
@@ -449,16 +449,16 @@ Partial Public Class ModBusDevDesc
                 ' than numeric fields. Whatever ReadValueFromCtrl returns for them is narrowed
                 ' with CUShort like every other register.
                 Case T_ADDRESS_HOLDINGREG.MB_MENU_LIGHT_IR
-                    holdingVal(addr - startAddress) = CUShort(Me.uctlSpecButton1.ReadValueFromCtrl(Me.uctlSpecButton1.txtMenuLight))
+                    holdingVal(addr - startAddress) = Me.uctlSpecButton1.ReadValueFromCtrl(Me.uctlSpecButton1.txtMenuLight)
                 Case T_ADDRESS_HOLDINGREG.MB_MENU_UNIVERSAL_IR
-                    holdingVal(addr - startAddress) = CUShort(Me.uctlSpecButton1.ReadValueFromCtrl(Me.uctlSpecButton1.txtMenuUniversal))
+                    holdingVal(addr - startAddress) = Me.uctlSpecButton1.ReadValueFromCtrl(Me.uctlSpecButton1.txtMenuUniversal)
 
                 ' The eco symbol and the top bitmap are holding registers here, while the other
                 ' display symbols are plain coils in ReadCoils.
                 Case T_ADDRESS_HOLDINGREG.MB_SHOW_ECO_SYMBOL_IR
-                    holdingVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbSymbEco))
+                    holdingVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbSymbEco)
                 Case T_ADDRESS_HOLDINGREG.MB_SHOW_BMP_TOP_IR
-                    holdingVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbTopBMP))
+                    holdingVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbTopBMP)
                 Case T_ADDRESS_HOLDINGREG.MB_OPERATION_MODE_IR
                     holdingVal(addr - startAddress) = CUShort(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.cbOperationModeIR))
             End Select

@@ -1402,39 +1402,39 @@ Partial Public Class ModBusDevDesc
                 Case T_ADDRESS_CONFIGREG.MB_MODE_RESET_CR
                     configVal(addr - startAddress) = CUShort(Me.uctlCommon1.ReadValueFromCtrl(Me.uctlCommon1.cbOperationModeReset))
                 Case T_ADDRESS_CONFIGREG.MB_LCD_BG_COLOR_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbBgColor))
+                    configVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbBgColor)
                 Case T_ADDRESS_CONFIGREG.MB_LCD_CONTRAST_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudContrast))
+                    configVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudContrast)
                 Case T_ADDRESS_CONFIGREG.MB_LCD_BG_STANDARD_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudLcdBgStandard))
+                    configVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudLcdBgStandard)
                 Case T_ADDRESS_CONFIGREG.MB_LCD_BG_IDLE_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudLcdBgIdle))
+                    configVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudLcdBgIdle)
                 Case T_ADDRESS_CONFIGREG.MB_LCD_BG_STANDBY_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudLcdBgStandby))
+                    configVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudLcdBgStandby)
                 Case T_ADDRESS_CONFIGREG.MB_LCD_FONT_BG_STANDARD_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudFontBgStandard))
+                    configVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudFontBgStandard)
                 Case T_ADDRESS_CONFIGREG.MB_LCD_FONT_BG_IDLE_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudFontBgIdle))
+                    configVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudFontBgIdle)
                 Case T_ADDRESS_CONFIGREG.MB_LCD_FONT_BG_STANDBY_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudFontBgStandby))
+                    configVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudFontBgStandby)
                 Case T_ADDRESS_CONFIGREG.MB_LCD_NR_SUB_MENU_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudNrSubMenu))
+                    configVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudNrSubMenu)
                 Case T_ADDRESS_CONFIGREG.MB_LCD_UPDATE_DISPLAY_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudUpdateDisplay))
+                    configVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudUpdateDisplay)
                 Case T_ADDRESS_CONFIGREG.MB_LCD_CLEAN_TIME_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudCleanTime))
+                    configVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudCleanTime)
                 Case T_ADDRESS_CONFIGREG.MB_LCD_IDLE_TIME_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudIdleTime))
+                    configVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudIdleTime)
                 Case T_ADDRESS_CONFIGREG.MB_LCD_STANDBY_TIME_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudStandbyTime))
+                    configVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudStandbyTime)
                 Case T_ADDRESS_CONFIGREG.MB_LCD_MENU_MODE_TIME_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudMenuModeTime))
+                    configVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudMenuModeTime)
                 Case T_ADDRESS_CONFIGREG.MB_LCD_DIRECT_MODE_TIME_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudDirectModeTime))
+                    configVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudDirectModeTime)
                 Case T_ADDRESS_CONFIGREG.MB_LCD_TIME_SUB_MENU_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudTimeSubMenu))
+                    configVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.nudTimeSubMenu)
                 Case T_ADDRESS_CONFIGREG.MB_LCD_STANDARD_SCREEN_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbStandardScreen))
+                    configVal(addr - startAddress) = Me.uctlLCD1.ReadValueFromCtrl(Me.uctlLCD1.cbStandardScreen)
                 Case T_ADDRESS_CONFIGREG.MB_SETP1_UPPER_RANGE_CR
                     configVal(addr - startAddress) = CUShort(Me.uctlSetpoint1.ReadValueFromCtrl(Me.uctlSetpoint1.nudUpperRange))
                 Case T_ADDRESS_CONFIGREG.MB_SETP1_LOWER_RANGE_CR
@@ -1652,13 +1652,13 @@ Partial Public Class ModBusDevDesc
                 Case T_ADDRESS_CONFIGREG.MB_EXT_VALUE6_TITLE4_CR
                     configVal(addr - startAddress) = CUShort(Me.uctlExtValue6.ReadValueFromCtrl(Me.uctlExtValue6.tbExtValueTitle4))
                 Case T_ADDRESS_CONFIGREG.MB_OCCUPANCY_LOWERING_VALUE_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlOccupancy1.ReadValueFromCtrl(Me.uctlOccupancy1.nudOccupLoweringValue))
+                    configVal(addr - startAddress) = Me.uctlOccupancy1.ReadValueFromCtrl(Me.uctlOccupancy1.nudOccupLoweringValue)
                 Case T_ADDRESS_CONFIGREG.MB_OCCUPANCY_RESET_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlOccupancy1.ReadValueFromCtrl(Me.uctlOccupancy1.cbOccupReset))
+                    configVal(addr - startAddress) = Me.uctlOccupancy1.ReadValueFromCtrl(Me.uctlOccupancy1.cbOccupReset)
                 Case T_ADDRESS_CONFIGREG.MB_OCCUPANCY_USE_SETP_OFFS_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlOccupancy1.ReadValueFromCtrl(Me.uctlOccupancy1.cbUseSetpOffsAtUnoccupiedMode))
+                    configVal(addr - startAddress) = Me.uctlOccupancy1.ReadValueFromCtrl(Me.uctlOccupancy1.cbUseSetpOffsAtUnoccupiedMode)
                 Case T_ADDRESS_CONFIGREG.MB_OCCUPANCY_BYPASS_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlOccupancy1.ReadValueFromCtrl(Me.uctlOccupancy1.nudOccupBypass))
+                    configVal(addr - startAddress) = Me.uctlOccupancy1.ReadValueFromCtrl(Me.uctlOccupancy1.nudOccupBypass)
                 Case T_ADDRESS_CONFIGREG.MB_FAN_COIL_LOWEST_STAGE_CR
                     configVal(addr - startAddress) = CUShort(Me.uctlFanCoil1.ReadValueFromCtrl(Me.uctlFanCoil1.cbLowestFanStage))
                 Case T_ADDRESS_CONFIGREG.MB_FAN_COIL_STAGES_CR
@@ -1666,65 +1666,65 @@ Partial Public Class ModBusDevDesc
                 Case T_ADDRESS_CONFIGREG.MB_FAN_COIL_STAGE_RESET_CR
                     configVal(addr - startAddress) = CUShort(Me.uctlFanCoil1.ReadValueFromCtrl(Me.uctlFanCoil1.cbStageReset))
                 Case T_ADDRESS_CONFIGREG.MB_CLIP_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbClip))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbClip)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON1_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton1))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton1)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON4_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton4))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton4)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON5_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton5))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton5)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON6_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton6))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton6)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON7_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton7))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton7)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON8_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton8))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton8)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON9_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton9))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton9)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON10_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton10))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton10)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON11_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton11))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton11)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON12_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton12))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton12)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON13_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton13))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton13)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON14_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton14))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton14)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON15_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton15))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton15)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON16_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton16))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton16)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON17_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton17))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton17)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON18_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton18))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton18)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON19_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton19))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton19)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON20_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton20))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton20)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON21_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton21))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton21)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON22_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton22))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton22)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON23_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton23))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton23)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON24_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton24))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton24)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON25_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton25))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton25)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON26_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton26))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton26)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON27_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton27))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton27)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON28_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton28))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton28)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON29_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton29))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton29)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON30_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton30))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton30)
                 Case T_ADDRESS_CONFIGREG.MB_BUTTON31_CR
-                    configVal(addr - startAddress) = CUShort(Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton31))
+                    configVal(addr - startAddress) = Me.uctlButtons1.ReadValueFromCtrl(Me.uctlButtons1.cbButton31)
                 Case T_ADDRESS_CONFIGREG.MB_INPUT1_MODE_CR
                     configVal(addr - startAddress) = CUShort(Me.uctlInputs1.ReadValueFromCtrl(Me.uctlInputs1.cbInputMode1))
                 Case T_ADDRESS_CONFIGREG.MB_INPUT2_MODE_CR
