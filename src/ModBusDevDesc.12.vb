@@ -27,24 +27,24 @@ Partial Public Class ModBusDevDesc
             ' Moving one bound means shifting every later block as well. The second argument is
             ' the register's offset inside its own message, 0 to 6. For example, &H209 lies in the
             ' second block, so tbMessage2 is read at offset &H209 - &H207 = 2.
-            If addr >= START_MESSAGES And addr < &H207 Then
+            If addr >= START_MESSAGES And addr < T_ADDRESS_MESSAGES.MB_MESSAGE_2_CR Then
                 msgArray(addr - startAddress) = CUShort(Me.uctlMessages1.ReadValueFromCtrl(Me.uctlMessages1.tbMessage1, CUShort(addr - START_MESSAGES)))
-            ElseIf addr >= &H207 And addr < &H20E Then
-                msgArray(addr - startAddress) = CUShort(Me.uctlMessages1.ReadValueFromCtrl(Me.uctlMessages1.tbMessage2, CUShort(addr - &H207)))
-            ElseIf addr >= &H20E And addr < &H215 Then
-                msgArray(addr - startAddress) = CUShort(Me.uctlMessages1.ReadValueFromCtrl(Me.uctlMessages1.tbMessage3, CUShort(addr - &H20E)))
-            ElseIf addr >= &H215 And addr < &H21C Then
-                msgArray(addr - startAddress) = CUShort(Me.uctlMessages1.ReadValueFromCtrl(Me.uctlMessages1.tbMessage4, CUShort(addr - &H215)))
-            ElseIf addr >= &H21C And addr < &H223 Then
-                msgArray(addr - startAddress) = CUShort(Me.uctlMessages1.ReadValueFromCtrl(Me.uctlMessages1.tbMessage5, CUShort(addr - &H21C)))
-            ElseIf addr >= &H223 And addr < &H22A Then
-                msgArray(addr - startAddress) = CUShort(Me.uctlMessages1.ReadValueFromCtrl(Me.uctlMessages1.tbMessage6, CUShort(addr - &H223)))
-            ElseIf addr >= &H22A And addr < &H231 Then
-                msgArray(addr - startAddress) = CUShort(Me.uctlMessages1.ReadValueFromCtrl(Me.uctlMessages1.tbMessage7, CUShort(addr - &H22A)))
-            ElseIf addr >= &H231 Then
+            ElseIf addr >= T_ADDRESS_MESSAGES.MB_MESSAGE_2_CR And addr < T_ADDRESS_MESSAGES.MB_MESSAGE_3_CR Then
+                msgArray(addr - startAddress) = CUShort(Me.uctlMessages1.ReadValueFromCtrl(Me.uctlMessages1.tbMessage2, CUShort(addr - T_ADDRESS_MESSAGES.MB_MESSAGE_2_CR)))
+            ElseIf addr >= T_ADDRESS_MESSAGES.MB_MESSAGE_3_CR And addr < T_ADDRESS_MESSAGES.MB_MESSAGE_4_CR Then
+                msgArray(addr - startAddress) = CUShort(Me.uctlMessages1.ReadValueFromCtrl(Me.uctlMessages1.tbMessage3, CUShort(addr - T_ADDRESS_MESSAGES.MB_MESSAGE_3_CR)))
+            ElseIf addr >= T_ADDRESS_MESSAGES.MB_MESSAGE_4_CR And addr < T_ADDRESS_MESSAGES.MB_MESSAGE_5_CR Then
+                msgArray(addr - startAddress) = CUShort(Me.uctlMessages1.ReadValueFromCtrl(Me.uctlMessages1.tbMessage4, CUShort(addr - T_ADDRESS_MESSAGES.MB_MESSAGE_4_CR)))
+            ElseIf addr >= T_ADDRESS_MESSAGES.MB_MESSAGE_5_CR And addr < T_ADDRESS_MESSAGES.MB_MESSAGE_6_CR Then
+                msgArray(addr - startAddress) = CUShort(Me.uctlMessages1.ReadValueFromCtrl(Me.uctlMessages1.tbMessage5, CUShort(addr - T_ADDRESS_MESSAGES.MB_MESSAGE_5_CR)))
+            ElseIf addr >= T_ADDRESS_MESSAGES.MB_MESSAGE_6_CR And addr < T_ADDRESS_MESSAGES.MB_MESSAGE_7_CR Then
+                msgArray(addr - startAddress) = CUShort(Me.uctlMessages1.ReadValueFromCtrl(Me.uctlMessages1.tbMessage6, CUShort(addr - T_ADDRESS_MESSAGES.MB_MESSAGE_6_CR)))
+            ElseIf addr >= T_ADDRESS_MESSAGES.MB_MESSAGE_7_CR And addr < T_ADDRESS_MESSAGES.MB_MESSAGE_8_CR Then
+                msgArray(addr - startAddress) = CUShort(Me.uctlMessages1.ReadValueFromCtrl(Me.uctlMessages1.tbMessage7, CUShort(addr - T_ADDRESS_MESSAGES.MB_MESSAGE_7_CR)))
+            ElseIf addr >= T_ADDRESS_MESSAGES.MB_MESSAGE_8_CR Then
                 ' This last block has no upper bound. Every address from &H231 upward reads
                 ' tbMessage8, with offset addr - &H231, so &H238 would ask that box for offset 7.
-                msgArray(addr - startAddress) = CUShort(Me.uctlMessages1.ReadValueFromCtrl(Me.uctlMessages1.tbMessage8, CUShort(addr - &H231)))
+                msgArray(addr - startAddress) = CUShort(Me.uctlMessages1.ReadValueFromCtrl(Me.uctlMessages1.tbMessage8, CUShort(addr - T_ADDRESS_MESSAGES.MB_MESSAGE_8_CR)))
             End If
         Next
         Return msgArray

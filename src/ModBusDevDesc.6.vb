@@ -19,31 +19,29 @@ Partial Class ModBusDevDesc
         For cnt As Integer = startAddress To startAddress + numRegisters - 1
             ' Each text message takes seven registers, starting at START_MESSAGES (512). Message 1
             ' is 512 to 518, message 2 is 519 to 525, and so on in steps of seven up to message 8,
-            ' which starts at 561. The bounds below are literals, not sums of START_MESSAGES.
-            ' Moving START_MESSAGES or changing the message length means editing every one of them
-            ' so the blocks stay contiguous.
-            If cnt >= START_MESSAGES And cnt < 519 Then
+            ' which starts at 561. The bounds are the message starts of T_ADDRESS_MESSAGES.
+            If cnt >= START_MESSAGES And cnt < T_ADDRESS_MESSAGES.MB_MESSAGE_2_CR Then
                 ' The third argument is the position inside the message, 0 to 6. Example: a reply
                 ' starting at 526 with 10 registers reads rcvBuf(0) to rcvBuf(9). Registers 526 to
                 ' 532 go into tbMessage3 at positions 0 to 6, and 533 to 535 go into tbMessage4 at
                 ' positions 0 to 2.
                 Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage1, rcvBuf(cnt - startAddress), cnt - START_MESSAGES)
-            ElseIf cnt >= 519 And cnt < 526 Then
-                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage2, rcvBuf(cnt - startAddress), cnt - 519)
-            ElseIf cnt >= 526 And cnt < 533 Then
-                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage3, rcvBuf(cnt - startAddress), cnt - 526)
-            ElseIf cnt >= 533 And cnt < 540 Then
-                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage4, rcvBuf(cnt - startAddress), cnt - 533)
-            ElseIf cnt >= 540 And cnt < 547 Then
-                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage5, rcvBuf(cnt - startAddress), cnt - 540)
-            ElseIf cnt >= 547 And cnt < 554 Then
-                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage6, rcvBuf(cnt - startAddress), cnt - 547)
-            ElseIf cnt >= 554 And cnt < 561 Then
-                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage7, rcvBuf(cnt - startAddress), cnt - 554)
-            ElseIf cnt >= 561 Then
+            ElseIf cnt >= T_ADDRESS_MESSAGES.MB_MESSAGE_2_CR And cnt < T_ADDRESS_MESSAGES.MB_MESSAGE_3_CR Then
+                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage2, rcvBuf(cnt - startAddress), cnt - T_ADDRESS_MESSAGES.MB_MESSAGE_2_CR)
+            ElseIf cnt >= T_ADDRESS_MESSAGES.MB_MESSAGE_3_CR And cnt < T_ADDRESS_MESSAGES.MB_MESSAGE_4_CR Then
+                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage3, rcvBuf(cnt - startAddress), cnt - T_ADDRESS_MESSAGES.MB_MESSAGE_3_CR)
+            ElseIf cnt >= T_ADDRESS_MESSAGES.MB_MESSAGE_4_CR And cnt < T_ADDRESS_MESSAGES.MB_MESSAGE_5_CR Then
+                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage4, rcvBuf(cnt - startAddress), cnt - T_ADDRESS_MESSAGES.MB_MESSAGE_4_CR)
+            ElseIf cnt >= T_ADDRESS_MESSAGES.MB_MESSAGE_5_CR And cnt < T_ADDRESS_MESSAGES.MB_MESSAGE_6_CR Then
+                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage5, rcvBuf(cnt - startAddress), cnt - T_ADDRESS_MESSAGES.MB_MESSAGE_5_CR)
+            ElseIf cnt >= T_ADDRESS_MESSAGES.MB_MESSAGE_6_CR And cnt < T_ADDRESS_MESSAGES.MB_MESSAGE_7_CR Then
+                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage6, rcvBuf(cnt - startAddress), cnt - T_ADDRESS_MESSAGES.MB_MESSAGE_6_CR)
+            ElseIf cnt >= T_ADDRESS_MESSAGES.MB_MESSAGE_7_CR And cnt < T_ADDRESS_MESSAGES.MB_MESSAGE_8_CR Then
+                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage7, rcvBuf(cnt - startAddress), cnt - T_ADDRESS_MESSAGES.MB_MESSAGE_7_CR)
+            ElseIf cnt >= T_ADDRESS_MESSAGES.MB_MESSAGE_8_CR Then
                 ' This branch has no upper bound. Every register from 561 up goes to tbMessage8 at
                 ' position cnt - 561.
-                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage8, rcvBuf(cnt - startAddress), cnt - 561)
+                Me.uctlMessages1.WriteValueToCtrl(Me.uctlMessages1.tbMessage8, rcvBuf(cnt - startAddress), cnt - T_ADDRESS_MESSAGES.MB_MESSAGE_8_CR)
             End If
         Next
     End Sub

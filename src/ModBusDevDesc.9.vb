@@ -45,7 +45,7 @@ Partial Public Class ModBusDevDesc
     ''' <summary>
     ''' This gives 56 message registers, read or written as 16, 16, 16 and then 8.
     ''' </summary>
-    Public Const END_MESSAGES As Integer = 512 + 56
+    Public Const END_MESSAGES As Integer = START_MESSAGES + 56
 
     'Control coils: 0 to &H33, sent as blocks of 16, 16, 16 and 4
     Public Const END_CFGCOILS As Integer = 52
@@ -68,25 +68,25 @@ Partial Public Class ModBusDevDesc
 
         For i = startAddress To startAddress + numRegisters - 1 Step 1
             Select Case i
-                Case 256
+                Case T_ADDRESS_Coils.MB_SYMB_FAILURE_IC
                     uctlLCD1.WriteValueToCtrl(uctlLCD1.cbSymbFailure, rcvBuf(i - startAddress))
-                Case 257
+                Case T_ADDRESS_Coils.MB_SYMB_HEAT_IC
                     uctlLCD1.WriteValueToCtrl(uctlLCD1.cbSymbHeat, rcvBuf(i - startAddress))
-                Case 258
+                Case T_ADDRESS_Coils.MB_SYMB_COOL_IC
                     uctlLCD1.WriteValueToCtrl(uctlLCD1.cbSymbCool, rcvBuf(i - startAddress))
-                Case 259
+                Case T_ADDRESS_Coils.MB_SYMB_WINDOW_IC
                     uctlLCD1.WriteValueToCtrl(uctlLCD1.cbSymbWindow, rcvBuf(i - startAddress))
-                Case 260
+                Case T_ADDRESS_Coils.MB_SYMB_DEWPOINT
                     uctlLCD1.WriteValueToCtrl(uctlLCD1.cbSymbDewPoint, rcvBuf(i - startAddress))
-                Case 261
+                Case T_ADDRESS_Coils.MB_LOCK_BUTTONS_IC
                     uctlButtons1.WriteValueToCtrl(uctlButtons1.cbLockButtons, rcvBuf(i - startAddress))
-                Case 262
+                Case T_ADDRESS_Coils.MB_LOCK_OCCUPANCY_IC
                     uctlOccupancy1.WriteValueToCtrl(uctlOccupancy1.cbLockOccup, rcvBuf(i - startAddress))
-                Case 263
+                Case T_ADDRESS_Coils.MB_LOCK_FAN_COIL_IC
                     uctlFanCoil1.WriteValueToCtrl(uctlFanCoil1.cbLockFanIn, rcvBuf(i - startAddress))
-                Case 264
+                Case T_ADDRESS_Coils.MB_LOCK_SETPOINT_IC
                     uctlCommon1.WriteValueToCtrl(uctlCommon1.cbLockSetpoint, rcvBuf(i - startAddress))
-                Case 265
+                Case T_ADDRESS_Coils.MB_SET_BG_LIGHT_STANDARD
                     uctlLCD1.WriteValueToCtrl(uctlLCD1.cbSetBgLight, rcvBuf(i - startAddress))
                 Case Else
 
@@ -552,9 +552,8 @@ Partial Public Class ModBusDevDesc
         Dim sendBuff() As UInt16
 
         If (g_lastReq.sendState <> T_STATE.REQ_WRITE_MSG_REGS) Then
-            g_lastReq.nextAddrToWrite = 512
-            ' 512 + 56 here is the same range as START_MESSAGES to END_MESSAGES.
-            g_lastReq.cntCharsToWrite = 512 + 56 - g_lastReq.nextAddrToWrite
+            g_lastReq.nextAddrToWrite = START_MESSAGES
+            g_lastReq.cntCharsToWrite = END_MESSAGES - g_lastReq.nextAddrToWrite
             g_lastReq.sendState = T_STATE.REQ_WRITE_MSG_REGS
         End If
 
