@@ -1,4 +1,0 @@
-Partial Public Class uctlButtons
-    Inherits System.Windows.Forms.UserControl
-
-End Class
