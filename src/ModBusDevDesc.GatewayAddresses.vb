@@ -4,8 +4,8 @@ Partial Public Class ModBusDevDesc
 #Region " EOGATE REGISTER ADDRESSES "
 
     ' Gateway channel registers (the ones the read and write code names; RESPONSE_CHANNEL_RX20 and
-    ' ORG_TX1 are in ModBusDevDesc.9.vb). RX channel n = 1..20 starts at 1283 + 13 * (n - 1) with the
-    ' offsets ORG 0, FUNC 1, TYPE 2, DB3..DB0 3..6, ID3..ID0 7..10, RECEIVING_TIME 11,
+    ' ORG_TX1 are in ModBusDevDesc.Requests.vb). RX channel n = 1..20 starts at 1283 + 13 * (n - 1)
+    ' with the offsets ORG 0, FUNC 1, TYPE 2, DB3..DB0 3..6, ID3..ID0 7..10, RECEIVING_TIME 11,
     ' RESPONSE_CHANNEL 12; TX channel n = 1..10 starts at 1792 + 11 * (n - 1) with ORG 0,
     ' DB3..DB0 1..4, ID3..ID0 5..8, STATUS 9, SEND 10.
     Public Const MB_EOGATE_ORG_RX1 As Integer = 1283, MB_EOGATE_FUNC_RX1 As Integer = 1284, MB_EOGATE_TYPE_RX1 As Integer = 1285, MB_EOGATE_DB3_RX1 As Integer = 1286, MB_EOGATE_ID3_RX1 As Integer = 1290, MB_EOGATE_ID2_RX1 As Integer = 1291, MB_EOGATE_ID1_RX1 As Integer = 1292, MB_EOGATE_ID0_RX1 As Integer = 1293, MB_EOGATE_RECEIVING_TIME_RX1 As Integer = 1294, MB_EOGATE_RESPONSE_CHANNEL_RX1 As Integer = 1295

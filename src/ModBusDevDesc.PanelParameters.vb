@@ -67,8 +67,8 @@ Partial Public Class ModBusDevDesc
 #Region "Parameters read back into the template"
 
     ''' <summary>
-    ''' The four panel readers SaveParameters calls, in the form of EnOceanDevDesc.3.vb but on the
-    ''' Modbus template. A failure partway keeps whatever was already stored.
+    ''' The four panel readers SaveParameters calls, in the form of EnOceanDevDesc.PanelParameters.vb
+    ''' but on the Modbus template. A failure partway keeps whatever was already stored.
     ''' </summary>
     Public Sub GetValueFromInputsControl(ByVal ctrl As uctlInputs)
         Dim input As New Inputs
