@@ -9,7 +9,7 @@ Partial Public Class EnOceanDevDesc
     ''' alarm selections into the valve actuator screen.
     ''' </summary>
     Public Sub FillValveActuatorControls(ByVal ctrl As uctlValveActuator)
-        Dim va As ValveActuators = New ValveActuators
+        Dim va As ValveActuators
         ' Read outside the Try, so a missing template or ValveActuators section raises to the
         ' caller instead of showing the warning below.
         va = m_EOParameterTemplates.EOParameterTemplate.ValveActuators
@@ -66,7 +66,7 @@ Partial Public Class EnOceanDevDesc
     ''' the load. A failure leaves the earlier fields written and the later ones untouched.
     ''' </summary>
     Public Sub GetValueFromValveActuatorControls(ByVal ctrl As uctlValveActuator)
-        Dim va As ValveActuators = New ValveActuators
+        Dim va As ValveActuators
         va = m_EOParameterTemplates.EOParameterTemplate.ValveActuators
         Try
             ' SelectedIndex is -1 when nothing is selected, so an empty combo stores -1 rather
@@ -119,7 +119,7 @@ Partial Public Class EnOceanDevDesc
     ''' actuator combos apply.
     ''' </summary>
     Public Sub FillInputsControl(ByVal ctrl As uctlInputs)
-        Dim input As Inputs = New Inputs
+        Dim input As Inputs
         input = m_EOParameterTemplates.EOParameterTemplate.Inputs
         Try
             ctrl.cbInputFunction1.SelectedIndex = input.cpInputFunction1.Value
@@ -140,7 +140,7 @@ Partial Public Class EnOceanDevDesc
     ''' was already stored.
     ''' </summary>
     Public Sub GetValueFromInputsControl(ByVal ctrl As uctlInputs)
-        Dim input As Inputs = New Inputs
+        Dim input As Inputs
         input = m_EOParameterTemplates.EOParameterTemplate.Inputs
         Try
             input.cpInputFunction1.Value = ctrl.cbInputFunction1.SelectedIndex
@@ -165,7 +165,7 @@ Partial Public Class EnOceanDevDesc
     ''' separate from the combo index limits.
     ''' </summary>
     Public Sub FillLCDControl(ByVal ctrl As uctlLCD)
-        Dim lcdParams As LCD = New LCD
+        Dim lcdParams As LCD
         lcdParams = m_EOParameterTemplates.EOParameterTemplate.LCD
         Try
             ctrl.cbBgColor.SelectedIndex = lcdParams.cpBgColor.Value
@@ -207,7 +207,7 @@ Partial Public Class EnOceanDevDesc
     ''' and Maximum, so only values inside the control limits can be stored.
     ''' </summary>
     Public Sub GetValueFromLCDControl(ByVal ctrl As uctlLCD)
-        Dim lcdParams As LCD = New LCD
+        Dim lcdParams As LCD
         lcdParams = m_EOParameterTemplates.EOParameterTemplate.LCD
         Try
             lcdParams.cpBgColor.Value = ctrl.cbBgColor.SelectedIndex
@@ -249,7 +249,7 @@ Partial Public Class EnOceanDevDesc
     ''' Loads the eight text messages into the text boxes.
     ''' </summary>
     Public Sub FillMessageControl(ByVal ctrl As uctlMessages)
-        Dim msgs As Messages = New Messages
+        Dim msgs As Messages
         msgs = m_EOParameterTemplates.EOParameterTemplate.Messages
 
         Try
@@ -272,7 +272,7 @@ Partial Public Class EnOceanDevDesc
     ''' MaxLength limits only typing, not text set in code, so stored text keeps its full length.
     ''' </summary>
     Public Sub GetValueFromMessageControl(ByVal ctrl As uctlMessages)
-        Dim msgs As Messages = New Messages
+        Dim msgs As Messages
         msgs = m_EOParameterTemplates.EOParameterTemplate.Messages
 
         Try
@@ -297,7 +297,7 @@ Partial Public Class EnOceanDevDesc
     ''' limits, and the rest are combo indexes.
     ''' </summary>
     Public Sub FillOccupControl(ByVal ctrl As uctlOccupancy)
-        Dim occup As Occupancy = New Occupancy
+        Dim occup As Occupancy
         occup = m_EOParameterTemplates.EOParameterTemplate.Occupancy
         Try
             ' Loaded first. An out-of-range bypass value throws here, and none of the occupancy
@@ -316,7 +316,7 @@ Partial Public Class EnOceanDevDesc
     ''' fields already stored.
     ''' </summary>
     Public Sub GetValueFromOccupControl(ByVal ctrl As uctlOccupancy)
-        Dim occup As Occupancy = New Occupancy
+        Dim occup As Occupancy
         occup = m_EOParameterTemplates.EOParameterTemplate.Occupancy
         Try
             occup.cpOccupBypass.Value = ctrl.nudOccupBypass.Value
