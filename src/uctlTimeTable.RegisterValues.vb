@@ -24,7 +24,7 @@ Partial Public Class uctlTimeTable
         CurIndex14 = cbAction14.SelectedIndex
         CurIndex15 = cbAction15.SelectedIndex
         Dim ActionValues() As NumericUpDown = {nudActionIndex1, nudActionIndex2, nudActionIndex3, nudActionIndex4, nudActionIndex5, nudActionIndex6, nudActionIndex7, nudActionIndex8, nudActionIndex9, nudActionIndex10, nudActionIndex11, nudActionIndex12, nudActionIndex13, nudActionIndex14, nudActionIndex15}
-        Dim CurValues() As Decimal = {nudActionIndex1.Value, nudActionIndex2.Value, nudActionIndex3.Value, nudActionIndex4.Value, nudActionIndex5.Value, nudActionIndex6.Value, nudActionIndex7.Value, nudActionIndex8.Value, nudActionIndex9.Value, nudActionIndex10.Value, nudActionIndex11.Value, nudActionIndex12.Value, nudActionIndex13.Value, nudActionIndex14.Value, nudActionIndex15.Value}
+        Dim CurValues() As Decimal = ActionValues.Select(Function(n) n.Value).ToArray()
 
         ' Each list is pushed to index 0 and then back so that SelectedIndexChanged fires on the
         ' restore and re-applies the visibility, step and range of the matching up-down. Assigning
