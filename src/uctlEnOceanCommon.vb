@@ -12,10 +12,11 @@ Public Class uctlEnOceanCommon
             Case "NumericUpDown"
                 Dim ctrlTemp As NumericUpDown
                 ctrlTemp = ctrl
-                ' Returns False if value lies outside the designer range 1 to 255. Other control types
-                ' are ignored and still return True.
+                ' The value is in tenths, as ReadValueFromCtrl gives it. Returns False if value / 10
+                ' lies outside the designer range 1 to 255. Other control types are ignored and still
+                ' return True.
                 Try
-                    ctrlTemp.Value = CInt(value)
+                    ctrlTemp.Value = value / 10
                 Catch ex As ArgumentOutOfRangeException
                     Return False
                 End Try
