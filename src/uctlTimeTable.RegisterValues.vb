@@ -144,9 +144,9 @@ Partial Public Class uctlTimeTable
             Case "NumericUpDown"
                 Dim NumUpDownCtrl As NumericUpDown = DirectCast(ctrl, NumericUpDown)
 
-                ' Convert.ToUInt16 rounds a decimal to the nearest whole number, ties to even, so
-                ' a setpoint shown with one decimal loses its fraction: 21.4 reads as 21, and 21.5
-                ' and 22.5 both read as 22. A negative value throws OverflowException.
+                ' A setpoint, shown with one decimal, reads as signed tenths: 21.5 as 215 and -0.5
+                ' as 65531. An index reads as it is.
+                If NumUpDownCtrl.DecimalPlaces = 1 Then Return Wandeln.ConvertShortToUShort(CShort(NumUpDownCtrl.Value * 10))
                 Return Convert.ToUInt16(NumUpDownCtrl.Value)
             Case "CheckBox"
                 Dim CheckBoxCtrl As CheckBox = DirectCast(ctrl, CheckBox)

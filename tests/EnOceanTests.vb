@@ -9,7 +9,11 @@ Public Class EnOceanTests
         Dim main = LorraBex.My.MyProject.Forms.frmMain
         main.Show()
         Assert.Equal("Sensor 20", main.tvTopics.Nodes("Sensors").Nodes("Sensor20").Text)
-        Assert.Single(main.pnlCommon.Controls.OfType(Of LorraBex.uctlEnOceanCommon)())
+        Dim common = Assert.Single(main.pnlCommon.Controls.OfType(Of LorraBex.uctlEnOceanCommon)())
+        ' A value read from the panel in tenths goes back as it was.
+        Dim interval As Decimal = common.nudSendIntervall.Value
+        Assert.True(common.WriteValueToCtrl(common.nudSendIntervall, common.ReadValueFromCtrl(common.nudSendIntervall)))
+        Assert.Equal(interval, common.nudSendIntervall.Value)
 
         main.tvTopics.SelectedNode = main.tvTopics.Nodes("Setpoints").Nodes("Setpoint3")
         Dim shown = main.SplitContainer1.Panel2.Controls.Cast(Of Control)().Where(Function(c) c.Visible)
@@ -34,6 +38,11 @@ Public Class EnOceanTests
         tt2.nudActionIndex1.Value = 21.5D
         tt2.RefreshElements()
         Assert.Equal(21.5D, tt2.nudActionIndex1.Value)
+        ' A setpoint reads as signed tenths.
+        Assert.Equal(215US, tt2.ReadValueFromCtrl(tt2.nudActionIndex1))
+        tt2.nudActionIndex1.Value = -1.5D
+        Assert.Equal(65521US, tt2.ReadValueFromCtrl(tt2.nudActionIndex1))
+        tt2.nudActionIndex1.Value = 21.5D
         tt2.SetPoint1MAX = 20
         tt2.RefreshElements()
         Assert.Equal(20D, tt2.nudActionIndex1.Value)
